@@ -1,0 +1,2 @@
+Partial Class DataCSportDataSetSequence
+End Class

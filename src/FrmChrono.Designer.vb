@@ -1,0 +1,55 @@
+Partial Class FrmChrono
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents NouveauToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OuvrirToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents EnregistrerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ImprimerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AperçuavantimpressionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ImpressionEnMasseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents QuitterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FichierToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PersonnaliserToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CommanderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VersionComplèteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DévérToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContacterLauteurToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AideToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ÀproposdeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents ClassementToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsérerPlaceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SupprimerPlaceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PermuterPlacesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ClasserParOrdreChronoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents VérifierLaCohérenceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripNbArrivees As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents DataCSportDataSet11 As WindowsApplication1.DataCSportDataSet1
+    Friend WithEvents SequenceBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SequenceTableAdapter As WindowsApplication1.DataCSportDataSet1TableAdapters.SequenceTableAdapter
+    Friend WithEvents ConvertirLesHeuresDarrivéeEnTempsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BindingSourcePersonnes As System.Windows.Forms.BindingSource
+    Friend WithEvents PersonnesTableAdapter As WindowsApplication1.DataCSportDataSet1TableAdapters.PersonnesTableAdapter
+    Friend WithEvents CourseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NouvelleCourseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GestionDesCoursesExistantesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OuvrirUneCourseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

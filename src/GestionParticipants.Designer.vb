@@ -1,0 +1,49 @@
+Partial Class GestionParticipants
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelAfficherTout As System.Windows.Forms.Label
+    Friend WithEvents ClubsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ClubsTableAdapter As WindowsApplication1.DataCSportDataSet1TableAdapters.ClubsTableAdapter
+    Friend WithEvents ComboBoxClub As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxEquipe As System.Windows.Forms.ComboBox
+    Friend WithEvents DataCSportDataSet1BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents EquipesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents EquipesTableAdapter As WindowsApplication1.DataCSportDataSet1TableAdapters.EquipesTableAdapter
+    Friend WithEvents ComboBoxCategorie As System.Windows.Forms.ComboBox
+    Friend WithEvents CategoriesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CategoriesTableAdapter As WindowsApplication1.DataCSportDataSet1TableAdapters.CategoriesTableAdapter
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents DossardDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents LabelPerso1 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxPerso1 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelPerso2 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxPerso2 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBoxPerso As System.Windows.Forms.CheckBox
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents EpreuvesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NouvelleÉpreuveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OuvrirÉpreuveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FichierToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NouveauToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SupprimerFicheToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EnregistrerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopierToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MiseÀJourToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PersonnaliserToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RechercherToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ParChampsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RéappliquerDerniereRechercheToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AfficherToutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AideToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SommaireToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ÀproposdeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ComboBoxSexe As System.Windows.Forms.ComboBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents ExporterLeParticipantVersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FermerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripSeparator
+End Class
