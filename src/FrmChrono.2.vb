@@ -15,7 +15,7 @@ Partial Public Class FrmChrono
     Dim COLONNE_TABLEAU_RESULTATS(20) As String
     Dim COLONNES_A_EXPORTER(50) As Boolean
 
-    Dim VERSION_COURANTE As String = "5.01"
+    Public VERSION_COURANTE As String = "5.01"
 
     Dim AR As String = ""
     Dim AC As String = ""
@@ -27,7 +27,7 @@ Partial Public Class FrmChrono
     ''' form instance.
     ''' </summary>
     Dim LANCEUNIQUE As Integer = 0
-    Dim RESTAURE_EXIT As Boolean = False ' Flag pour empêcher l'apparition du Msgbox de fermeture si on provient d'un retour Curseur / Restauration
+    Public RESTAURE_EXIT As Boolean = False ' Flag pour empêcher l'apparition du Msgbox de fermeture si on provient d'un retour Curseur / Restauration
 
     Public Sub New()
         InitializeComponent()

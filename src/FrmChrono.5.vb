@@ -1,5 +1,5 @@
 Imports System.Data.SqlClient
-Imports Interop
+Imports Microsoft.Office.Interop
 Imports System.Runtime.InteropServices.Marshal
 Partial Public Class FrmChrono
     Inherits System.Windows.Forms.Form
@@ -584,7 +584,7 @@ Partial Public Class FrmChrono
         End If
 
         'ouvrir une course
-        OuvrirCourse.ShowDialog()
+        Courses.ShowDialog()
 
     End Sub
 

@@ -1,13 +1,6 @@
 Partial Public Class FrmChrono
     Inherits System.Windows.Forms.Form
 
-    Private Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Integer,
-                                                              ByVal lpOperation As String,
-                                                              ByVal lpFile As String,
-                                                              ByVal lpParameters As String,
-                                                              ByVal lpDirectory As String,
-                                                              ByVal nShowCmd As Integer) As Integer
-
     Private Sub AperçuAvantImpressionToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles AperçuAvantImpressionToolStripMenuItem1.Click
         ' The grid is saved before the dialog opens. TABLEUR_IMP is set before ShowDialog, so the
         ' value is already in place while the modal dialog runs.
