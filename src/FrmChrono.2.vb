@@ -54,6 +54,13 @@ Partial Public Class FrmChrono
         dvrine()  ' Tout à la Fin
 
     End Sub
+    ''' <summary>
+    ''' Montre l'état de la licence sans le changer : le déverrouillage n'est offert que tant que
+    ''' le programme n'est pas déverrouillé.
+    ''' </summary>
+    Private Sub dvrine()
+        DévérToolStripMenuItem.Enabled = (STATUTL <> 3)
+    End Sub
     Sub EnvoyerPHP2(str0 As String, str1 As String)
         Try
             Dim pa As String
