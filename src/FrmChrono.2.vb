@@ -15,7 +15,7 @@ Partial Public Class FrmChrono
     Dim COLONNE_TABLEAU_RESULTATS(20) As String
     Dim COLONNES_A_EXPORTER(50) As Boolean
 
-    Dim VERSION_COURANTE As String = "5.01"
+    Public VERSION_COURANTE As String = "5.01"
 
     Dim AR As String = ""
     Dim AC As String = ""
@@ -27,7 +27,7 @@ Partial Public Class FrmChrono
     ''' form instance.
     ''' </summary>
     Dim LANCEUNIQUE As Integer = 0
-    Dim RESTAURE_EXIT As Boolean = False ' Flag pour empêcher l'apparition du Msgbox de fermeture si on provient d'un retour Curseur / Restauration
+    Public RESTAURE_EXIT As Boolean = False ' Flag pour empêcher l'apparition du Msgbox de fermeture si on provient d'un retour Curseur / Restauration
 
     Public Sub New()
         InitializeComponent()
@@ -53,6 +53,13 @@ Partial Public Class FrmChrono
         ' This call runs on every activation, whatever AR holds.
         dvrine()  ' Tout à la Fin
 
+    End Sub
+    ''' <summary>
+    ''' Montre l'état de la licence sans le changer : le déverrouillage n'est offert que tant que
+    ''' le programme n'est pas déverrouillé.
+    ''' </summary>
+    Private Sub dvrine()
+        DévérToolStripMenuItem.Enabled = (STATUTL <> 3)
     End Sub
     Sub EnvoyerPHP2(str0 As String, str1 As String)
         Try
