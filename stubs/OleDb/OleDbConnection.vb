@@ -1,6 +1,7 @@
 ' Stand-in for System.Data.OleDb.OleDbConnection (the Jet OLE DB provider does not exist here):
 ' opens the file named by "Data Source" in the connection string as a SQLite database, through
-' Mono.Data.Sqlite. The Provider part of the string is not read.
+' Mono.Data.Sqlite. The Provider part of the string is not read. As with Jet, a missing file is an
+' error on Open, not a new empty database.
 Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
@@ -19,7 +20,7 @@ Namespace Global.System.Data.OleDb
                 Dim parties As New Common.DbConnectionStringBuilder With {.ConnectionString = value}
                 Dim fichier As Object = ""
                 parties.TryGetValue("Data Source", fichier)
-                Sqlite.ConnectionString = "Data Source=" & CStr(fichier).Replace("\", "/")
+                Sqlite.ConnectionString = "FailIfMissing=True;Data Source=" & CStr(fichier).Replace("\", "/")
             End Set
         End Property
 
