@@ -18,7 +18,7 @@ Public Module Banc
     Public ReadOnly Vues As New List(Of String)
 
     ''' <summary>Les fenêtres du programme, telles que le programme les joint (instances par défaut).</summary>
-    Public ReadOnly Property Formes As Global.WindowsApplication1.My.MyProject.MyForms
+    Friend ReadOnly Property Formes As Global.WindowsApplication1.My.MyProject.MyForms
         Get
             Return Global.WindowsApplication1.My.MyProject.Forms
         End Get
