@@ -26,7 +26,7 @@ Partial Class Courses
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Courses))
         Me.ListBox1 = New System.Windows.Forms.ListBox()
         Me.SequenceBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DataCSportDataSetSequence = New WindowsApplication1.DataCSportDataSetSequence()
+        Me.DataCSportDataSetSequence = New WindowsApplication1.DataCSportDataSet1()
         Me.ButtonModifier = New System.Windows.Forms.Button()
         Me.ButtonSupprimer = New System.Windows.Forms.Button()
         Me.ButtonOuvrir = New System.Windows.Forms.Button()
@@ -42,7 +42,7 @@ Partial Class Courses
         Me.TextBoxHeure = New System.Windows.Forms.TextBox()
         Me.TextBoxDate = New System.Windows.Forms.TextBox()
         Me.TextBoxDesc = New System.Windows.Forms.TextBox()
-        Me.SequenceTableAdapter = New WindowsApplication1.DataCSportDataSetSequenceTableAdapters.SequenceTableAdapter()
+        Me.SequenceTableAdapter = New WindowsApplication1.DataCSportDataSet1TableAdapters.SequenceTableAdapter()
         Me.ButtonAppliquerChangement = New System.Windows.Forms.Button()
         Me.TextBoxNomEpreuve = New System.Windows.Forms.TextBox()
         Me.Button1 = New System.Windows.Forms.Button()
@@ -331,9 +331,9 @@ Partial Class Courses
     Friend WithEvents TextBoxHeure As System.Windows.Forms.TextBox
     Friend WithEvents TextBoxDate As System.Windows.Forms.TextBox
     Friend WithEvents TextBoxDesc As System.Windows.Forms.TextBox
-    Friend WithEvents DataCSportDataSetSequence As WindowsApplication1.DataCSportDataSetSequence
+    Friend WithEvents DataCSportDataSetSequence As WindowsApplication1.DataCSportDataSet1
     Friend WithEvents SequenceBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents SequenceTableAdapter As WindowsApplication1.DataCSportDataSetSequenceTableAdapters.SequenceTableAdapter
+    Friend WithEvents SequenceTableAdapter As WindowsApplication1.DataCSportDataSet1TableAdapters.SequenceTableAdapter
     Friend WithEvents ButtonAppliquerChangement As System.Windows.Forms.Button
     Friend WithEvents TextBoxNomEpreuve As System.Windows.Forms.TextBox
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox

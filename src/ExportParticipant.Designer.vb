@@ -30,10 +30,10 @@ Partial Class ExportParticipant
         Me.Button1 = New System.Windows.Forms.Button()
         Me.CollectionComboBox = New System.Windows.Forms.ComboBox()
         Me.EpreuveBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DataCSportDataSet2 = New WindowsApplication1.DataCSportDataSet2()
+        Me.DataCSportDataSet2 = New WindowsApplication1.DataCSportDataSet1()
         Me.Label13 = New System.Windows.Forms.Label()
         Me.CheckBoxDossard = New System.Windows.Forms.CheckBox()
-        Me.SequenceTableAdapter = New WindowsApplication1.DataCSportDataSet2TableAdapters.SequenceTableAdapter()
+        Me.SequenceTableAdapter = New WindowsApplication1.DataCSportDataSet1TableAdapters.SequenceTableAdapter()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
@@ -98,7 +98,7 @@ Partial Class ExportParticipant
         Me.CollectionComboBox.Name = "CollectionComboBox"
         Me.CollectionComboBox.Size = New System.Drawing.Size(264, 24)
         Me.CollectionComboBox.TabIndex = 1
-        Me.CollectionComboBox.ValueMember = "Collec"
+        Me.CollectionComboBox.ValueMember = "NomEpreuve"
         '
         'EpreuveBindingSource
         '
@@ -208,8 +208,8 @@ Partial Class ExportParticipant
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents CheckBoxDossard As System.Windows.Forms.CheckBox
     Friend WithEvents EpreuveBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents DataCSportDataSet2 As WindowsApplication1.DataCSportDataSet2
-    Friend WithEvents SequenceTableAdapter As WindowsApplication1.DataCSportDataSet2TableAdapters.SequenceTableAdapter
+    Friend WithEvents DataCSportDataSet2 As WindowsApplication1.DataCSportDataSet1
+    Friend WithEvents SequenceTableAdapter As WindowsApplication1.DataCSportDataSet1TableAdapters.SequenceTableAdapter
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox

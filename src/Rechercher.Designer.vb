@@ -27,25 +27,25 @@ Partial Class Rechercher
         Me.TextBoxNumLicence = New System.Windows.Forms.TextBox()
         Me.ComboCategorie = New System.Windows.Forms.ComboBox()
         Me.CategorieBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DataCSportDataSetCategorie = New WindowsApplication1.DataCSportDataSetCategorie()
+        Me.DataCSportDataSetCategorie = New WindowsApplication1.DataCSportDataSet1()
         Me.ComboClub = New System.Windows.Forms.ComboBox()
         Me.ClubBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DataCSportDataSet_Club = New WindowsApplication1.DataCSportDataSet_Club()
+        Me.DataCSportDataSet_Club = New WindowsApplication1.DataCSportDataSet1()
         Me.lbresult = New System.Windows.Forms.Label()
         Me.Button3 = New System.Windows.Forms.Button()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.ComboNom = New System.Windows.Forms.ComboBox()
         Me.NomBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DataCSportDataSetNom = New WindowsApplication1.DataCSportDataSetNom()
+        Me.DataCSportDataSetNom = New WindowsApplication1.DataCSportDataSet1()
         Me.ComboBoxEquipe = New System.Windows.Forms.ComboBox()
         Me.EquipeBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DataCSportDataSetEquipe = New WindowsApplication1.DataCSportDataSetEquipe()
-        Me.PersonnesTableAdapter = New WindowsApplication1.DataCSportDataSetNomTableAdapters.PersonnesTableAdapter()
+        Me.DataCSportDataSetEquipe = New WindowsApplication1.DataCSportDataSet1()
+        Me.PersonnesTableAdapter = New WindowsApplication1.DataCSportDataSet1TableAdapters.PersonnesTableAdapter()
         Me.TextBoxPrenom = New System.Windows.Forms.TextBox()
         Me.TextBoxDossard = New System.Windows.Forms.TextBox()
-        Me.PersonnesTableAdapter1 = New WindowsApplication1.DataCSportDataSetEquipeTableAdapters.PersonnesTableAdapter()
-        Me.PersonnesTableAdapter2 = New WindowsApplication1.DataCSportDataSet_ClubTableAdapters.PersonnesTableAdapter()
-        Me.PersonnesTableAdapter3 = New WindowsApplication1.DataCSportDataSetCategorieTableAdapters.PersonnesTableAdapter()
+        Me.PersonnesTableAdapter1 = New WindowsApplication1.DataCSportDataSet1TableAdapters.PersonnesTableAdapter()
+        Me.PersonnesTableAdapter2 = New WindowsApplication1.DataCSportDataSet1TableAdapters.PersonnesTableAdapter()
+        Me.PersonnesTableAdapter3 = New WindowsApplication1.DataCSportDataSet1TableAdapters.PersonnesTableAdapter()
         Me.RadioButtonNom = New System.Windows.Forms.RadioButton()
         Me.RadioButtonPrenom = New System.Windows.Forms.RadioButton()
         Me.RadioButtonDossard = New System.Windows.Forms.RadioButton()
@@ -95,7 +95,7 @@ Partial Class Rechercher
         Me.ComboCategorie.Name = "ComboCategorie"
         Me.ComboCategorie.Size = New System.Drawing.Size(203, 23)
         Me.ComboCategorie.TabIndex = 14
-        Me.ComboCategorie.ValueMember = "Devises"
+        Me.ComboCategorie.ValueMember = "Categorie"
         '
         'CategorieBindingSource
         '
@@ -123,7 +123,7 @@ Partial Class Rechercher
         Me.ComboClub.Name = "ComboClub"
         Me.ComboClub.Size = New System.Drawing.Size(203, 23)
         Me.ComboClub.TabIndex = 10
-        Me.ComboClub.ValueMember = "Devises"
+        Me.ComboClub.ValueMember = "Club"
         '
         'ClubBindingSource
         '
@@ -190,7 +190,7 @@ Partial Class Rechercher
         Me.ComboNom.Name = "ComboNom"
         Me.ComboNom.Size = New System.Drawing.Size(204, 23)
         Me.ComboNom.TabIndex = 2
-        Me.ComboNom.ValueMember = "Pays"
+        Me.ComboNom.ValueMember = "Nom"
         '
         'NomBindingSource
         '
@@ -462,19 +462,19 @@ Partial Class Rechercher
     Friend WithEvents ComboNom As System.Windows.Forms.ComboBox
     Friend WithEvents ComboBoxEquipe As System.Windows.Forms.ComboBox
     Friend WithEvents NomBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents DataCSportDataSetNom As WindowsApplication1.DataCSportDataSetNom
-    Friend WithEvents PersonnesTableAdapter As WindowsApplication1.DataCSportDataSetNomTableAdapters.PersonnesTableAdapter
+    Friend WithEvents DataCSportDataSetNom As WindowsApplication1.DataCSportDataSet1
+    Friend WithEvents PersonnesTableAdapter As WindowsApplication1.DataCSportDataSet1TableAdapters.PersonnesTableAdapter
     Friend WithEvents TextBoxPrenom As System.Windows.Forms.TextBox
     Friend WithEvents TextBoxDossard As System.Windows.Forms.TextBox
     Friend WithEvents EquipeBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents DataCSportDataSetEquipe As WindowsApplication1.DataCSportDataSetEquipe
-    Friend WithEvents PersonnesTableAdapter1 As WindowsApplication1.DataCSportDataSetEquipeTableAdapters.PersonnesTableAdapter
+    Friend WithEvents DataCSportDataSetEquipe As WindowsApplication1.DataCSportDataSet1
+    Friend WithEvents PersonnesTableAdapter1 As WindowsApplication1.DataCSportDataSet1TableAdapters.PersonnesTableAdapter
     Friend WithEvents ClubBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents DataCSportDataSet_Club As WindowsApplication1.DataCSportDataSet_Club
-    Friend WithEvents PersonnesTableAdapter2 As WindowsApplication1.DataCSportDataSet_ClubTableAdapters.PersonnesTableAdapter
+    Friend WithEvents DataCSportDataSet_Club As WindowsApplication1.DataCSportDataSet1
+    Friend WithEvents PersonnesTableAdapter2 As WindowsApplication1.DataCSportDataSet1TableAdapters.PersonnesTableAdapter
     Friend WithEvents CategorieBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents DataCSportDataSetCategorie As WindowsApplication1.DataCSportDataSetCategorie
-    Friend WithEvents PersonnesTableAdapter3 As WindowsApplication1.DataCSportDataSetCategorieTableAdapters.PersonnesTableAdapter
+    Friend WithEvents DataCSportDataSetCategorie As WindowsApplication1.DataCSportDataSet1
+    Friend WithEvents PersonnesTableAdapter3 As WindowsApplication1.DataCSportDataSet1TableAdapters.PersonnesTableAdapter
     Friend WithEvents RadioButtonNom As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButtonPrenom As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButtonDossard As System.Windows.Forms.RadioButton
