@@ -132,4 +132,298 @@ Partial Public Class GestionParticipants
     'POUR STOCKER LE NOMBRE DE CATEGORIE DEFINIES pour l'épreuve
     Public NBCAT As Integer
 
+
+    Private Sub GestionParticipants_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        Me.PersonnesTableAdapter1.Connection.ConnectionString = FrmChrono.CNXSTRING
+        Me.ClubsTableAdapter.Connection.ConnectionString = FrmChrono.CNXSTRING
+        Me.EquipesTableAdapter.Connection.ConnectionString = FrmChrono.CNXSTRING
+        Me.CategoriesTableAdapter.Connection.ConnectionString = FrmChrono.CNXSTRING
+        LibellePersonnalise()
+        ' Mono ne retient pas l'argument formattingEnabled du constructeur de Binding : sans lui, un
+        ' dossard (ou Num1) vide ne devient pas DBNull et changer de fiche lève une exception.
+        TextBox4.DataBindings("Text").FormattingEnabled = True
+        CheckBoxPerso.DataBindings("Checked").FormattingEnabled = True
+    End Sub
+
+    ' Chaque ouverture, même celle que Courses ou CreerNouvelleCourse refont avant la fin de la
+    ' précédente (sans nouveau Load), montre les listes puis les participants de la course courante.
+    Private Sub GestionParticipants_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Not Me.Visible Then Exit Sub
+        Me.Text = "Gestion des participants de la course " & FrmChrono.NOM_COURSE_COURANTE
+        RECHARGER_CLUBS = True
+        RECHARGER_EQUIPES = True
+        RECHARGER_CATEGORIES = True
+        GestionParticipants_Activated(sender, e)
+        AfficherToutToolStripMenuItem_Click(sender, e)
+    End Sub
+
+    ' FrmClub, FrmEquipe et FrmCategorie lèvent ces drapeaux quand leur liste a changé.
+    Private Sub GestionParticipants_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        If Not (RECHARGER_CLUBS Or RECHARGER_EQUIPES Or RECHARGER_CATEGORIES) Then Exit Sub
+        ' Remplir une liste déplace la sélection de sa ComboBox : la fiche n'en reçoit rien.
+        CHARGEMENT_DONNEE = True
+        Me.PersonnesBindingSource1.SuspendBinding()
+        If RECHARGER_CLUBS Then Me.ClubsTableAdapter.FillByClubNotNull(Me.DataCSportDataSet1.Clubs)
+        If RECHARGER_EQUIPES Then Me.EquipesTableAdapter.FillByEquipeNotNull(Me.DataCSportDataSet1.Equipes)
+        If RECHARGER_CATEGORIES Then Me.CategoriesTableAdapter.FillByCategorieNotNull(Me.DataCSportDataSet1.Categories)
+        RECHARGER_CLUBS = False
+        RECHARGER_EQUIPES = False
+        RECHARGER_CATEGORIES = False
+        Me.PersonnesBindingSource1.ResumeBinding()
+        CHARGEMENT_DONNEE = False
+    End Sub
+
+    Private Sub GestionParticipants_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Me.Validate()
+        Me.PersonnesBindingSource1.EndEdit()
+        If Me.DataCSportDataSet1.Personnes.GetChanges() Is Nothing Then Exit Sub
+        Dim reponse As DialogResult
+        reponse = MessageBox.Show("Voulez vous enregistrer les modifications", "Confirmation", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+        If reponse = Windows.Forms.DialogResult.Yes Then
+            ' Un enregistrement refusé laisse la fenêtre ouverte pour corriger la fiche.
+            e.Cancel = Not Enregistrer()
+        Else
+            Me.DataCSportDataSet1.Personnes.RejectChanges()
+        End If
+    End Sub
+
+    ' Entrée passe au champ suivant (sauf dans les commentaires, sur plusieurs lignes).
+    Private Sub GestionParticipants_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+        If e.KeyChar = ChrW(Keys.Enter) And Not Me.ActiveControl Is TextBoxCommentaires And Not Me.ActiveControl Is DataGridView1 Then
+            Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
+            e.Handled = True
+        End If
+    End Sub
+
+    ' La grille occupe la place laissée sous la fiche quand l'utilisateur agrandit la fenêtre (à
+    ' l'ouverture, la mise à l'échelle de la fenêtre et de ses contrôles suffit).
+    Private Sub GestionParticipants_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+        If Not Me.Visible Then Exit Sub
+        DataGridView1.Width = Me.ClientSize.Width - 2 * DataGridView1.Left
+        DataGridView1.Height = StatusStrip1.Top - DataGridView1.Top - 6
+    End Sub
+
+    ' Nouveau participant de la course courante ; l'Id et le numéro suivent les derniers pris.
+    Private Sub NouveauToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NouveauToolStripMenuItem.Click, BindingNavigatorAddNewItem.Click
+        Me.Validate()
+        Me.PersonnesBindingSource1.EndEdit()
+        ENCREATION = True
+        Dim fiche As DataRowView = CType(Me.PersonnesBindingSource1.AddNew(), DataRowView)
+        fiche("Id") = NumeroSuivant("Id")
+        fiche("Seq") = NumeroSuivant("Seq", FrmChrono.NOM_COURSE_COURANTE)
+        fiche("COL_TYPE") = FrmChrono.NOM_COURSE_COURANTE
+        ' La grille, prévenue de l'ajout, a pu reprendre la première ligne : la fiche nouvelle est la dernière.
+        Me.PersonnesBindingSource1.MoveLast()
+        MonnaieBindingNavigatorSaveItem.Enabled = True
+        TextBox1.Focus()
+    End Sub
+
+    Private Sub EnregistrerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnregistrerToolStripMenuItem.Click, MonnaieBindingNavigatorSaveItem.Click
+        Enregistrer()
+    End Sub
+
+    Private Function Enregistrer() As Boolean
+        Try
+            Me.Validate()
+            Me.PersonnesBindingSource1.EndEdit()
+            Me.PersonnesTableAdapter1.Update(Me.DataCSportDataSet1.Personnes)
+            MonnaieBindingNavigatorSaveItem.Enabled = False
+            ENCREATION = False
+            ToolStripNbParticipants.Text = CStr(Me.PersonnesTableAdapter1.CountCollecType(FrmChrono.NOM_COURSE_COURANTE).Value)
+            Return True
+        Catch ex As Exception
+            MsgBox("Enregistrement impossible : " & ex.Message)
+            Return False
+        End Try
+    End Function
+
+    Private Sub SupprimerFicheToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SupprimerFicheToolStripMenuItem.Click, BindingNavigatorDeleteItem.Click
+        If Me.PersonnesBindingSource1.Current Is Nothing Then Exit Sub
+        Dim message As String = String.Format("Désirez-vous supprimer la fiche de {0} {1} ?", TextBox2.Text, TextBox1.Text)
+        If MessageBox.Show(message, "Confirmation", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = Windows.Forms.DialogResult.OK Then
+            Me.PersonnesBindingSource1.RemoveCurrent()
+            Enregistrer()
+        End If
+    End Sub
+
+    Private Sub FermerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FermerToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub EpreuvesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EpreuvesToolStripMenuItem.Click
+    End Sub
+
+    ' CreerNouvelleCourse et Courses rouvrent cette fenêtre par ShowDialog : elle se ferme (avec la
+    ' question d'enregistrement) et se cache d'abord, sinon ShowDialog refuse une fenêtre visible.
+    Private Sub NouvelleÉpreuveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NouvelleÉpreuveToolStripMenuItem.Click
+        Me.Close()
+        If Me.DialogResult = Windows.Forms.DialogResult.None Then Exit Sub
+        Me.Hide()
+        CreerNouvelleCourse.ShowDialog()
+    End Sub
+
+    Private Sub OuvrirÉpreuveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OuvrirÉpreuveToolStripMenuItem.Click
+        Me.Close()
+        If Me.DialogResult = Windows.Forms.DialogResult.None Then Exit Sub
+        Me.Hide()
+        Courses.ShowDialog()
+    End Sub
+
+    Private Sub ParChampsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ParChampsToolStripMenuItem.Click
+        Rechercher.ShowDialog()
+    End Sub
+
+    ' Refait la dernière recherche que Rechercher a retenue (champ et valeur).
+    Private Sub RéappliquerDerniereRechercheToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RéappliquerDerniereRechercheToolStripMenuItem.Click
+        Dim course As String = FrmChrono.NOM_COURSE_COURANTE
+        Try
+            Select Case CHAMPS_FILTRE
+                Case "Nom" : Me.PersonnesTableAdapter1.FillByNom(Me.DataCSportDataSet1.Personnes, VALEUR_FILTRE, course)
+                Case "Prenom" : Me.PersonnesTableAdapter1.FillByPrenom(Me.DataCSportDataSet1.Personnes, VALEUR_FILTRE, course)
+                Case "Dossard" : Me.PersonnesTableAdapter1.FillByDossard(Me.DataCSportDataSet1.Personnes, CInt(VALEUR_FILTRE), course)
+                Case "Club" : Me.PersonnesTableAdapter1.FillByClub(Me.DataCSportDataSet1.Personnes, VALEUR_FILTRE, course)
+                Case "Equipe" : Me.PersonnesTableAdapter1.FillByEquipe(Me.DataCSportDataSet1.Personnes, VALEUR_FILTRE, course)
+                Case "Categorie" : Me.PersonnesTableAdapter1.FillByCategorie(Me.DataCSportDataSet1.Personnes, VALEUR_FILTRE, course)
+                Case "Numlicence" : Me.PersonnesTableAdapter1.FillByNumeroLicence(Me.DataCSportDataSet1.Personnes, VALEUR_FILTRE, course)
+                Case "Sexe" : Me.PersonnesTableAdapter1.FillBySexe(Me.DataCSportDataSet1.Personnes, VALEUR_FILTRE, course)
+                Case Else : Me.PersonnesTableAdapter1.FillByCOLLECTYPE(Me.DataCSportDataSet1.Personnes, course)
+            End Select
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+        LabelAfficherTout.Visible = DataGridView1.RowCount < Me.PersonnesTableAdapter1.CountCollecType(course).Value
+    End Sub
+
+    ' Tous les participants de la course ; la dernière recherche reste retenue pour Réappliquer.
+    Private Sub AfficherToutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AfficherToutToolStripMenuItem.Click, LabelAfficherTout.Click
+        CHARGEMENT_DONNEE = True
+        Me.PersonnesTableAdapter1.FillByCOLLECTYPE(Me.DataCSportDataSet1.Personnes, FrmChrono.NOM_COURSE_COURANTE)
+        ToolStripNbParticipants.Text = CStr(Me.PersonnesTableAdapter1.CountCollecType(FrmChrono.NOM_COURSE_COURANTE).Value)
+        LabelAfficherTout.Visible = False
+        MonnaieBindingNavigatorSaveItem.Enabled = False
+        ENCREATION = False
+        CHARGEMENT_DONNEE = False
+    End Sub
+
+    Private Sub ExporterLeParticipantVersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExporterLeParticipantVersToolStripMenuItem.Click
+        If Me.PersonnesBindingSource1.Current Is Nothing Then Exit Sub
+        EXPORTUNITAIRE = True
+        ExportParticipant.ShowDialog()
+    End Sub
+
+    Private Sub CopierToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopierToolStripMenuItem.Click
+        EXPORTUNITAIRE = False
+        ExportParticipant.ShowDialog()
+    End Sub
+
+    ' Options enregistre les libellés puis appelle LibellePersonnalise.
+    Private Sub PersonnaliserToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PersonnaliserToolStripMenuItem.Click, LabelPerso1.Click
+        Options.ShowDialog()
+    End Sub
+
+    Private Sub SommaireToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SommaireToolStripMenuItem.Click
+        Help.ShowHelp(Me, "Aide-Chrono-Sport.chm", HelpNavigator.Topic, "html/GestionParticipants.htm")
+    End Sub
+
+    Private Sub ÀproposdeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÀproposdeToolStripMenuItem.Click
+        MsgBox("Chrono Sport version " & FrmChrono.VERSION_COURANTE & vbCrLf & "Gestion des participants", MsgBoxStyle.Information, "À propos")
+    End Sub
+
+    Private Sub GestionDesCatégoriesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GestionDesCatégoriesToolStripMenuItem.Click
+        Categories_Ages.ShowDialog()
+        RECHARGER_CATEGORIES = True
+    End Sub
+
+    Private Sub PaysToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PaysToolStripMenuItem1.Click
+        FrmClub.ShowDialog()
+    End Sub
+
+    Private Sub MatièreToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MatièreToolStripMenuItem1.Click
+        FrmEquipe.ShowDialog()
+    End Sub
+
+    Private Sub CouleurToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurToolStripMenuItem1.Click
+        FrmCategorie.ShowDialog()
+    End Sub
+
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        GenererDossards.ShowDialog()
+    End Sub
+
+    Private Sub ImprimerLaListeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImprimerLaListeToolStripMenuItem.Click, ToolStripButton3.Click
+        Dim dialogue As New PrintDialog
+        dialogue.Document = MyPrintDocumentParticipants
+        If dialogue.ShowDialog() = Windows.Forms.DialogResult.OK Then MyPrintDocumentParticipants.Print()
+    End Sub
+
+    Private Sub AperçuAvantImpressionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AperçuAvantImpressionToolStripMenuItem.Click
+        Dim apercu As New PrintPreviewDialog
+        apercu.Document = MyPrintDocumentParticipants
+        apercu.ShowDialog()
+    End Sub
+
+    ' Chaque impression (ou aperçu) repart de la première ligne de la grille.
+    Private Sub MyPrintDocumentParticipants_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles MyPrintDocumentParticipants.BeginPrint
+        MyDataGridViewPrinterParticipants = New DataGridViewPrinterParticipants(DataGridView1, "Participants de la course " & FrmChrono.NOM_COURSE_COURANTE)
+    End Sub
+
+    Private Sub MyPrintDocumentParticipants_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles MyPrintDocumentParticipants.PrintPage
+        e.HasMorePages = MyDataGridViewPrinterParticipants.DrawDataGridView(e.Graphics, e.MarginBounds)
+    End Sub
+
+    ' Une saisie de l'utilisateur (et non un chargement de la fiche) rend la fiche à enregistrer.
+    Private Sub ComboBoxClub_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxClub.SelectedIndexChanged, ComboBoxClub.TextChanged, ComboBoxEquipe.SelectedIndexChanged, ComboBoxEquipe.TextChanged, ComboBoxCategorie.SelectedIndexChanged, ComboBoxCategorie.TextChanged, ComboBoxSexe.SelectedIndexChanged, TextBox4.TextChanged, TextBoxPerso1.TextChanged, TextBoxPerso2.TextChanged, TextBox1.TextChanged, TextBox2.TextChanged, TextBox7.TextChanged, TextBoxCommentaires.TextChanged, CheckBoxPerso.CheckedChanged
+        If Not CHARGEMENT_DONNEE And CType(sender, Control).ContainsFocus Then MonnaieBindingNavigatorSaveItem.Enabled = True
+    End Sub
+
+    ' Les espaces autour d'un club, d'une équipe ou d'une catégorie sont retirés, comme dans leurs listes.
+    Private Sub ComboBoxClub_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxClub.Validated, ComboBoxEquipe.Validated, ComboBoxCategorie.Validated
+        Dim liste As ComboBox = CType(sender, ComboBox)
+        If liste.Text <> Trim(liste.Text) Then
+            liste.Text = Trim(liste.Text)
+            liste.DataBindings("Text").WriteValue()
+        End If
+    End Sub
+
+    ' La catégorie se choisit dans la liste des catégories (menu Mise à jour) : la frappe ouvre la liste.
+    Private Sub ComboBoxCategorie_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBoxCategorie.KeyPress
+        If Asc(e.KeyChar) >= 32 Then
+            e.Handled = True
+            ComboBoxCategorie.DroppedDown = True
+        End If
+    End Sub
+
+    ' Sexe : F ou M seulement, en majuscule.
+    Private Sub ComboBoxSexe_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBoxSexe.KeyPress
+        e.KeyChar = UCase(e.KeyChar)
+        If Asc(e.KeyChar) >= 32 And e.KeyChar <> "F" And e.KeyChar <> "M" Then
+            e.Handled = True
+            MsgBox("Seules les lettres F et M sont acceptées dans ce champ.", MsgBoxStyle.Information, "Chrono Sport")
+        End If
+    End Sub
+
+    Private Sub TextBox4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox4.Click, TextBox4.Enter
+        TextBox4.SelectAll()
+    End Sub
+
+    ' Dossard : chiffres seulement (les touches de contrôle, comme Retour arrière, passent).
+    Private Sub TextBox4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
+        If Asc(e.KeyChar) >= 32 And Not Char.IsDigit(e.KeyChar) Then
+            e.Handled = True
+            MsgBox("Seuls les caractères numériques sont acceptés dans ce champ.", MsgBoxStyle.Information, "Chrono Sport")
+        End If
+    End Sub
+
+    ' Un dossard déjà porté dans la course par un autre participant que celui de la fiche est signalé.
+    Private Sub TextBox4_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox4.Validated
+        If TextBox4.Text = "" Or Me.PersonnesBindingSource1.Current Is Nothing Then Exit Sub
+        Dim fiche As DataRow = CType(Me.PersonnesBindingSource1.Current, DataRowView).Row
+        If fiche.HasVersion(DataRowVersion.Original) AndAlso fiche("Dossard", DataRowVersion.Original).ToString = TextBox4.Text Then Exit Sub
+        If FrmChrono.CorrespondanceDossardParticipant(TextBox4.Text) Then MsgBox("Le dossard " & TextBox4.Text & " est déjà attribué dans la course " & FrmChrono.NOM_COURSE_COURANTE, MsgBoxStyle.Exclamation, "Chrono Sport")
+    End Sub
+
+    Private Sub TextBoxPerso1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxPerso1.KeyPress, TextBoxPerso2.KeyPress
+        MonnaieBindingNavigatorSaveItem.Enabled = True
+    End Sub
+
 End Class
