@@ -12,6 +12,8 @@ Public Class DataGridViewPrinterParticipants
     Private PoliceTitre As New Font("Arial", 14, FontStyle.Bold)
     Private PoliceEntete As New Font("Arial", 9, FontStyle.Bold)
     Private PoliceLigne As New Font("Arial", 9)
+    ' Un texte trop long pour sa colonne est coupé sur une ligne, avec des points de suspension.
+    Private FormatCellule As New StringFormat(StringFormatFlags.NoWrap) With {.Trimming = StringTrimming.EllipsisCharacter}
 
     Public Sub New(ByVal grille As DataGridView, ByVal titre As String)
         Me.Grille = grille
@@ -50,7 +52,7 @@ Public Class DataGridViewPrinterParticipants
         Dim x As Single = zone.Left
         For Each c As DataGridViewColumn In colonnes
             Dim largeur As Single = CSng(zone.Width * c.Width / largeurGrille)
-            g.DrawString(texte(c), police, Brushes.Black, New RectangleF(x, y + 2, largeur - 4, hauteur))
+            g.DrawString(texte(c), police, Brushes.Black, New RectangleF(x, y + 2, largeur - 4, hauteur), FormatCellule)
             x += largeur
         Next
         Return y + hauteur

@@ -140,9 +140,12 @@ Partial Public Class GestionParticipants
         Me.CategoriesTableAdapter.Connection.ConnectionString = FrmChrono.CNXSTRING
         LibellePersonnalise()
         ' Mono ne retient pas l'argument formattingEnabled du constructeur de Binding : sans lui, un
-        ' dossard (ou Num1) vide ne devient pas DBNull et changer de fiche lève une exception.
-        TextBox4.DataBindings("Text").FormattingEnabled = True
-        CheckBoxPerso.DataBindings("Checked").FormattingEnabled = True
+        ' champ vide ne redevient pas DBNull (la fiche paraît modifiée, un dossard vide lève une exception).
+        For Each champ As Control In Me.Controls
+            For Each liaison As Binding In champ.DataBindings
+                liaison.FormattingEnabled = True
+            Next
+        Next
     End Sub
 
     ' Chaque ouverture, même celle que Courses ou CreerNouvelleCourse refont avant la fin de la
@@ -157,7 +160,8 @@ Partial Public Class GestionParticipants
         AfficherToutToolStripMenuItem_Click(sender, e)
     End Sub
 
-    ' FrmClub, FrmEquipe et FrmCategorie lèvent ces drapeaux quand leur liste a changé.
+    ' FrmClub, FrmEquipe et FrmCategorie lèvent ces drapeaux quand leur liste a changé (appelé aussi
+    ' au retour de ces fenêtres : sous Mono, Activated ne suit pas toujours une fenêtre modale).
     Private Sub GestionParticipants_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         If Not (RECHARGER_CLUBS Or RECHARGER_EQUIPES Or RECHARGER_CATEGORIES) Then Exit Sub
         ' Remplir une liste déplace la sélection de sa ComboBox : la fiche n'en reçoit rien.
@@ -174,18 +178,25 @@ Partial Public Class GestionParticipants
     End Sub
 
     Private Sub GestionParticipants_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        e.Cancel = Not FermetureAcceptee()
+    End Sub
+
+    ' Propose d'enregistrer les modifications ; Faux quand l'enregistrement échoue (la fenêtre reste
+    ' ouverte pour corriger la fiche).
+    Private Function FermetureAcceptee() As Boolean
         Me.Validate()
         Me.PersonnesBindingSource1.EndEdit()
-        If Me.DataCSportDataSet1.Personnes.GetChanges() Is Nothing Then Exit Sub
+        ' Une fiche que les liaisons ont réécrite à l'identique n'est pas une modification.
+        For Each ligne As DataRow In Me.DataCSportDataSet1.Personnes.Select("", "", DataViewRowState.ModifiedCurrent)
+            If ligne.ItemArray.SequenceEqual(ligne.Table.Columns.Cast(Of DataColumn).Select(Function(c) ligne(c, DataRowVersion.Original))) Then ligne.AcceptChanges()
+        Next
+        If Me.DataCSportDataSet1.Personnes.GetChanges() Is Nothing Then Return True
         Dim reponse As DialogResult
         reponse = MessageBox.Show("Voulez vous enregistrer les modifications", "Confirmation", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-        If reponse = Windows.Forms.DialogResult.Yes Then
-            ' Un enregistrement refusé laisse la fenêtre ouverte pour corriger la fiche.
-            e.Cancel = Not Enregistrer()
-        Else
-            Me.DataCSportDataSet1.Personnes.RejectChanges()
-        End If
-    End Sub
+        If reponse = Windows.Forms.DialogResult.Yes Then Return Enregistrer()
+        Me.DataCSportDataSet1.Personnes.RejectChanges()
+        Return True
+    End Function
 
     ' Entrée passe au champ suivant (sauf dans les commentaires, sur plusieurs lignes).
     Private Sub GestionParticipants_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
@@ -253,20 +264,19 @@ Partial Public Class GestionParticipants
     Private Sub EpreuvesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EpreuvesToolStripMenuItem.Click
     End Sub
 
-    ' CreerNouvelleCourse et Courses rouvrent cette fenêtre par ShowDialog : elle se ferme (avec la
-    ' question d'enregistrement) et se cache d'abord, sinon ShowDialog refuse une fenêtre visible.
+    ' CreerNouvelleCourse et Courses rouvrent cette fenêtre par ShowDialog, ce qu'elle refuse tant
+    ' qu'elle est ouverte : ils s'ouvrent donc une fois qu'elle est fermée (après la question
+    ' d'enregistrement), et elle montre alors la course devenue courante.
     Private Sub NouvelleÉpreuveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NouvelleÉpreuveToolStripMenuItem.Click
+        If Not FermetureAcceptee() Then Exit Sub
+        FrmChrono.BeginInvoke(New MethodInvoker(Sub() CreerNouvelleCourse.ShowDialog()))
         Me.Close()
-        If Me.DialogResult = Windows.Forms.DialogResult.None Then Exit Sub
-        Me.Hide()
-        CreerNouvelleCourse.ShowDialog()
     End Sub
 
     Private Sub OuvrirÉpreuveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OuvrirÉpreuveToolStripMenuItem.Click
+        If Not FermetureAcceptee() Then Exit Sub
+        FrmChrono.BeginInvoke(New MethodInvoker(Sub() Courses.ShowDialog()))
         Me.Close()
-        If Me.DialogResult = Windows.Forms.DialogResult.None Then Exit Sub
-        Me.Hide()
-        Courses.ShowDialog()
     End Sub
 
     Private Sub ParChampsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ParChampsToolStripMenuItem.Click
@@ -332,18 +342,22 @@ Partial Public Class GestionParticipants
     Private Sub GestionDesCatégoriesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GestionDesCatégoriesToolStripMenuItem.Click
         Categories_Ages.ShowDialog()
         RECHARGER_CATEGORIES = True
+        GestionParticipants_Activated(sender, e)
     End Sub
 
     Private Sub PaysToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PaysToolStripMenuItem1.Click
         FrmClub.ShowDialog()
+        GestionParticipants_Activated(sender, e)
     End Sub
 
     Private Sub MatièreToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MatièreToolStripMenuItem1.Click
         FrmEquipe.ShowDialog()
+        GestionParticipants_Activated(sender, e)
     End Sub
 
     Private Sub CouleurToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurToolStripMenuItem1.Click
         FrmCategorie.ShowDialog()
+        GestionParticipants_Activated(sender, e)
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
@@ -369,6 +383,15 @@ Partial Public Class GestionParticipants
 
     Private Sub MyPrintDocumentParticipants_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles MyPrintDocumentParticipants.PrintPage
         e.HasMorePages = MyDataGridViewPrinterParticipants.DrawDataGridView(e.Graphics, e.MarginBounds)
+    End Sub
+
+    ' Sous Mono, une liste vidée (course sans participant, recherche sans résultat) laisse dans les
+    ' champs liés la fiche précédente : ils sont vidés.
+    Private Sub PersonnesBindingSource1_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles PersonnesBindingSource1.ListChanged
+        If Me.PersonnesBindingSource1.Count > 0 Then Exit Sub
+        For Each champ As Control In Me.Controls
+            If champ.DataBindings("Text") IsNot Nothing Then champ.Text = ""
+        Next
     End Sub
 
     ' Une saisie de l'utilisateur (et non un chargement de la fiche) rend la fiche à enregistrer.
