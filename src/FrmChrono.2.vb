@@ -12,8 +12,8 @@ Partial Public Class FrmChrono
     Dim datecourante As Date = New DateTime
     Dim DEMARRAGE As Boolean = True
     Dim FrmGestionParticipants As New GestionParticipants
-    Dim COLONNE_TABLEAU_RESULTATS(20) As String
-    Dim COLONNES_A_EXPORTER(50) As Boolean
+    Public COLONNE_TABLEAU_RESULTATS(20) As String
+    Public COLONNES_A_EXPORTER(50) As Boolean
 
     Public VERSION_COURANTE As String = "5.01"
 

@@ -777,4 +777,110 @@ Partial Public Class FrmChrono
 
     End Sub
 
+    ''' <summary>
+    ''' Construit dans la grille cachée DataGridView2 le tableau des résultats de la course courante :
+    ''' une ligne par arrivée, dans l'ordre du classement, avec le nom, le prénom, le club, l'équipe,
+    ''' la catégorie et les champs personnalisés affichés (Options) du participant qui porte le
+    ''' dossard, la vitesse en km/h (Sequence.Distance en km, sur le chrono) et le rang dans la
+    ''' catégorie. Un dossard inconnu garde sa ligne, sans nom. Les intitulés des colonnes vont dans
+    ''' COLONNE_TABLEAU_RESULTATS, leur nombre dans NB_COLONNES_TABLEAU_RESULTATS.
+    ''' </summary>
+    Public Sub ConstruireTableauResultats()
+        LIBELLE_PERSO1 = If(GetSetting("frte", "ListItem", "LIB1_VIS", "False") = "True", GetSetting("frte", "ListItem", "LIB1"), "")
+        LIBELLE_PERSO2 = If(GetSetting("frte", "ListItem", "LIB2_VIS", "False") = "True", GetSetting("frte", "ListItem", "LIB2"), "")
+        LIBELLE_PERSO3 = If(GetSetting("frte", "ListItem", "LIB3_VIS", "False") = "True", GetSetting("frte", "ListItem", "LIB3"), "")
+        Dim libelles() As String = {LIBELLE_PERSO1, LIBELLE_PERSO2, LIBELLE_PERSO3}
+        Dim champs() As String = {"Perso1", "Perso2", "Num1"}
+        Dim champsPerso As New List(Of String)
+        NB_COLONNES_TABLEAU_RESULTATS = 10
+        For k = 0 To 2
+            If libelles(k) <> "" Then
+                DataGridView2.Columns(NB_COLONNES_TABLEAU_RESULTATS).HeaderText = libelles(k)
+                champsPerso.Add(champs(k))
+                NB_COLONNES_TABLEAU_RESULTATS += 1
+            End If
+        Next
+        For i = 0 To NB_COLONNES_TABLEAU_RESULTATS - 1
+            COLONNE_TABLEAU_RESULTATS(i) = DataGridView2.Columns(i).HeaderText
+        Next
+
+        PersonnesTableAdapter.FillByCOLLECTYPE(DataCSportDataSet11.Personnes, NOM_COURSE_COURANTE)
+        Dim distance As Double = Val(LireDonneesTableSequence(NOM_COURSE_COURANTE, "Distance"))
+        Dim rangsCategorie As New Dictionary(Of String, Integer)
+        DataGridView2.Rows.Clear()
+        For Each ligne In DataGridView1.Rows.Cast(Of DataGridViewRow)().OrderBy(Function(r) Val(r.Cells("Classement").Value & ""))
+            Dim valeurs(NB_COLONNES_TABLEAU_RESULTATS - 1) As Object
+            valeurs(0) = Val(ligne.Cells("Classement").Value & "")
+            valeurs(1) = Trim(ligne.Cells("Dossard").Value & "")
+            valeurs(4) = ligne.Cells("Chrono").Value & ""
+            ' Chrono en [HH:]MM:SS[.cc] : chaque partie vaut 60 fois moins que la précédente.
+            Dim secondes As Double = 0
+            For Each morceau In valeurs(4).Split(":"c)
+                secondes = secondes * 60 + Val(morceau)
+            Next
+            If distance > 0 And secondes > 0 Then valeurs(8) = Format(distance * 3600 / secondes, "0.00")
+            Dim participant() As DataRow = DataCSportDataSet11.Personnes.Select("Dossard = " & Val(valeurs(1)))
+            If participant.Length > 0 Then
+                valeurs(2) = participant(0)("Nom") & ""
+                valeurs(3) = participant(0)("Prénom") & ""
+                valeurs(5) = participant(0)("Club") & ""
+                valeurs(6) = participant(0)("Equipe") & ""
+                valeurs(7) = participant(0)("Categorie") & ""
+                If valeurs(7) <> "" Then
+                    Dim rang As Integer
+                    rangsCategorie.TryGetValue(valeurs(7), rang)
+                    rangsCategorie(valeurs(7)) = rang + 1
+                    valeurs(9) = rang + 1
+                End If
+                For k = 0 To champsPerso.Count - 1
+                    valeurs(10 + k) = participant(0)(champsPerso(k)) & ""
+                Next
+            End If
+            DataGridView2.Rows.Add(valeurs)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Envoie le tableau des résultats, réduit aux colonnes cochées dans COLONNES_A_EXPORTER, vers la
+    ''' sortie que TABLEUR_IMP désigne : Excel, OpenOffice Calc, l'imprimante ou l'aperçu avant
+    ''' impression.
+    ''' </summary>
+    Public Sub SortirResultats()
+        For i = 0 To DataGridView2.ColumnCount - 1
+            DataGridView2.Columns(i).Visible = i < NB_COLONNES_TABLEAU_RESULTATS AndAlso COLONNES_A_EXPORTER(i)
+        Next
+        Dim colonnes = DataGridView2.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).ToList()
+        Dim tableau As New List(Of Object()) From {colonnes.Select(Function(c) CObj(c.HeaderText)).ToArray()}
+        For Each ligne As DataGridViewRow In DataGridView2.Rows
+            tableau.Add(colonnes.Select(Function(c) CObj(ligne.Cells(c.Index).Value & "")).ToArray())
+        Next
+        Select Case TABLEUR_IMP
+            Case "Excel"
+                Dim xl As Excel.Application = CreateObject("Excel.Application")
+                Dim feuille As Excel.Worksheet = xl.Workbooks.Add().ActiveSheet
+                For l = 0 To tableau.Count - 1
+                    For c = 0 To colonnes.Count - 1
+                        feuille.Cells(l + 1, c + 1) = tableau(l)(c)
+                    Next
+                Next
+                xl.Visible = True
+            Case "Open Office"
+                Dim bureau As Object = CreateObject("com.sun.star.ServiceManager").createInstance("com.sun.star.frame.Desktop")
+                Dim feuille As Object = bureau.loadComponentFromURL("private:factory/scalc", "_blank", 0, New Object() {}).getSheets().getByIndex(0)
+                feuille.getCellRangeByPosition(0, 0, colonnes.Count - 1, tableau.Count - 1).setDataArray(tableau.ToArray())
+            Case "Impression"
+                MyDataGridViewPrinter = New DataGridViewPrinter(DataGridView2, NOM_COURSE_COURANTE)
+                Dim dialogue As New PrintDialog With {.Document = MyPrintDocument}
+                If dialogue.ShowDialog() = DialogResult.OK Then MyPrintDocument.Print()
+            Case "AperçuImpression"
+                MyDataGridViewPrinter = New DataGridViewPrinter(DataGridView2, NOM_COURSE_COURANTE)
+                Dim apercu As New PrintPreviewDialog With {.Document = MyPrintDocument}
+                apercu.ShowDialog()
+        End Select
+    End Sub
+
+    Private Sub MyPrintDocument_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles MyPrintDocument.PrintPage
+        e.HasMorePages = MyDataGridViewPrinter.DrawDataGridView(e.Graphics, e.MarginBounds)
+    End Sub
+
 End Class
