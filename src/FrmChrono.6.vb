@@ -82,19 +82,19 @@ Partial Public Class FrmChrono
 
     End Sub
 
-    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
+    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click, ImporterVersExcelToolStripMenuItem.Click
         EnregistrerTableauChronoEnBase_new()
         TABLEUR_IMP = "Excel"
         WindowsApplication1.OptionTableur_Imp.ShowDialog()
     End Sub
 
-    Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles ToolStripButton2.Click
+    Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles ToolStripButton2.Click, ImporterVersOpenOfficeToolStripMenuItem.Click
         EnregistrerTableauChronoEnBase_new()
         TABLEUR_IMP = "Open Office"
         WindowsApplication1.OptionTableur_Imp.ShowDialog()
     End Sub
 
-    Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs) Handles ToolStripButton4.Click
+    Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs) Handles ToolStripButton4.Click, ImprimerToolStripMenuItem2.Click
         EnregistrerTableauChronoEnBase_new()
         TABLEUR_IMP = "Impression"
         WindowsApplication1.OptionTableur_Imp.ShowDialog()
@@ -535,6 +535,55 @@ Partial Public Class FrmChrono
         c = 0
         f = 0
         ShellExecute(i, d, strMailto, c, f, 1)
+    End Sub
+
+    Private Sub RecalerLeChronomètreToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RecalerLeChronomètreToolStripMenuItem.Click
+        'verifier que le chronometre tourne
+        If Not Timer1.Enabled Then
+            MsgBox("Le recalage n'est possible que pendant la course, une fois le chronomètre lancé.")
+            Exit Sub
+        End If
+        recalerChrono.ShowDialog()
+    End Sub
+
+    Private Sub ToolStripMenuItem9_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem9.Click, ToolStripButton8.Click
+        Help.ShowHelp(Me, "Aide-Chrono-Sport.chm")
+    End Sub
+
+    Private Sub QuestionFréquentesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles QuestionFréquentesToolStripMenuItem.Click
+        LancerPageWeb3("https://www.vendor.example/logiciels/FAQ/FAQ-Chrono-Sport.htm")
+    End Sub
+
+    Private Sub ContreLaMontreToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ContreLaMontreToolStripMenuItem.Click
+        LancerPageWeb3("https://www.vendor.example/Chrono-Sport-Contre-La-Montre.html")
+    End Sub
+
+    Private Sub ÀproposdeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ÀproposdeToolStripMenuItem.Click
+        MyMsgbox("Chrono-Sport" & vbCrLf & "Version " & VERSION_COURANTE, "À propos de Chrono-Sport")
+    End Sub
+
+    Private Sub ClassementToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClassementToolStripMenuItem.Click
+
+    End Sub
+
+    Private Sub CommanderToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CommanderToolStripMenuItem.Click
+
+    End Sub
+
+    Private Sub OptionsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OptionsToolStripMenuItem.Click
+
+    End Sub
+
+    Private Sub DataGridView1_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellEndEdit
+
+    End Sub
+
+    Private Sub DataGridView2_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellContentClick
+
+    End Sub
+
+    Private Sub PictureBox1_Move(sender As Object, e As EventArgs) Handles PictureBox1.Move
+
     End Sub
 
 End Class
