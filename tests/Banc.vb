@@ -14,7 +14,7 @@ Public Module Banc
     ''' action qui reçoit la fenêtre (remplir un champ, cliquer un bouton...).</summary>
     Public ReadOnly Reponses As New Queue(Of Object)
 
-    ''' <summary>Titres des fenêtres modales vues depuis le dernier appel de UI.</summary>
+    ''' <summary>Fenêtres modales vues depuis le début de l'appel de UI : « titre : message ».</summary>
     Public ReadOnly Vues As New List(Of String)
 
     ''' <summary>Les fenêtres du programme, telles que le programme les joint (instances par défaut).</summary>
@@ -58,10 +58,12 @@ Public Module Banc
 
     ' Donne la réponse suivante à chaque nouvelle fenêtre modale (Annuler quand il n'y en a plus).
     Private Sub Veille_Tick(sender As Object, e As EventArgs) Handles Veille.Tick
+        Traitees.RemoveWhere(Function(f) Not f.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Modal OrElse Not f.Visible OrElse Traitees.Contains(f) Then Continue For
             Traitees.Add(f)
-            Vues.Add(f.Text)
+            Dim message = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Vues.Add(f.Text & " : " & If(message Is Nothing, "", message.GetValue(f)))
             Dim r As Object = If(Reponses.Count > 0, Reponses.Dequeue(), DialogResult.Cancel)
             If TypeOf r Is DialogResult Then f.DialogResult = r Else CType(r, Action(Of Form))(f)
         Next
