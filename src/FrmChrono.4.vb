@@ -592,14 +592,14 @@ Partial Public Class FrmChrono
         End If
 
         ' Auto-separators: a digit typed when the text has 1 or 4 characters completes a pair, and
-        ' a ":" is queued after it. Typing 1,2,3,4,5,6 gives "12:34:56". The queued ":" comes back
-        ' through this handler at length 2 or 5, where a colon is accepted.
+        ' a ":" is added once the digit is in. Typing 1,2,3,4,5,6 gives "12:34:56". (SendKeys.Send(":")
+        ' reaches the cell as ";" under Mono, so the colon is written into the cell directly.)
         If (Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58) Then
             If tC.Length = 1 Then
-                SendKeys.Send(":")
+                BeginInvoke(New MethodInvoker(Sub() DirectCast(sender, TextBox).SelectedText = ":"))
             End If
             If tC.Length = 4 Then
-                SendKeys.Send(":")
+                BeginInvoke(New MethodInvoker(Sub() DirectCast(sender, TextBox).SelectedText = ":"))
             End If
         End If
     End Sub
@@ -675,10 +675,10 @@ Partial Public Class FrmChrono
         ' 8 gives "12:34:56.78". The queued "." arrives at length 8, where it is accepted.
         If (Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58) Then
             If tC.Length = 1 Then
-                SendKeys.Send(":")
+                BeginInvoke(New MethodInvoker(Sub() DirectCast(sender, TextBox).SelectedText = ":"))
             End If
             If tC.Length = 4 Then
-                SendKeys.Send(":")
+                BeginInvoke(New MethodInvoker(Sub() DirectCast(sender, TextBox).SelectedText = ":"))
             End If
             If tC.Length = 7 Then
                 SendKeys.Send(".")
@@ -768,7 +768,7 @@ Partial Public Class FrmChrono
 
         If (Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58) Then
             If tC.Length = 1 Then
-                SendKeys.Send(":")
+                BeginInvoke(New MethodInvoker(Sub() DirectCast(sender, TextBox).SelectedText = ":"))
             End If
             If tC.Length = 4 Then
                 SendKeys.Send(".")
