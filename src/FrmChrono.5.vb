@@ -52,7 +52,7 @@ Partial Public Class FrmChrono
             ' characters completes MM or MM:SS, so ":" or "." is queued after it. Example: "1"
             ' then "2" gives "12", followed by ":".
             If strTmp.Length = 1 Then
-                SendKeys.Send(":") 'envoyer ":"
+                BeginInvoke(New MethodInvoker(Sub() DirectCast(sender, TextBox).SelectedText = ":")) 'envoyer ":"
             End If
             If strTmp.Length = 4 Then
                 SendKeys.Send(".") 'envoyer "."
@@ -543,7 +543,7 @@ Partial Public Class FrmChrono
 
     End Function
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
     End Sub
 
