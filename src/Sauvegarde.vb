@@ -74,7 +74,7 @@ Public Class Sauvegarde
                     ' Set before Close so the flag is already True when FrmChrono handles its
                     ' closing.
                     FrmChrono.RESTAURE_EXIT = True
-                    FrmChrono.Close()
+                    Application.Exit() ' FrmChrono.Close() est sans effet tant que cette fenêtre modale est ouverte (Mono)
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                 End Try

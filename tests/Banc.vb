@@ -56,16 +56,28 @@ Public Module Banc
         If erreur IsNot Nothing Then Throw New Exception(erreur.Message, erreur)
     End Sub
 
+    ''' <summary>Laisse passer les messages de fenêtres pendant ms millisecondes.</summary>
+    Public Sub Attendre(ms As Integer)
+        Dim fin = Now.AddMilliseconds(ms)
+        While Now < fin
+            Application.DoEvents() : Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
     ' Donne la réponse suivante à chaque nouvelle fenêtre modale (Annuler quand il n'y en a plus).
     Private Sub Veille_Tick(sender As Object, e As EventArgs) Handles Veille.Tick
-        Traitees.RemoveWhere(Function(f) Not f.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Modal OrElse Not f.Visible OrElse Traitees.Contains(f) Then Continue For
             Traitees.Add(f)
+            Dim oubli As FormClosedEventHandler = Nothing
+            oubli = Sub()
+                        Traitees.Remove(f) : RemoveHandler f.FormClosed, oubli
+                    End Sub
+            AddHandler f.FormClosed, oubli
             Dim message = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             Vues.Add(f.Text & " : " & If(message Is Nothing, "", message.GetValue(f)))
             Dim r As Object = If(Reponses.Count > 0, Reponses.Dequeue(), DialogResult.Cancel)
-            If TypeOf r Is DialogResult Then f.DialogResult = r Else CType(r, Action(Of Form))(f)
+            If TypeOf r Is DialogResult Then f.DialogResult = r Else f.BeginInvoke(r, f)
         Next
     End Sub
 

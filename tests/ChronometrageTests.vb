@@ -6,17 +6,10 @@ Public Class ChronometrageTests
     ' qui s'ouvre au premier affichage est refermée), avec un tableau vide.
     Private Shared Function Principale() As FrmChrono
         Dim f = Banc.Formes.FrmChrono
-        If Not f.Visible Then f.Show() : Attendre(300) : Banc.Vues.Clear()
+        If Not f.Visible Then f.Show() : Banc.Attendre(300) : Banc.Vues.Clear()
         f.DataGridView1.Rows.Clear()
         Return f
     End Function
-
-    Private Shared Sub Attendre(ms As Integer)
-        Dim fin = Now.AddMilliseconds(ms)
-        While Now < fin
-            Application.DoEvents() : Threading.Thread.Sleep(10)
-        End While
-    End Sub
 
     ' Touche pressée sur la fenêtre (KeyPreview), comme au clavier.
     Private Shared Sub Touche(f As Form, k As Keys)
@@ -31,10 +24,10 @@ Public Class ChronometrageTests
     Private Shared Sub Course(f As FrmChrono)
         f.ButtonStart.PerformClick()
         For Each arrivee As Action In {Sub() f.ButtonNouvelleArrivée.PerformClick(), Sub() Touche(f, Keys.F1), Sub() Touche(f, Keys.Enter)}
-            Attendre(60) : arrivee()
+            Banc.Attendre(60) : arrivee()
         Next
         If f.ButtonArriveesGroupees.Text = "+" Then f.ButtonArriveesGroupees.PerformClick()
-        Attendre(60) : f.ButtonA3.PerformClick()
+        Banc.Attendre(60) : f.ButtonA3.PerformClick()
         Banc.Reponses.Enqueue(DialogResult.Yes) : Banc.Reponses.Enqueue(DialogResult.No)
         f.ButtonStop.PerformClick()
     End Sub
@@ -67,7 +60,7 @@ Public Class ChronometrageTests
                     Dim attendu = f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Classement").Value & r.Cells("Chrono").Value & r.Cells("Dossard").Value).ToList()
 
                     Dim relance As New FrmChrono()
-                    relance.Show() : Attendre(300)
+                    relance.Show() : Banc.Attendre(300)
                     Try
                         Assert.Equal(f.NOM_COURSE_COURANTE, relance.LabelNomCourse.Text)
                         Assert.Equal(attendu, relance.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Classement").Value & r.Cells("Chrono").Value & r.Cells("Dossard").Value).ToList())
