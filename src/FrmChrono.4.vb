@@ -868,14 +868,18 @@ Partial Public Class FrmChrono
                 Dim bureau As Object = CreateObject("com.sun.star.ServiceManager").createInstance("com.sun.star.frame.Desktop")
                 Dim feuille As Object = bureau.loadComponentFromURL("private:factory/scalc", "_blank", 0, New Object() {}).getSheets().getByIndex(0)
                 feuille.getCellRangeByPosition(0, 0, colonnes.Count - 1, tableau.Count - 1).setDataArray(tableau.ToArray())
-            Case "Impression"
-                MyDataGridViewPrinter = New DataGridViewPrinter(DataGridView2, NOM_COURSE_COURANTE)
-                Dim dialogue As New PrintDialog With {.Document = MyPrintDocument}
-                If dialogue.ShowDialog() = DialogResult.OK Then MyPrintDocument.Print()
-            Case "AperçuImpression"
-                MyDataGridViewPrinter = New DataGridViewPrinter(DataGridView2, NOM_COURSE_COURANTE)
-                Dim apercu As New PrintPreviewDialog With {.Document = MyPrintDocument}
-                apercu.ShowDialog()
+            Case "Impression", "AperçuImpression"
+                MyDataGridViewPrinter = New DataGridViewPrinter(DataGridView2, MyPrintDocument, NOM_COURSE_COURANTE)
+                ' Mono laisse sur le document le contrôleur de l'aperçu ou de l'impression précédents :
+                ' chaque sortie repart du contrôleur standard.
+                MyPrintDocument.PrintController = New StandardPrintController()
+                If TABLEUR_IMP = "AperçuImpression" Then
+                    Dim apercu As New PrintPreviewDialog With {.Document = MyPrintDocument}
+                    apercu.ShowDialog()
+                Else
+                    Dim dialogue As New PrintDialog With {.Document = MyPrintDocument}
+                    If dialogue.ShowDialog() = DialogResult.OK Then MyPrintDocument.Print()
+                End If
         End Select
     End Sub
 
