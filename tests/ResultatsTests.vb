@@ -7,7 +7,7 @@ Public Class ResultatsTests
                     ' Course de 10 km : dossards 7 et 3 en SEH, 5 en V1, 99 inconnu ; arrivées dans le désordre.
                     Dim f = Banc.Formes.FrmChrono
                     f.Show()
-                    f.NOM_COURSE_COURANTE = "Résultats"
+                    f.NOM_COURSE_COURANTE = "Résultats" : SaveSetting("frte", "ListItem", "NCC", "Résultats")
                     f.SequenceTableAdapter.CreerNewCollection(0, "Résultats", "", "", "10", "", "")
                     Dim t = f.DataCSportDataSet11.Personnes
                     For Each p In {"7 Dupont SEH", "3 Martin SEH", "5 Durand V1"}
