@@ -490,6 +490,10 @@ Partial Public Class FrmChrono
         ' DirectCast throws unless the editing control is a text box; all three declared columns
         ' are text box columns.
         tb = DirectCast(e.Control, DataGridViewTextBoxEditingControl)
+        ' Sous Mono, la fenêtre (KeyPreview) ne voit pas les touches de la cellule en édition :
+        ' elles lui sont passées ici, pour que F1 et Entrée enregistrent aussi une arrivée.
+        RemoveHandler tb.PreviewKeyDown, AddressOf ToucheCelluleEnEdition
+        AddHandler tb.PreviewKeyDown, AddressOf ToucheCelluleEnEdition
 
         Select Case DataGridView1.Columns(DataGridView1.CurrentCell.ColumnIndex).Name
 
@@ -531,6 +535,10 @@ Partial Public Class FrmChrono
                 RemoveHandler tb.KeyPress, AddressOf CheckCellDossard
         End Select
 
+    End Sub
+
+    Private Sub ToucheCelluleEnEdition(sender As Object, e As PreviewKeyDownEventArgs)
+        Form1_KeyDown(sender, New KeyEventArgs(e.KeyData))
     End Sub
 
     Private Sub CheckCellHHMMSS(ByVal sender As Object, ByVal e As KeyPressEventArgs)
