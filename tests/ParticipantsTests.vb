@@ -30,20 +30,6 @@ Public Class ParticipantsTests
         f.TextBox1.Text = nom : f.TextBox4.Text = dossard : f.ComboBoxClub.Text = club
     End Sub
 
-    ' Réponse à une fenêtre modale qui en ouvre d'autres : ses étapes passent après le tour de la
-    ' minuterie du banc, qui peut alors répondre aux messages qu'elles font paraître.
-    Private Shared Function Ensuite(etapes As Action(Of Form)) As Action(Of Form)
-        Return Sub(f) f.BeginInvoke(New MethodInvoker(Sub() etapes(f)))
-    End Function
-
-    ' Laisse passer un tour de la minuterie du banc, qui oublie alors les fenêtres refermées.
-    Private Shared Sub Attendre(ms As Integer)
-        Dim fin = Now.AddMilliseconds(ms)
-        While Now < fin
-            Application.DoEvents() : Threading.Thread.Sleep(10)
-        End While
-    End Sub
-
     Private Shared Function Dossards(f As GestionParticipants, course As String) As List(Of String)
         Dim t As New DataCSportDataSet1.PersonnesDataTable
         f.PersonnesTableAdapter1.FillByCOLLECTYPE(t, course)
@@ -133,7 +119,7 @@ Public Class ParticipantsTests
     Public Sub Les_dossards_generes_vont_du_debut_a_la_fin_et_un_debut_apres_la_fin_est_refuse()
         Banc.UI(Sub()
                     Dim f = Participants("Cross dossards")
-                    Banc.Reponses.Enqueue(Ensuite(Sub(d)
+                    Banc.Reponses.Enqueue(New Action(Of Form)(Sub(d)
                             Dim g = CType(d, GenererDossards)
                             g.TextBoxdebut.Text = "5" : g.TextBoxFin.Text = "3"
                             g.Button1.PerformClick()
@@ -159,14 +145,13 @@ Public Class ParticipantsTests
                     For Each avecDossards In {True, False}
                         Dim cible = "Cross copie " & avecDossards
                         Utilisees.Add(cible)
-                        Banc.Reponses.Enqueue(Ensuite(Sub(x)
+                        Banc.Reponses.Enqueue(New Action(Of Form)(Sub(x)
                             Dim copie = CType(x, ExportParticipant)
                             copie.CollectionComboBox.Text = cible
                             copie.CheckBoxDossard.Checked = avecDossards
                             copie.Button1.PerformClick()
                         End Sub))
                         f.CopierToolStripMenuItem.PerformClick()
-                        Attendre(250)
                     Next
                     Assert.Equal({"Durand8", "Martin7"}, Dossards(f, "Cross copie True"))
                     Assert.Equal({"Durand", "Martin"}, Dossards(f, "Cross copie False"))
@@ -187,9 +172,8 @@ Public Class ParticipantsTests
                                      a.TextAgeMini2.Text = "15"
                                      a.Button4.PerformClick()
                                  End Sub
-                    Banc.Reponses.Enqueue(Ensuite(saisie))
+                    Banc.Reponses.Enqueue(saisie)
                     f.GestionDesCatégoriesToolStripMenuItem.PerformClick()
-                    Attendre(250)
                     Assert.Contains(Banc.Vues, Function(v) v.Contains("Chevauchement des catégories Minime et Cadet"))
                     Banc.Reponses.Enqueue(New Action(Of Form)(Sub(c) CType(c, Categories_Ages).Button4.PerformClick()))
                     f.GestionDesCatégoriesToolStripMenuItem.PerformClick()
