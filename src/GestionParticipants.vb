@@ -275,7 +275,10 @@ Partial Public Class GestionParticipants
 
     Private Sub OuvrirÉpreuveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OuvrirÉpreuveToolStripMenuItem.Click
         If Not FermetureAcceptee() Then Exit Sub
-        FrmChrono.BeginInvoke(New MethodInvoker(Sub() Courses.ShowDialog()))
+        FrmChrono.BeginInvoke(New MethodInvoker(Sub()
+                                                     ' Ouverte depuis Courses, cette fenêtre y revient simplement.
+                                                     If Not Courses.Visible Then Courses.ShowDialog()
+                                                 End Sub))
         Me.Close()
     End Sub
 
