@@ -52,6 +52,7 @@ Public Class ChronometrageTests
     Public Sub Une_course_enregistree_revient_au_demarrage()
         Banc.UI(Sub()
                     Dim f = Principale()
+                    SaveSetting("frte", "ListItem", "NCC", f.NOM_COURSE_COURANTE) ' la course courante, comme le programme la garde
                     Course(f)
                     For i = 0 To f.DataGridView1.RowCount - 1
                         f.DataGridView1.Rows(i).Cells("Dossard").Value = CStr(10 + i)
