@@ -1,0 +1,132 @@
+' Fenêtre principale (FrmChrono) : classement, export/import .tab, conversion des heures, recalage,
+' saisie différée ; par les gestionnaires du programme.
+Public Class FenetrePrincipaleTests
+
+    ' La fenêtre principale montrée comme au démarrage, avec les temps donnés (places 0001...).
+    Private Shared Function Fenetre(ParamArray chronos() As String) As FrmChrono
+        Dim f = Banc.Formes.FrmChrono
+        If Not f.Visible Then f.Show()
+        f.DataGridView1.Rows.Clear()
+        For i = 0 To chronos.Length - 1
+            f.DataGridView1.Rows.Add(f.CompleteZerosAGauche((i + 1).ToString, 4), chronos(i), (i + 1).ToString)
+        Next
+        For i = 1 To 30 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
+        Return f
+    End Function
+
+    Private Shared Function Colonne(f As FrmChrono, nom As String) As String
+        Return String.Join(" ", f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(nom).Value)))
+    End Function
+
+    ' Réponse à un dialogue de fichier (celui de Mono) : le nom saisi, puis Enregistrer / Ouvrir.
+    Private Shared Function Fichier(nom As String) As Action(Of Form)
+        Return Sub(w)
+                   w.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = nom
+                   w.AcceptButton.PerformClick()
+               End Sub
+    End Function
+
+    <Fact>
+    Public Sub InsererPuisSupprimerRenumerotentLesPlaces()
+        Banc.UI(Sub()
+                    Dim f = Fenetre("00:01:00.00", "00:02:00.00", "00:03:00.00")
+                    f.DataGridView1.CurrentCell = f.DataGridView1.Rows(1).Cells("Dossard")
+                    Banc.Reponses.Enqueue(DialogResult.Yes)
+                    f.InsérerPlaceToolStripMenuItem.PerformClick()
+                    f.DataGridView1.EndEdit()
+                    Assert.Equal("0001 0002 0003 0004", Colonne(f, "Classement"))
+                    Assert.Equal("1  2 3", Colonne(f, "Dossard"))
+                    f.DataGridView1.CurrentCell = f.DataGridView1.Rows(0).Cells("Dossard")
+                    Banc.Reponses.Enqueue(DialogResult.Yes)
+                    f.SupprimerPlaceToolStripMenuItem.PerformClick()
+                    Assert.Equal("0001 0002 0003", Colonne(f, "Classement"))
+                    Assert.Equal(" 2 3", Colonne(f, "Dossard"))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExportPuisImportTabRendTableauEtOptions()
+        Banc.UI(Sub()
+                    Dim f = Fenetre("10:04:30", "10:05:12")
+                    Dim chemin = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".tab")
+                    f.FORMATCHRONO_ENCOURS = "HHMMSS" : f.TYPEAFFICHAGE_ENCOURS = "montre" : f.TEMPSREEL_ENCOURS = "NO" : f.ETAT_COURSE_COURANTE = "Finie"
+                    Banc.Reponses.Enqueue(Fichier(chemin))
+                    f.ToolStripMenuItem4.PerformClick()
+                    Banc.Reponses.Enqueue(DialogResult.Yes)
+                    f.ToolStripMenuItem2.PerformClick()
+                    f.FORMATCHRONO_ENCOURS = "HHMMSScc" : f.TYPEAFFICHAGE_ENCOURS = "chrono" : f.TEMPSREEL_ENCOURS = "YES"
+                    Assert.Equal(0, f.DataGridView1.RowCount)
+                    Banc.Reponses.Enqueue(Fichier(chemin))
+                    f.ToolStripMenuItem3.PerformClick()
+                    Assert.Equal("10:04:30 10:05:12", Colonne(f, "Chrono"))
+                    Assert.Equal("1 2", Colonne(f, "Dossard"))
+                    Assert.Equal({"HHMMSS", "montre", "NO", "Finie"}, {f.FORMATCHRONO_ENCOURS, f.TYPEAFFICHAGE_ENCOURS, f.TEMPSREEL_ENCOURS, f.ETAT_COURSE_COURANTE})
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HeuresDArriveeConvertiesEnChronos()
+        Banc.UI(Sub()
+                    Dim f = Fenetre("10:05:12", "10:04:30")
+                    f.FORMATCHRONO_ENCOURS = "HHMMSS" : f.TYPEAFFICHAGE_ENCOURS = "montre" : f.ETAT_COURSE_COURANTE = "Finie"
+                    f.EnregistrerLaCourseToolStripMenuItem.PerformClick()
+                    Banc.Reponses.Enqueue(CType(Sub(w)
+                                                    Dim c = DirectCast(w, ConvertHeuresEnChrono)
+                                                    c.TextBoxHeures.Text = "10" : c.TextBoxMinutes.Text = "01" : c.TextBoxSecondes.Text = "00"
+                                                    c.Button1.PerformClick()
+                                                End Sub, Action(Of Form)))
+                    f.ConvertirLesHeuresDarrivéeEnTempsToolStripMenuItem.PerformClick()
+                    Assert.Equal("00:04:12 00:03:30", Colonne(f, "Chrono"))
+                    Assert.Equal("10h01:00", f.LireDonneesTableSequence(f.NOM_COURSE_COURANTE, "Heure"))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RecalageDecaleTempsEtDepart()
+        Banc.UI(Sub()
+                    Dim f = Fenetre()
+                    f.FORMATCHRONO = "HHMMSScc" : f.TYPEAFFICHAGE = "chrono" : f.TEMPSREEL = "YES"
+                    f.BoutonsVisibles()
+                    f.ButtonStart.PerformClick()
+                    f.DataGridView1.Rows.Add("0001", "00:00:10.50", "7")
+                    Banc.Reponses.Enqueue(CType(Sub(w)
+                                                    Dim r = DirectCast(w, recalerChrono)
+                                                    r.TextHH.Text = "00" : r.TextMM.Text = "01" : r.TextSS.Text = "00"
+                                                    r.Button1.PerformClick()
+                                                End Sub, Action(Of Form)))
+                    f.RecalerLeChronomètreToolStripMenuItem.PerformClick()
+                    Threading.Thread.Sleep(100) : Application.DoEvents()
+                    Assert.Equal("00:01:10.50", Colonne(f, "Chrono"))
+                    Assert.StartsWith("00:01:0", f.LabelCompteur.Text)
+                    Banc.Reponses.Enqueue(DialogResult.Yes) : Banc.Reponses.Enqueue(DialogResult.No)
+                    f.ButtonStop.PerformClick()
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaisieDiffereeChiffresDonnentUnTemps()
+        Banc.UI(Sub()
+                    Dim f = Fenetre("00:00:01")
+                    Banc.Reponses.Enqueue(DialogResult.Yes)
+                    f.ToolStripMenuItem2.PerformClick()
+                    Banc.Reponses.Enqueue(CType(Sub(w)
+                                                    Dim o = DirectCast(w, OptionChrono)
+                                                    o.CheckBoxDifféré.Checked = True : o.RadioButtonHHMMSS.Checked = True
+                                                    o.Button9.PerformClick()
+                                                End Sub, Action(Of Form)))
+                    f.ToolStripButton3.PerformClick()
+                    f.ButtonAddRecord.PerformClick()
+                    Dim tb = DirectCast(f.DataGridView1.EditingControl, TextBox)
+                    Dim frappe = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                    For Each c In "000512"
+                        Dim e As New KeyPressEventArgs(c)
+                        frappe.Invoke(tb, {e})
+                        If Not e.Handled Then tb.SelectedText = c
+                        Application.DoEvents()
+                    Next
+                    Assert.Equal("00:05:12", tb.Text)
+                    f.DataGridView1.EndEdit()
+                End Sub)
+    End Sub
+
+End Class
