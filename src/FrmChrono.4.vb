@@ -490,6 +490,10 @@ Partial Public Class FrmChrono
         ' DirectCast throws unless the editing control is a text box; all three declared columns
         ' are text box columns.
         tb = DirectCast(e.Control, DataGridViewTextBoxEditingControl)
+        ' Sous Mono, la fenêtre (KeyPreview) ne voit pas les touches de la cellule en édition :
+        ' elles lui sont passées ici, pour que F1 et Entrée enregistrent aussi une arrivée.
+        RemoveHandler tb.PreviewKeyDown, AddressOf ToucheCelluleEnEdition
+        AddHandler tb.PreviewKeyDown, AddressOf ToucheCelluleEnEdition
 
         Select Case DataGridView1.Columns(DataGridView1.CurrentCell.ColumnIndex).Name
 
@@ -531,6 +535,10 @@ Partial Public Class FrmChrono
                 RemoveHandler tb.KeyPress, AddressOf CheckCellDossard
         End Select
 
+    End Sub
+
+    Private Sub ToucheCelluleEnEdition(sender As Object, e As PreviewKeyDownEventArgs)
+        Form1_KeyDown(sender, New KeyEventArgs(e.KeyData))
     End Sub
 
     Private Sub CheckCellHHMMSS(ByVal sender As Object, ByVal e As KeyPressEventArgs)
@@ -868,14 +876,18 @@ Partial Public Class FrmChrono
                 Dim bureau As Object = CreateObject("com.sun.star.ServiceManager").createInstance("com.sun.star.frame.Desktop")
                 Dim feuille As Object = bureau.loadComponentFromURL("private:factory/scalc", "_blank", 0, New Object() {}).getSheets().getByIndex(0)
                 feuille.getCellRangeByPosition(0, 0, colonnes.Count - 1, tableau.Count - 1).setDataArray(tableau.ToArray())
-            Case "Impression"
-                MyDataGridViewPrinter = New DataGridViewPrinter(DataGridView2, NOM_COURSE_COURANTE)
-                Dim dialogue As New PrintDialog With {.Document = MyPrintDocument}
-                If dialogue.ShowDialog() = DialogResult.OK Then MyPrintDocument.Print()
-            Case "AperçuImpression"
-                MyDataGridViewPrinter = New DataGridViewPrinter(DataGridView2, NOM_COURSE_COURANTE)
-                Dim apercu As New PrintPreviewDialog With {.Document = MyPrintDocument}
-                apercu.ShowDialog()
+            Case "Impression", "AperçuImpression"
+                MyDataGridViewPrinter = New DataGridViewPrinter(DataGridView2, MyPrintDocument, NOM_COURSE_COURANTE)
+                ' Mono laisse sur le document le contrôleur de l'aperçu ou de l'impression précédents :
+                ' chaque sortie repart du contrôleur standard.
+                MyPrintDocument.PrintController = New StandardPrintController()
+                If TABLEUR_IMP = "AperçuImpression" Then
+                    Dim apercu As New PrintPreviewDialog With {.Document = MyPrintDocument}
+                    apercu.ShowDialog()
+                Else
+                    Dim dialogue As New PrintDialog With {.Document = MyPrintDocument}
+                    If dialogue.ShowDialog() = DialogResult.OK Then MyPrintDocument.Print()
+                End If
         End Select
     End Sub
 
