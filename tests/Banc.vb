@@ -65,9 +65,7 @@ Public Module Banc
     End Sub
 
     ' Donne la réponse suivante à chaque nouvelle fenêtre modale (Annuler quand il n'y en a plus).
-    ' Une fenêtre refermée redevient à traiter : les instances par défaut se rouvrent (Courses...).
     Private Sub Veille_Tick(sender As Object, e As EventArgs) Handles Veille.Tick
-        Traitees.RemoveWhere(Function(f) Not f.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Modal OrElse Not f.Visible OrElse Traitees.Contains(f) Then Continue For
             Traitees.Add(f)

@@ -4,7 +4,7 @@ Public Class CommandeTests
     ' La fenêtre principale montrée (la liste des courses de son premier affichage refermée).
     Private Shared Function Principale() As FrmChrono
         Dim f = Banc.Formes.FrmChrono
-        If Not f.Visible Then f.Show() : For i = 1 To 30 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
+        If Not f.Visible Then f.Show() : Banc.Attendre(300)
         Return f
     End Function
 
@@ -41,7 +41,7 @@ Public Class CommandeTests
                     Banc.Reponses.Enqueue(CType(Sub(w)
                                                     Dim d = DirectCast(w, deve)
                                                     d.TextBoxCode.Text = "12345678"
-                                                    d.BeginInvoke(New MethodInvoker(AddressOf d.ButtonValider.PerformClick))
+                                                    d.ButtonValider.PerformClick()
                                                 End Sub, Action(Of Form)))
                     f.DévérToolStripMenuItem.PerformClick()
                     Dim fichier = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + f.PrintSc("YBjjc]k") + f.PrintSc("YQRZZ_pld_[.\mg")

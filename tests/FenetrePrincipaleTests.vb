@@ -10,9 +10,15 @@ Public Class FenetrePrincipaleTests
         For i = 0 To chronos.Length - 1
             f.DataGridView1.Rows.Add(f.CompleteZerosAGauche((i + 1).ToString, 4), chronos(i), (i + 1).ToString)
         Next
-        For i = 1 To 30 : Application.DoEvents() : Threading.Thread.Sleep(10) : Next
+        Banc.Attendre(300)
         Return f
     End Function
+
+    ' Options par défaut (temps réel, chronomètre, HH:MM:SS.cc) rendues aux tests suivants.
+    Private Shared Sub Remettre(f As FrmChrono)
+        f.FORMATCHRONO = "HHMMSScc" : f.TYPEAFFICHAGE = "chrono" : f.TEMPSREEL = "YES"
+        f.DataGridView1.EndEdit() : f.DataGridView1.Rows.Clear() : f.ToolStripMenuItem2.PerformClick() : f.BoutonsVisibles()
+    End Sub
 
     Private Shared Function Colonne(f As FrmChrono, nom As String) As String
         Return String.Join(" ", f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(nom).Value)))
@@ -61,6 +67,7 @@ Public Class FenetrePrincipaleTests
                     Assert.Equal("10:04:30 10:05:12", Colonne(f, "Chrono"))
                     Assert.Equal("1 2", Colonne(f, "Dossard"))
                     Assert.Equal({"HHMMSS", "montre", "NO", "Finie"}, {f.FORMATCHRONO_ENCOURS, f.TYPEAFFICHAGE_ENCOURS, f.TEMPSREEL_ENCOURS, f.ETAT_COURSE_COURANTE})
+                    Remettre(f)
                 End Sub)
     End Sub
 
@@ -78,6 +85,7 @@ Public Class FenetrePrincipaleTests
                     f.ConvertirLesHeuresDarrivéeEnTempsToolStripMenuItem.PerformClick()
                     Assert.Equal("00:04:12 00:03:30", Colonne(f, "Chrono"))
                     Assert.Equal("10h01:00", f.LireDonneesTableSequence(f.NOM_COURSE_COURANTE, "Heure"))
+                    Remettre(f)
                 End Sub)
     End Sub
 
@@ -95,7 +103,7 @@ Public Class FenetrePrincipaleTests
                                                     r.Button1.PerformClick()
                                                 End Sub, Action(Of Form)))
                     f.RecalerLeChronomètreToolStripMenuItem.PerformClick()
-                    Threading.Thread.Sleep(100) : Application.DoEvents()
+                    Banc.Attendre(100)
                     Assert.Equal("00:01:10.50", Colonne(f, "Chrono"))
                     Assert.StartsWith("00:01:0", f.LabelCompteur.Text)
                     Banc.Reponses.Enqueue(DialogResult.Yes) : Banc.Reponses.Enqueue(DialogResult.No)
@@ -125,7 +133,7 @@ Public Class FenetrePrincipaleTests
                         Application.DoEvents()
                     Next
                     Assert.Equal("00:05:12", tb.Text)
-                    f.DataGridView1.EndEdit()
+                    Remettre(f)
                 End Sub)
     End Sub
 
