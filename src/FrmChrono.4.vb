@@ -541,6 +541,11 @@ Partial Public Class FrmChrono
         Form1_KeyDown(sender, New KeyEventArgs(e.KeyData))
     End Sub
 
+    ' Ajoute ":" dans la cellule après le chiffre tapé (SendKeys.Send(":") arrive en ";" sous Mono).
+    Private Sub AjouterDeuxPoints(ByVal cellule As Object)
+        BeginInvoke(New MethodInvoker(Sub() DirectCast(cellule, TextBox).SelectedText = ":"))
+    End Sub
+
     Private Sub CheckCellHHMMSS(ByVal sender As Object, ByVal e As KeyPressEventArgs)
 
         Dim tC As String
@@ -600,14 +605,13 @@ Partial Public Class FrmChrono
         End If
 
         ' Auto-separators: a digit typed when the text has 1 or 4 characters completes a pair, and
-        ' a ":" is added once the digit is in. Typing 1,2,3,4,5,6 gives "12:34:56". (SendKeys.Send(":")
-        ' reaches the cell as ";" under Mono, so the colon is written into the cell directly.)
+        ' a ":" is added once the digit is in (AjouterDeuxPoints). Typing 1,2,3,4,5,6 gives "12:34:56".
         If (Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58) Then
             If tC.Length = 1 Then
-                BeginInvoke(New MethodInvoker(Sub() DirectCast(sender, TextBox).SelectedText = ":"))
+                AjouterDeuxPoints(sender)
             End If
             If tC.Length = 4 Then
-                BeginInvoke(New MethodInvoker(Sub() DirectCast(sender, TextBox).SelectedText = ":"))
+                AjouterDeuxPoints(sender)
             End If
         End If
     End Sub
@@ -683,10 +687,10 @@ Partial Public Class FrmChrono
         ' 8 gives "12:34:56.78". The queued "." arrives at length 8, where it is accepted.
         If (Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58) Then
             If tC.Length = 1 Then
-                BeginInvoke(New MethodInvoker(Sub() DirectCast(sender, TextBox).SelectedText = ":"))
+                AjouterDeuxPoints(sender)
             End If
             If tC.Length = 4 Then
-                BeginInvoke(New MethodInvoker(Sub() DirectCast(sender, TextBox).SelectedText = ":"))
+                AjouterDeuxPoints(sender)
             End If
             If tC.Length = 7 Then
                 SendKeys.Send(".")
@@ -776,7 +780,7 @@ Partial Public Class FrmChrono
 
         If (Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58) Then
             If tC.Length = 1 Then
-                BeginInvoke(New MethodInvoker(Sub() DirectCast(sender, TextBox).SelectedText = ":"))
+                AjouterDeuxPoints(sender)
             End If
             If tC.Length = 4 Then
                 SendKeys.Send(".")

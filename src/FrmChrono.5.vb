@@ -52,7 +52,7 @@ Partial Public Class FrmChrono
             ' characters completes MM or MM:SS, so ":" or "." is queued after it. Example: "1"
             ' then "2" gives "12", followed by ":".
             If strTmp.Length = 1 Then
-                BeginInvoke(New MethodInvoker(Sub() DirectCast(sender, TextBox).SelectedText = ":")) 'envoyer ":"
+                AjouterDeuxPoints(sender) 'envoyer ":"
             End If
             If strTmp.Length = 4 Then
                 SendKeys.Send(".") 'envoyer "."
