@@ -1152,6 +1152,7 @@ Partial Public Class FrmChrono
         Me.LabelCompteur.Size = New System.Drawing.Size(120, 44)
         Me.LabelCompteur.TabIndex = 1
         Me.LabelCompteur.Text = "--:--.--"
+        Me.LabelCompteur.UseCompatibleTextRendering = True
         Me.LabelCompteur.Visible = False
         '
         'LabelNomCourse
