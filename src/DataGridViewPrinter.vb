@@ -15,6 +15,9 @@ Public Class DataGridViewPrinter
         Me.Grille = grille
         Me.Document = document
         Me.Titre = titre
+        ' Mono laisse sur le document le contrôleur de l'aperçu ou de l'impression précédents :
+        ' chaque sortie repart du contrôleur standard.
+        document.PrintController = New Printing.StandardPrintController()
     End Sub
 
     ''' <summary>

@@ -882,9 +882,6 @@ Partial Public Class FrmChrono
                 feuille.getCellRangeByPosition(0, 0, colonnes.Count - 1, tableau.Count - 1).setDataArray(tableau.ToArray())
             Case "Impression", "AperçuImpression"
                 MyDataGridViewPrinter = New DataGridViewPrinter(DataGridView2, MyPrintDocument, NOM_COURSE_COURANTE)
-                ' Mono laisse sur le document le contrôleur de l'aperçu ou de l'impression précédents :
-                ' chaque sortie repart du contrôleur standard.
-                MyPrintDocument.PrintController = New StandardPrintController()
                 If TABLEUR_IMP = "AperçuImpression" Then
                     Dim apercu As New PrintPreviewDialog With {.Document = MyPrintDocument}
                     apercu.ShowDialog()

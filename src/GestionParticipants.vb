@@ -368,20 +368,17 @@ Partial Public Class GestionParticipants
     End Sub
 
     Private Sub ImprimerLaListeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImprimerLaListeToolStripMenuItem.Click, ToolStripButton3.Click
+        MyDataGridViewPrinterParticipants = New DataGridViewPrinterParticipants(DataGridView1, MyPrintDocumentParticipants, "Participants de la course " & FrmChrono.NOM_COURSE_COURANTE)
         Dim dialogue As New PrintDialog
         dialogue.Document = MyPrintDocumentParticipants
         If dialogue.ShowDialog() = Windows.Forms.DialogResult.OK Then MyPrintDocumentParticipants.Print()
     End Sub
 
     Private Sub AperçuAvantImpressionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AperçuAvantImpressionToolStripMenuItem.Click
+        MyDataGridViewPrinterParticipants = New DataGridViewPrinterParticipants(DataGridView1, MyPrintDocumentParticipants, "Participants de la course " & FrmChrono.NOM_COURSE_COURANTE)
         Dim apercu As New PrintPreviewDialog
         apercu.Document = MyPrintDocumentParticipants
         apercu.ShowDialog()
-    End Sub
-
-    ' Chaque impression (ou aperçu) repart de la première ligne de la grille.
-    Private Sub MyPrintDocumentParticipants_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles MyPrintDocumentParticipants.BeginPrint
-        MyDataGridViewPrinterParticipants = New DataGridViewPrinterParticipants(DataGridView1, "Participants de la course " & FrmChrono.NOM_COURSE_COURANTE)
     End Sub
 
     Private Sub MyPrintDocumentParticipants_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles MyPrintDocumentParticipants.PrintPage
