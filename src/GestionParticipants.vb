@@ -218,6 +218,8 @@ Partial Public Class GestionParticipants
     Private Sub NouveauToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NouveauToolStripMenuItem.Click, BindingNavigatorAddNewItem.Click
         Me.Validate()
         Me.PersonnesBindingSource1.EndEdit()
+        ' Sous Mono, la grille ajoute une ligne vide pour chaque fiche nouvelle validée : elle est refaite sur la liste.
+        Me.PersonnesBindingSource1.ResetBindings(False)
         ENCREATION = True
         Dim fiche As DataRowView = CType(Me.PersonnesBindingSource1.AddNew(), DataRowView)
         fiche("Id") = NumeroSuivant("Id")
@@ -237,6 +239,7 @@ Partial Public Class GestionParticipants
         Try
             Me.Validate()
             Me.PersonnesBindingSource1.EndEdit()
+            Me.PersonnesBindingSource1.ResetBindings(False) ' (sous Mono, voir Nouveau)
             Me.PersonnesTableAdapter1.Update(Me.DataCSportDataSet1.Personnes)
             MonnaieBindingNavigatorSaveItem.Enabled = False
             ENCREATION = False

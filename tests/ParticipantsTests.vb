@@ -47,6 +47,7 @@ Public Class ParticipantsTests
                     Saisir(f, "Martin", "1", "AC")
                     Saisir(f, "Durand", "2", "US")
                     f.EnregistrerToolStripMenuItem.PerformClick()
+                    Assert.Equal(2, f.DataGridView1.RowCount) ' une ligne par fiche saisie, sans ligne vide
                     f.Close()
                     f = Participants("Cross saisie")
                     Assert.Equal({"Durand2", "Martin1"}, Dossards(f, "Cross saisie"))
