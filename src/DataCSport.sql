@@ -86,3 +86,8 @@ CREATE TABLE Categories (
 -- Row Seq 1 is the blank category, which the age categories window keeps when it writes its list
 -- again (it deletes Seq > 1 only); the categories it inserts get Seq 2 and on.
 INSERT INTO Categories (Seq, Categorie, AgeMini, AgeMaxi) VALUES (1, '', 0, 0);
+
+-- The race the program starts on (default of the NCC setting), not yet started, with the values
+-- that a new race gets: display type chrono, state "Pas commencée", format HHMMSScc, real time.
+INSERT INTO Sequence (Seq, NomEpreuve, Date, Heure, Distance, Lieu, Descr) VALUES (0, 'Course demo', '', '', '', '', '');
+INSERT INTO Resultats (Place, Chrono, Dossard, NomEpreuve) VALUES ('chrono|Pas commencée', 'HHMMSScc', 'YES', 'Course demo-param');

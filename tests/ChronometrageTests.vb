@@ -49,6 +49,23 @@ Public Class ChronometrageTests
     End Sub
 
     <Fact>
+    Public Sub Le_premier_demarrage_propose_la_course_demo_pas_commencee()
+        Banc.UI(Sub()
+                    ' Premier démarrage : dossier de données neuf (la base y est copiée du modèle), sans course mémorisée.
+                    Environment.SetEnvironmentVariable("XDG_DATA_HOME", Path.Combine(Path.GetTempPath(), "csport-" & Guid.NewGuid().ToString("N")))
+                    Try : DeleteSetting("frte", "ListItem", "NCC") : Catch : End Try
+                    Banc.Formes.FrmChrono = Nothing
+                    Dim liste As String = Nothing
+                    Banc.Reponses.Enqueue(New Action(Of Form)(Sub(d)
+                                                                  liste = CType(d, Courses).ListBox1.Text & CType(d, Courses).ButtonOuvrir.Enabled : d.Close()
+                                                              End Sub))
+                    Dim f = Principale()
+                    Assert.Equal("Course demo" & True, liste)
+                    Assert.Equal("Pas commencée", f.ToolStripStatusLabel5.Text)
+                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Une_course_enregistree_revient_au_demarrage()
         Banc.UI(Sub()
                     Dim f = Principale()
