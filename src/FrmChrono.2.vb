@@ -509,6 +509,7 @@ Partial Public Class FrmChrono
         FORMATCHRONO_ENCOURS = FORMATCHRONO
         TYPEAFFICHAGE_ENCOURS = TYPEAFFICHAGE
         TEMPSREEL_ENCOURS = TEMPSREEL
+        formatChronoDansBarreDEtat()
 
         DataGridView1.Rows.Clear()
         ToolStripNbArrivees.Text = 0

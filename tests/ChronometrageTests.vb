@@ -36,7 +36,9 @@ Public Class ChronometrageTests
     Public Sub Les_arrivees_sont_numerotees_et_chronometrees_dans_l_ordre()
         Banc.UI(Sub()
                     Dim f = Principale()
+                    f.ToolStripStatusFormatChrono.Text = "HH:MM:SS" : f.ToolStripStatusLabelTypeAffichage.Text = "Montre" ' barre d'état de la course précédente
                     Course(f)
+                    Assert.Equal({"HH:MM:SS:cc", "Chrono"}, {f.ToolStripStatusFormatChrono.Text, f.ToolStripStatusLabelTypeAffichage.Text})
                     Assert.Equal({"0001", "0002", "0003", "0004", "0005", "0006"}, Colonne(f, "Classement"))
                     Dim chronos = Colonne(f, "Chrono")
                     Assert.All(chronos, Sub(c) Assert.Matches("^\d\d:\d\d:\d\d\.\d\d$", c))
