@@ -367,11 +367,13 @@ Public Class Courses
         Dim nomepreuveexistante As Boolean? = FrmChrono.SequenceTableAdapter.EpreuveExiste(nomepreuve) > 0
 
         If nomepreuveexistante Then
-            ' The selected race becomes the current one (name, setting and label) before the
-            ' participants dialog opens.
+            ' The selected race becomes the current one (name, setting, label and times, the old
+            ' race's times saved first) before the participants dialog opens.
+            FrmChrono.EnregistrerTableauChronoEnBase_new()
             FrmChrono.NOM_COURSE_COURANTE = nomepreuve
             SaveSetting("frte", "ListItem", "NCC", FrmChrono.NOM_COURSE_COURANTE)
             FrmChrono.LabelNomCourse.Text = FrmChrono.NOM_COURSE_COURANTE
+            FrmChrono.OuvrirTableauChronoEnBase()
             GestionParticipants.ShowDialog()
         Else
             MsgBox("Course introuvable")

@@ -98,6 +98,19 @@ Public Class CoursesTests
     End Sub
 
     <Fact>
+    Public Sub Les_participants_d_une_autre_course_la_chargent_apres_avoir_enregistre_la_course_quittee()
+        Banc.UI(Sub()
+                    Dim f = Principale()
+                    Preparer(f, "Semi") : Preparer(f, "Cross")
+                    DansLaListe(f, "Semi", Sub(c) c.ButtonOuvrir.PerformClick())
+                    f.DataGridView1.Rows(0).Cells("Chrono").Value = "00:41:10.00"
+                    DansLaListe(f, "Cross", Sub(c) c.Button1.PerformClick())
+                    Assert.Equal("00:10:00.00", f.DataGridView1.Rows(0).Cells("Chrono").Value)
+                    Assert.Equal("00:41:10.00", f.ResultatsTableAdapter.GetDataByPlaceChronoDossard("Semi")(0).Chrono)
+                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Supprimer_efface_la_course_mais_refuse_la_course_courante()
         Banc.UI(Sub()
                     Dim f = Principale()
