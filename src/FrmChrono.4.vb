@@ -541,9 +541,10 @@ Partial Public Class FrmChrono
         Form1_KeyDown(sender, New KeyEventArgs(e.KeyData))
     End Sub
 
-    ' Ajoute ":" dans la cellule après le chiffre tapé (SendKeys.Send(":") arrive en ";" sous Mono).
-    Private Sub AjouterDeuxPoints(ByVal cellule As Object)
-        BeginInvoke(New MethodInvoker(Sub() DirectCast(cellule, TextBox).SelectedText = ":"))
+    ' Ajoute ":" (ou le caractère donné, ".") dans la cellule après le chiffre tapé ; vbTab passe au
+    ' dossard comme la touche Tab (sous Mono, SendKeys.Send donne ";" pour ":", et ni "." ni Tab).
+    Private Sub AjouterDeuxPoints(ByVal cellule As Object, Optional ByVal c As String = ":")
+        BeginInvoke(New MethodInvoker(Sub() If c = vbTab Then DataGridView1.CurrentCell = DataGridView1.CurrentRow.Cells("Dossard") Else DirectCast(cellule, TextBox).SelectedText = c))
     End Sub
 
     Private Sub CheckCellHHMMSS(ByVal sender As Object, ByVal e As KeyPressEventArgs)
@@ -560,7 +561,7 @@ Partial Public Class FrmChrono
                 'si ce n'est pas Entrée ou Espace ni du ":" alors Max 8 caractères
                 If tC.Length > 7 AndAlso tC.Contains(":") Then
                     e.Handled = True
-                    SendKeys.Send(vbTab)
+                    AjouterDeuxPoints(sender, vbTab)
                     Exit Sub
 
                     'Donc si pas du ":" alors Max 6 caractères numériques
@@ -568,7 +569,7 @@ Partial Public Class FrmChrono
 
                     If CountChiffre(tC) > 5 Then
                         e.Handled = True
-                        SendKeys.Send(vbTab)
+                        AjouterDeuxPoints(sender, vbTab)
                         Exit Sub
 
                     End If
@@ -627,7 +628,7 @@ Partial Public Class FrmChrono
                 'si ce n'est pas Entrée ou Espace ni du ":" ni du "." alors Max 11 caractères
                 If tC.Length > 10 AndAlso tC.Contains(":") Then
                     e.Handled = True
-                    SendKeys.Send(vbTab)
+                    AjouterDeuxPoints(sender, vbTab)
                     Exit Sub
 
                     'Donc si pas du ":" alors Max 8 caractères numériques
@@ -635,7 +636,7 @@ Partial Public Class FrmChrono
 
                     If CountChiffre(tC) > 7 Then
                         e.Handled = True
-                        SendKeys.Send(vbTab)
+                        AjouterDeuxPoints(sender, vbTab)
                         Exit Sub
 
                     End If
@@ -684,7 +685,7 @@ Partial Public Class FrmChrono
         End If
 
         ' These are the same auto-separators as HHMMSS, plus a "." after the seconds: typing 1 to
-        ' 8 gives "12:34:56.78". The queued "." arrives at length 8, where it is accepted.
+        ' 8 gives "12:34:56.78". The "." is written once the digit is in, at length 8.
         If (Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58) Then
             If tC.Length = 1 Then
                 AjouterDeuxPoints(sender)
@@ -693,7 +694,7 @@ Partial Public Class FrmChrono
                 AjouterDeuxPoints(sender)
             End If
             If tC.Length = 7 Then
-                SendKeys.Send(".")
+                AjouterDeuxPoints(sender, ".")
             End If
         End If
 
@@ -756,7 +757,7 @@ Partial Public Class FrmChrono
                 'si ce n'est pas Entrée ou Espace alors Max 5 caractères
                 If tC.Length > 4 Then
                     e.Handled = True
-                    SendKeys.Send(vbTab)
+                    AjouterDeuxPoints(sender, vbTab)
                     Exit Sub
 
                 End If
@@ -783,7 +784,7 @@ Partial Public Class FrmChrono
                 AjouterDeuxPoints(sender)
             End If
             If tC.Length = 4 Then
-                SendKeys.Send(".")
+                AjouterDeuxPoints(sender, vbTab) ' sous Windows, le "." envoyé ici est refusé (5 caractères) et donne Tab
             End If
         End If
 

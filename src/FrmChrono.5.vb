@@ -17,7 +17,7 @@ Partial Public Class FrmChrono
             ' so any further printable key is dropped and Tab moves on to the next cell.
             If strTmp.Length > 7 Then
                 e.Handled = True
-                SendKeys.Send(vbTab)
+                AjouterDeuxPoints(sender, vbTab)
                 Exit Sub
             End If
         End If
@@ -55,7 +55,7 @@ Partial Public Class FrmChrono
                 AjouterDeuxPoints(sender) 'envoyer ":"
             End If
             If strTmp.Length = 4 Then
-                SendKeys.Send(".") 'envoyer "."
+                AjouterDeuxPoints(sender, ".") 'envoyer "."
             End If
 
         End If
@@ -81,8 +81,9 @@ Partial Public Class FrmChrono
     Private Sub DataGridView1_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
 
 
-        ' When real-time entry is off, every key press in the grid calls AjouterLigne.
-        If TEMPSREEL_ENCOURS = "NO" Then
+        ' When real-time entry is off, a key press in the grid calls AjouterLigne, unless it begins a
+        ' cell edit (Mono raises the grid's KeyPress for that key too, Windows gives it to the editor).
+        If TEMPSREEL_ENCOURS = "NO" And Not DataGridView1.IsCurrentCellInEditMode Then
             AjouterLigne()
         End If
 

@@ -119,20 +119,25 @@ Public Class FenetrePrincipaleTests
                     f.ToolStripMenuItem2.PerformClick()
                     Banc.Reponses.Enqueue(CType(Sub(w)
                                                     Dim o = DirectCast(w, OptionChrono)
-                                                    o.CheckBoxDifféré.Checked = True : o.RadioButtonHHMMSS.Checked = True
+                                                    o.CheckBoxDifféré.Checked = True : o.RadioButtonHHMMSScc.Checked = True
                                                     o.Button9.PerformClick()
                                                 End Sub, Action(Of Form)))
                     f.ToolStripButton3.PerformClick()
                     f.ButtonAddRecord.PerformClick()
                     Dim tb = DirectCast(f.DataGridView1.EditingControl, TextBox)
                     Dim frappe = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                    For Each c In "000512"
+                    For Each c In "001603009"
                         Dim e As New KeyPressEventArgs(c)
                         frappe.Invoke(tb, {e})
                         If Not e.Handled Then tb.SelectedText = c
                         Application.DoEvents()
                     Next
-                    Assert.Equal("00:05:12", tb.Text)
+                    ' Le chiffre de trop est refusé et mène au dossard, où une touche commence l'édition (sous Mono,
+                    ' la grille reçoit aussi ce KeyPress) sans ajouter de ligne.
+                    Assert.Equal({"00:16:03.00", "Dossard"}, {CStr(f.DataGridView1(1, 0).Value), f.DataGridView1.CurrentCell.OwningColumn.Name})
+                    f.DataGridView1.BeginEdit(True)
+                    frappe.Invoke(f.DataGridView1, {New KeyPressEventArgs("9"c)})
+                    Assert.Equal(1, f.DataGridView1.RowCount)
                     Remettre(f)
                 End Sub)
     End Sub
