@@ -67,12 +67,14 @@ Partial Public Class FrmChrono
         ' restore.
         WindowsApplication1.Sauvegarde.TabControl1.SelectTab(0)
         WindowsApplication1.Sauvegarde.ShowDialog()
+        If RESTAURE_EXIT Then Close() ' restauration faite : le programme redémarre
 
     End Sub
 
     Private Sub RestaurerLaBaseDeDonnéeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RestaurerLaBaseDeDonnéeToolStripMenuItem.Click
         WindowsApplication1.Sauvegarde.TabControl1.SelectTab(1)
         WindowsApplication1.Sauvegarde.ShowDialog()
+        If RESTAURE_EXIT Then Close() ' restauration faite : le programme redémarre
 
     End Sub
 

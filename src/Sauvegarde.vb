@@ -70,11 +70,12 @@ Public Class Sauvegarde
                     MsgBox("Fichier " + filename + " restauré avec succès" + vbCrLf + "l'application va redémarrer", MsgBoxStyle.Information, "Restauration effectuée avec succès")
 
                     ' The new instance is started before FrmChrono closes, so both run briefly.
-                    System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\" & My.Application.Info.AssemblyName & ".exe")
+                    System.Diagnostics.Process.Start(Path.Combine(My.Application.Info.DirectoryPath, My.Application.Info.AssemblyName & ".exe"))
                     ' Set before Close so the flag is already True when FrmChrono handles its
                     ' closing.
                     FrmChrono.RESTAURE_EXIT = True
-                    Application.Exit() ' FrmChrono.Close() est sans effet tant que cette fenêtre modale est ouverte (Mono)
+                    FrmChrono.Close()
+                    Me.Close()
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                 End Try

@@ -150,9 +150,10 @@ Public Class CoursesTests
                     Assert.True(f.IsDisposed, "le programme se ferme pour redémarrer")
                     Assert.Equal(0, Banc.Formes.FrmChrono.SequenceTableAdapter.EpreuveExiste("Course après sauvegarde"))
                 End Sub)
-        ' Le programme relancé par la restauration est bien parti ; on l'arrête.
+        ' Le programme relancé par la restauration est bien parti et tourne encore ; on l'arrête.
+        Threading.Thread.Sleep(3000)
         Dim relances = Process.GetProcesses().Where(Function(p) File.Exists("/proc/" & p.Id & "/cmdline") AndAlso File.ReadAllText("/proc/" & p.Id & "/cmdline").Contains("WindowsApplication1.exe")).ToList()
-        Assert.NotEmpty(relances)
+        Assert.Single(relances)
         relances.ForEach(Sub(p) p.Kill())
     End Sub
 
