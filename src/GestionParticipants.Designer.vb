@@ -30,6 +30,7 @@ Partial Class GestionParticipants
         Me.MatièreToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.CouleurToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.GestionDesCatégoriesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RemplirCatégorieAutomatiquementToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripSeparator()
         Me.PersonnaliserToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RechercherToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -85,6 +86,10 @@ Partial Class GestionParticipants
         Me.CategoriesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.Label7 = New System.Windows.Forms.Label()
         Me.TextBox7 = New System.Windows.Forms.TextBox()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.TxtBoxDateAcq = New System.Windows.Forms.TextBox()
+        Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker()
+        Me.Label_Age = New System.Windows.Forms.Label()
         Me.LabelPerso1 = New System.Windows.Forms.Label()
         Me.TextBoxPerso1 = New System.Windows.Forms.TextBox()
         Me.LabelPerso2 = New System.Windows.Forms.Label()
@@ -218,7 +223,7 @@ Partial Class GestionParticipants
         '
         'MiseÀJourToolStripMenuItem
         '
-        Me.MiseÀJourToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AdministrationDesDonnéesToolStripMenuItem, Me.GestionDesCatégoriesToolStripMenuItem, Me.ToolStripMenuItem2, Me.PersonnaliserToolStripMenuItem})
+        Me.MiseÀJourToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AdministrationDesDonnéesToolStripMenuItem, Me.GestionDesCatégoriesToolStripMenuItem, Me.RemplirCatégorieAutomatiquementToolStripMenuItem, Me.ToolStripMenuItem2, Me.PersonnaliserToolStripMenuItem})
         Me.MiseÀJourToolStripMenuItem.Name = "MiseÀJourToolStripMenuItem"
         Me.MiseÀJourToolStripMenuItem.Size = New System.Drawing.Size(79, 20)
         Me.MiseÀJourToolStripMenuItem.Text = "&Mise à jour"
@@ -253,6 +258,12 @@ Partial Class GestionParticipants
         Me.GestionDesCatégoriesToolStripMenuItem.Name = "GestionDesCatégoriesToolStripMenuItem"
         Me.GestionDesCatégoriesToolStripMenuItem.Size = New System.Drawing.Size(250, 22)
         Me.GestionDesCatégoriesToolStripMenuItem.Text = "Gestion des catégories d'â&ges..."
+        '
+        'RemplirCatégorieAutomatiquementToolStripMenuItem
+        '
+        Me.RemplirCatégorieAutomatiquementToolStripMenuItem.Name = "RemplirCatégorieAutomatiquementToolStripMenuItem"
+        Me.RemplirCatégorieAutomatiquementToolStripMenuItem.Size = New System.Drawing.Size(250, 22)
+        Me.RemplirCatégorieAutomatiquementToolStripMenuItem.Text = "&Remplir catégorie automatiquement"
         '
         'ToolStripMenuItem2
         '
@@ -465,7 +476,7 @@ Partial Class GestionParticipants
         Me.DataGridView1.RowHeadersWidth = 20
         Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DataGridView1.Size = New System.Drawing.Size(856, 330)
-        Me.DataGridView1.TabIndex = 12
+        Me.DataGridView1.TabIndex = 13
         '
         'Seq
         '
@@ -701,6 +712,41 @@ Partial Class GestionParticipants
         Me.TextBox7.Size = New System.Drawing.Size(190, 20)
         Me.TextBox7.TabIndex = 7
         '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.Location = New System.Drawing.Point(590, 121)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(45, 13)
+        Me.Label8.TabIndex = 26
+        Me.Label8.Text = "Né(e) le"
+        '
+        'TxtBoxDateAcq
+        '
+        Me.TxtBoxDateAcq.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PersonnesBindingSource1, "DateNaissance", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "d"))
+        Me.TxtBoxDateAcq.Location = New System.Drawing.Point(670, 118)
+        Me.TxtBoxDateAcq.MaxLength = 10
+        Me.TxtBoxDateAcq.Name = "TxtBoxDateAcq"
+        Me.TxtBoxDateAcq.Size = New System.Drawing.Size(80, 20)
+        Me.TxtBoxDateAcq.TabIndex = 8
+        '
+        'DateTimePicker1
+        '
+        Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.DateTimePicker1.Location = New System.Drawing.Point(752, 118)
+        Me.DateTimePicker1.Name = "DateTimePicker1"
+        Me.DateTimePicker1.Size = New System.Drawing.Size(36, 20)
+        Me.DateTimePicker1.TabIndex = 27
+        Me.DateTimePicker1.TabStop = False
+        '
+        'Label_Age
+        '
+        Me.Label_Age.AutoSize = True
+        Me.Label_Age.Location = New System.Drawing.Point(800, 121)
+        Me.Label_Age.Name = "Label_Age"
+        Me.Label_Age.Size = New System.Drawing.Size(0, 13)
+        Me.Label_Age.TabIndex = 28
+        '
         'LabelPerso1
         '
         Me.LabelPerso1.AutoSize = True
@@ -719,7 +765,7 @@ Partial Class GestionParticipants
         Me.TextBoxPerso1.MaxLength = 50
         Me.TextBoxPerso1.Name = "TextBoxPerso1"
         Me.TextBoxPerso1.Size = New System.Drawing.Size(190, 20)
-        Me.TextBoxPerso1.TabIndex = 8
+        Me.TextBoxPerso1.TabIndex = 9
         '
         'LabelPerso2
         '
@@ -737,7 +783,7 @@ Partial Class GestionParticipants
         Me.TextBoxPerso2.MaxLength = 50
         Me.TextBoxPerso2.Name = "TextBoxPerso2"
         Me.TextBoxPerso2.Size = New System.Drawing.Size(190, 20)
-        Me.TextBoxPerso2.TabIndex = 9
+        Me.TextBoxPerso2.TabIndex = 10
         '
         'CheckBoxPerso
         '
@@ -746,7 +792,7 @@ Partial Class GestionParticipants
         Me.CheckBoxPerso.Location = New System.Drawing.Point(590, 148)
         Me.CheckBoxPerso.Name = "CheckBoxPerso"
         Me.CheckBoxPerso.Size = New System.Drawing.Size(62, 17)
-        Me.CheckBoxPerso.TabIndex = 10
+        Me.CheckBoxPerso.TabIndex = 11
         Me.CheckBoxPerso.Text = "Perso 3"
         Me.CheckBoxPerso.UseVisualStyleBackColor = True
         '
@@ -767,7 +813,7 @@ Partial Class GestionParticipants
         Me.TextBoxCommentaires.Name = "TextBoxCommentaires"
         Me.TextBoxCommentaires.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBoxCommentaires.Size = New System.Drawing.Size(770, 36)
-        Me.TextBoxCommentaires.TabIndex = 11
+        Me.TextBoxCommentaires.TabIndex = 12
         '
         'LabelAfficherTout
         '
@@ -838,6 +884,10 @@ Partial Class GestionParticipants
         Me.Controls.Add(Me.LabelPerso2)
         Me.Controls.Add(Me.TextBoxPerso1)
         Me.Controls.Add(Me.LabelPerso1)
+        Me.Controls.Add(Me.Label_Age)
+        Me.Controls.Add(Me.DateTimePicker1)
+        Me.Controls.Add(Me.TxtBoxDateAcq)
+        Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.TextBox7)
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.ComboBoxCategorie)

@@ -146,6 +146,8 @@ Partial Public Class GestionParticipants
                 liaison.FormattingEnabled = True
             Next
         Next
+        ' Sous Mono, une date de naissance vide devient le 01/01/0001 au lieu de DBNull.
+        AddHandler TxtBoxDateAcq.DataBindings("Text").Parse, Sub(o, ev) If ev.Value.ToString = "" Then ev.Value = DBNull.Value
     End Sub
 
     ' Chaque ouverture, même celle que Courses ou CreerNouvelleCourse refont avant la fin de la
@@ -351,6 +353,42 @@ Partial Public Class GestionParticipants
         GestionParticipants_Activated(sender, e)
     End Sub
 
+    ' Chaque participant de la course né à une date connue reçoit la catégorie d'âges (Categories_Ages ;
+    ' maximum 0 : sans limite, 0 et 0 : catégorie sans âges) de son âge au dernier changement de
+    ' catégorie (Jour_CA, Mois_CA compté de 0) tombé au plus tard le jour de la course (aujourd'hui
+    ' pour une course sans date). Les autres gardent leur catégorie.
+    Private Sub RemplirCatégorieAutomatiquementToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemplirCatégorieAutomatiquementToolStripMenuItem.Click
+        If Not FermetureAcceptee() Then Exit Sub
+        AfficherToutToolStripMenuItem_Click(sender, e)
+        Dim course As DataRow = FrmChrono.SequenceTableAdapter.GetData().FirstOrDefault(Function(c) c("NomEpreuve").ToString = FrmChrono.NOM_COURSE_COURANTE)
+        Dim jourCourse As Date = If(course IsNot Nothing AndAlso IsDate(course("Date").ToString), CDate(course("Date").ToString), Today)
+        Dim changement As Date = DateSerial(jourCourse.Year, Val(GetSetting("frte", "ListItem", "Mois_CA", "0")) + 1, Val(GetSetting("frte", "ListItem", "Jour_CA", "1")))
+        If changement > jourCourse Then changement = changement.AddYears(-1)
+        Dim categories As DataCSportDataSet1.CategoriesDataTable = Me.CategoriesTableAdapter.GetData()
+        Dim nombre As Integer = 0
+        For Each p As DataCSportDataSet1.PersonnesRow In Me.DataCSportDataSet1.Personnes
+            If p.IsDateNaissanceNull() Then Continue For
+            Dim age As Integer = AgeAu(p.DateNaissance, changement)
+            For Each c As DataRow In categories
+                Dim mini As Integer = Val(c("AgeMini").ToString)
+                Dim maxi As Integer = Val(c("AgeMaxi").ToString)
+                If mini + maxi > 0 And age >= mini And (age <= maxi Or maxi = 0) Then
+                    p.Categorie = c("Categorie").ToString
+                    nombre += 1
+                    Exit For
+                End If
+            Next
+        Next
+        Enregistrer()
+        MsgBox(CStr(nombre) & " participant(s) placé(s) dans une catégorie d'âges", MsgBoxStyle.Information, "Chrono Sport")
+    End Sub
+
+    ' Âge en années révolues au jour donné.
+    Private Function AgeAu(ByVal naissance As Date, ByVal jour As Date) As Integer
+        AgeAu = jour.Year - naissance.Year
+        If naissance.AddYears(AgeAu) > jour Then AgeAu -= 1
+    End Function
+
     Private Sub PaysToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PaysToolStripMenuItem1.Click
         FrmClub.ShowDialog()
         GestionParticipants_Activated(sender, e)
@@ -398,7 +436,7 @@ Partial Public Class GestionParticipants
     End Sub
 
     ' Une saisie de l'utilisateur (et non un chargement de la fiche) rend la fiche à enregistrer.
-    Private Sub ComboBoxClub_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxClub.SelectedIndexChanged, ComboBoxClub.TextChanged, ComboBoxEquipe.SelectedIndexChanged, ComboBoxEquipe.TextChanged, ComboBoxCategorie.SelectedIndexChanged, ComboBoxCategorie.TextChanged, ComboBoxSexe.SelectedIndexChanged, TextBox4.TextChanged, TextBoxPerso1.TextChanged, TextBoxPerso2.TextChanged, TextBox1.TextChanged, TextBox2.TextChanged, TextBox7.TextChanged, TextBoxCommentaires.TextChanged, CheckBoxPerso.CheckedChanged
+    Private Sub ComboBoxClub_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxClub.SelectedIndexChanged, ComboBoxClub.TextChanged, ComboBoxEquipe.SelectedIndexChanged, ComboBoxEquipe.TextChanged, ComboBoxCategorie.SelectedIndexChanged, ComboBoxCategorie.TextChanged, ComboBoxSexe.SelectedIndexChanged, TextBox4.TextChanged, TextBoxPerso1.TextChanged, TextBoxPerso2.TextChanged, TextBox1.TextChanged, TextBox2.TextChanged, TextBox7.TextChanged, TextBoxCommentaires.TextChanged, CheckBoxPerso.CheckedChanged, TxtBoxDateAcq.TextChanged, DateTimePicker1.ValueChanged
         If Not CHARGEMENT_DONNEE And CType(sender, Control).ContainsFocus Then MonnaieBindingNavigatorSaveItem.Enabled = True
     End Sub
 
@@ -426,6 +464,21 @@ Partial Public Class GestionParticipants
             e.Handled = True
             MsgBox("Seules les lettres F et M sont acceptées dans ce champ.", MsgBoxStyle.Information, "Chrono Sport")
         End If
+    End Sub
+
+    ' Date de naissance : le calendrier remplit le champ comme dans CreerNouvelleCourse ; l'âge
+    ' affiché est celui d'aujourd'hui.
+    Private Sub TxtBoxDateAcq_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtBoxDateAcq.TextChanged
+        If Trim(TxtBoxDateAcq.Text) = "" Then TxtBoxDateAcq.Text = ""
+        Label_Age.Text = If(IsDate(TxtBoxDateAcq.Text), AgeAu(CDate(TxtBoxDateAcq.Text), Today) & " ans", "")
+    End Sub
+
+    Private Sub DateTimePicker1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.Enter
+        If IsDate(TxtBoxDateAcq.Text) Then DateTimePicker1.Value = TxtBoxDateAcq.Text
+    End Sub
+
+    Private Sub DateTimePicker1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
+        TxtBoxDateAcq.Text = DateTimePicker1.Text
     End Sub
 
     Private Sub TextBox4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox4.Click, TextBox4.Enter

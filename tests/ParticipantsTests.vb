@@ -185,6 +185,35 @@ Public Class ParticipantsTests
                 End Sub)
     End Sub
 
+    ' Course du 15/06/2024, changement de catégorie au 1er septembre : l'âge compte au 01/09/2023.
+    <Fact>
+    Public Sub Remplir_categorie_donne_la_categorie_de_l_age_au_dernier_changement_avant_la_course()
+        Banc.UI(Sub()
+                    Dim f = Participants("Cross ages")
+                    Banc.Formes.FrmChrono.SequenceTableAdapter.CreerNewCollection(0, "Cross ages", New Date(2024, 6, 15).ToShortDateString(), "", "", "", "")
+                    Banc.Reponses.Enqueue(New Action(Of Form)(Sub(c)
+                            Dim a = CType(c, Categories_Ages)
+                            a.Jour.Value = 1 : a.Mois.SelectedIndex = 8
+                            a.TextBoxCat1.Text = "Cadets" : a.TextAgeMini1.Text = "10" : a.TextAgeMaxi1.Text = "15"
+                            a.TextBoxCat2.Text = "Masters" : a.TextAgeMini2.Text = "40" : a.TextAgeMaxi2.Text = ""
+                            a.Button4.PerformClick()
+                        End Sub))
+                    f.GestionDesCatégoriesToolStripMenuItem.PerformClick()
+                    Saisir(f, "Cadet", "1", "") : f.DateTimePicker1.Value = New Date(2008, 3, 1) ' 15 ans au 01/09/2023, 16 à la course
+                    Saisir(f, "Master", "2", "") : f.DateTimePicker1.Value = New Date(1950, 1, 1)
+                    Assert.Equal(CStr(Today.Year - 1950) & " ans", f.Label_Age.Text)
+                    Saisir(f, "Sans date", "3", "") : f.ComboBoxCategorie.Text = "Seniors"
+                    f.EnregistrerToolStripMenuItem.PerformClick()
+                    f.RemplirCatégorieAutomatiquementToolStripMenuItem.PerformClick()
+                    Assert.Contains(Banc.Vues, Function(v) v.Contains("2 participant(s)"))
+                    Dim t As New DataCSportDataSet1.PersonnesDataTable
+                    f.PersonnesTableAdapter1.FillByCOLLECTYPE(t, "Cross ages")
+                    Assert.Equal({"Cadet Cadets", "Master Masters", "Sans date Seniors"}, t.Select(Function(p) p.Nom & " " & p.Categorie).OrderBy(Function(s) s))
+                    Banc.Formes.FrmChrono.SequenceTableAdapter.DeleteEpreuve("Cross ages")
+                    Fermer(f)
+                End Sub)
+    End Sub
+
     <Fact>
     Public Sub Un_libelle_personnalise_dans_Options_apparait_sur_la_fiche()
         Banc.UI(Sub()
