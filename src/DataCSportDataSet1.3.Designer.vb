@@ -50,6 +50,8 @@ Partial Public Class DataCSportDataSet1
             MyBase.Columns.Add(Me.columnClub)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnSeq}, true))
             Me.columnSeq.AutoIncrement = true
+            Me.columnSeq.AutoIncrementSeed = -1
+            Me.columnSeq.AutoIncrementStep = -1
             Me.columnSeq.AllowDBNull = false
             Me.columnSeq.Unique = true
             Me.columnClub.MaxLength = 50
@@ -319,6 +321,8 @@ Partial Public Class DataCSportDataSet1
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnSeq}, true))
             Me.columnEquipe.MaxLength = 50
             Me.columnSeq.AutoIncrement = true
+            Me.columnSeq.AutoIncrementSeed = -1
+            Me.columnSeq.AutoIncrementStep = -1
             Me.columnSeq.AllowDBNull = false
             Me.columnSeq.Unique = true
         End Sub

@@ -85,6 +85,7 @@ Public Class FrmCategorie
 
     Private Sub BindingNavigatorDeleteItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorDeleteItem.Click
         Try
+            CategorieDataGridView.EndEdit() ' ends the edit a click on the name opened, before the row goes
             Dim message As String
             Dim test As String
 

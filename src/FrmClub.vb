@@ -71,6 +71,7 @@ Public Class FrmClub
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
         ' With no current row the exception is swallowed and nothing happens.
         Try
+            ClubDataGridView.EndEdit() ' ends the edit a click on the name opened, before the row goes
             Dim CLUB As String = Trim(ClubDataGridView.CurrentRow.Cells(0).Value)
             CLUB = Trim(CLUB)
             Dim message As String

@@ -78,6 +78,7 @@ Public Class FrmEquipe
 
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
         Try
+            EquipeDataGridView.EndEdit() ' ends the edit a click on the name opened, before the row goes
             Dim invite As String
             Dim texte As String = Trim(EquipeDataGridView.CurrentRow.Cells(0).Value)
 

@@ -186,6 +186,32 @@ Public Class ParticipantsTests
     End Sub
 
     <Fact>
+    Public Sub Un_club_ajoute_puis_renomme_puis_supprime_sans_rouvrir_la_liste()
+        Banc.UI(Sub()
+                    Dim f = Participants("Cross clubs")
+                    Banc.Reponses.Enqueue(New Action(Of Form)(Sub(x)
+                            Dim c = CType(x, FrmClub), g = c.ClubDataGridView
+                            Dim taper = Sub(ligne As Integer, nom As String)
+                                            g.CurrentCell = g.Rows(ligne).Cells(0) : g.BeginEdit(True) : g.EditingControl.Text = nom
+                                        End Sub
+                            For Each nom In {"AC Nancy", "CA Paris", "ES Metz"}
+                                c.BindingNavigatorAddNewItem.PerformClick() : taper(c.ClubsBindingSource.Count - 1, nom) : g.EndEdit()
+                            Next
+                            c.CategorieBindingNavigatorSaveItem.PerformClick()
+                            taper(1, "CA Paris 75") : c.CategorieBindingNavigatorSaveItem.PerformClick()
+                            taper(0, "AC Nancy") ' un clic sur le nom ouvre la cellule
+                            Banc.Reponses.Enqueue(DialogResult.OK)
+                            c.BindingNavigatorDeleteItem.PerformClick()
+                            c.Close()
+                        End Sub))
+                    f.PaysToolStripMenuItem1.PerformClick()
+                    Assert.Equal({"CA Paris 75", "ES Metz"}, f.ClubsTableAdapter.GetData().Select(Function(c) c.Club).OrderBy(Function(s) s))
+                    Assert.Equal(2, f.ComboBoxClub.Items.Count)
+                    Fermer(f)
+                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Un_libelle_personnalise_dans_Options_apparait_sur_la_fiche()
         Banc.UI(Sub()
                     Dim f = Participants("Cross libelles")

@@ -1,10 +1,12 @@
 ' Stand-in for System.Data.OleDb.OleDbDataAdapter (the Jet OLE DB provider does not exist here):
 ' fills and updates tables through a Mono.Data.Sqlite adapter, which gets the four commands as
-' they stand at each call.
+' they stand at each call. After each insert, the number SQLite gave the row (last_insert_rowid(),
+' as Jet's SELECT @@IDENTITY) goes into the row's AutoIncrement key, so that later updates and
+' deletes of the row find it.
 Namespace Global.System.Data.OleDb
 
     Public Class OleDbDataAdapter
-        Private ReadOnly Sqlite As New Mono.Data.Sqlite.SqliteDataAdapter()
+        Private WithEvents Sqlite As New Mono.Data.Sqlite.SqliteDataAdapter()
 
         Public Property SelectCommand As OleDbCommand
         Public Property InsertCommand As OleDbCommand
@@ -40,6 +42,11 @@ Namespace Global.System.Data.OleDb
             Sqlite.DeleteCommand = DeleteCommand?.VersSqlite()
             Return Sqlite
         End Function
+
+        Private Sub Sqlite_RowUpdated(sender As Object, e As Common.RowUpdatedEventArgs) Handles Sqlite.RowUpdated
+            Dim cle = e.Row.Table.Columns.Cast(Of DataColumn).FirstOrDefault(Function(c) c.AutoIncrement)
+            If e.StatementType = StatementType.Insert AndAlso e.Errors Is Nothing AndAlso cle IsNot Nothing Then e.Row(cle) = New Mono.Data.Sqlite.SqliteCommand("SELECT last_insert_rowid()", e.Command.Connection).ExecuteScalar()
+        End Sub
     End Class
 
 End Namespace
