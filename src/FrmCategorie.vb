@@ -10,6 +10,7 @@ Public Class FrmCategorie
         Try
             ' Validate and EndEdit first so the cell still being edited is committed to the table;
             ' otherwise Update would skip the last typed value.
+            CategorieDataGridView.EndEdit() ' Validate does nothing under Mono
             Me.Validate()
             Me.CategoriesBindingSource.EndEdit()
             Me.CategoriesTableAdapter.Update(Me.DataCSportDataSet1.Categories)

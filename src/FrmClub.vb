@@ -8,6 +8,7 @@ Public Class FrmClub
         Try
             ' Validate and EndEdit push the cell being edited into the table first; otherwise
             ' Update would not send it.
+            ClubDataGridView.EndEdit() ' Validate does nothing under Mono
             Me.Validate()
             Me.ClubsBindingSource.EndEdit()
             Me.ClubsTableAdapter.Update(Me.DataCSportDataSet1.Clubs)

@@ -13,6 +13,7 @@ Public Class FrmEquipe
         Try
             ' Validate and EndEdit push the cell still being edited into the table; without them
             ' Update would miss that edit.
+            EquipeDataGridView.EndEdit() ' Validate does nothing under Mono
             Me.Validate()
             Me.EquipesBindingSource.EndEdit()
             Me.EquipesTableAdapter.Update(Me.DataCSportDataSet1.Equipes)

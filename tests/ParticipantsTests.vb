@@ -218,6 +218,7 @@ Public Class ParticipantsTests
     Public Sub Un_club_ajoute_puis_renomme_puis_supprime_sans_rouvrir_la_liste()
         Banc.UI(Sub()
                     Dim f = Participants("Cross clubs")
+                    Dim renomme As Boolean
                     Banc.Reponses.Enqueue(New Action(Of Form)(Sub(x)
                             Dim c = CType(x, FrmClub), g = c.ClubDataGridView
                             Dim taper = Sub(ligne As Integer, nom As String)
@@ -227,13 +228,15 @@ Public Class ParticipantsTests
                                 c.BindingNavigatorAddNewItem.PerformClick() : taper(c.ClubsBindingSource.Count - 1, nom) : g.EndEdit()
                             Next
                             c.CategorieBindingNavigatorSaveItem.PerformClick()
-                            taper(1, "CA Paris 75") : c.CategorieBindingNavigatorSaveItem.PerformClick()
+                            taper(1, "CA Paris 75") : c.CategorieBindingNavigatorSaveItem.PerformClick() ' sans valider la cellule
+                            renomme = c.ClubsTableAdapter.GetData().Any(Function(r) r.Club = "CA Paris 75")
                             taper(0, "AC Nancy") ' un clic sur le nom ouvre la cellule
                             Banc.Reponses.Enqueue(DialogResult.OK)
                             c.BindingNavigatorDeleteItem.PerformClick()
                             c.Close()
                         End Sub))
                     f.PaysToolStripMenuItem1.PerformClick()
+                    Assert.True(renomme, "le nom renommé est enregistré")
                     Assert.Equal({"CA Paris 75", "ES Metz"}, f.ClubsTableAdapter.GetData().Select(Function(c) c.Club).OrderBy(Function(s) s))
                     Assert.Equal(2, f.ComboBoxClub.Items.Count)
                     Fermer(f)
