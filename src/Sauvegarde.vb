@@ -104,6 +104,10 @@ Public Class Sauvegarde
     End Sub
 
     Private Sub Sauvegarde_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono, SelectTab on the window shown before (closed, no handle) does not hide the
+        ' page that was on top; selecting the other tab and back does.
+        Dim onglet As Integer = TabControl1.SelectedIndex
+        TabControl1.SelectedIndex = 1 - onglet : TabControl1.SelectedIndex = onglet
         ' "N" is the default when the setting was never written, so the box starts unchecked.
         If GetSetting("frte", "ListItem", "SAUV", "N") = "Y" Then
             CheckBoxSauvegarde.Checked = True

@@ -141,12 +141,15 @@ Public Class CoursesTests
                     Assert.True(File.Exists(copie))
 
                     Preparer(f, "Course après sauvegarde")
+                    Dim pageSauvegarde As Boolean
                     Banc.Reponses.Enqueue(New Action(Of Form)(Sub(d)
+                                                                  pageSauvegarde = CType(d, Sauvegarde).TabPage1.Visible ' sous l'onglet Restauration
                                                                   CType(d, Sauvegarde).Button2.PerformClick() : d.Close()
                                                               End Sub))
                     Banc.Reponses.Enqueue(DialogResult.Yes)
                     Banc.Reponses.Enqueue(Fichier(copie))
                     f.RestaurerLaBaseDeDonnéeToolStripMenuItem.PerformClick()
+                    Assert.False(pageSauvegarde, "la page de sauvegarde ne couvre pas celle de restauration")
                     Assert.True(f.IsDisposed, "le programme se ferme pour redémarrer")
                     Assert.Equal(0, Banc.Formes.FrmChrono.SequenceTableAdapter.EpreuveExiste("Course après sauvegarde"))
                 End Sub)
