@@ -360,8 +360,8 @@ Partial Public Class GestionParticipants
     Private Sub RemplirCatégorieAutomatiquementToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemplirCatégorieAutomatiquementToolStripMenuItem.Click
         If Not FermetureAcceptee() Then Exit Sub
         AfficherToutToolStripMenuItem_Click(sender, e)
-        Dim course As DataRow = FrmChrono.SequenceTableAdapter.GetData().FirstOrDefault(Function(c) c("NomEpreuve").ToString = FrmChrono.NOM_COURSE_COURANTE)
-        Dim jourCourse As Date = If(course IsNot Nothing AndAlso IsDate(course("Date").ToString), CDate(course("Date").ToString), Today)
+        Dim dateCourse As String = FrmChrono.LireDonneesTableSequence(FrmChrono.NOM_COURSE_COURANTE, "Date")
+        Dim jourCourse As Date = If(IsDate(dateCourse), CDate(dateCourse), Today)
         Dim changement As Date = DateSerial(jourCourse.Year, Val(GetSetting("frte", "ListItem", "Mois_CA", "0")) + 1, Val(GetSetting("frte", "ListItem", "Jour_CA", "1")))
         If changement > jourCourse Then changement = changement.AddYears(-1)
         Dim categories As DataCSportDataSet1.CategoriesDataTable = Me.CategoriesTableAdapter.GetData()
