@@ -21,7 +21,7 @@ Partial Public Class FrmChrono
             End If
             Dim chainechrono, chainechronoclone As String
             For i = 0 To ntotlignes
-                If Len(Trim(DataGridView1.Rows(i).Cells("Chrono").Value.ToString)) = 0 Then
+                If Len(Trim(Convert.ToString(DataGridView1.Rows(i).Cells("Chrono").Value))) = 0 Then
                     MsgBox("Un ou plusieurs chronos ne sont pas renseignés." & vbNewLine & "Veuillez completer tous les champs chronos avant de lancer le classement automatique")
                     Exit Sub
                 End If
@@ -49,6 +49,7 @@ Partial Public Class FrmChrono
 
             MsgBox("classement effectué avec succès")
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -172,7 +173,7 @@ Partial Public Class FrmChrono
     Private Sub DataGridView1_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellValidated
 
         If DataGridView1.Columns(DataGridView1.CurrentCell.ColumnIndex).Name = "Dossard" Then
-            If e.RowIndex = Int(e.RowIndex / 2) Then
+            If e.RowIndex Mod 2 = 1 Then
                 DataGridView1.Rows(e.RowIndex).Cells("Dossard").Style.BackColor = DataGridView1.AlternatingRowsDefaultCellStyle.BackColor
                 DataGridView1.Rows(e.RowIndex).Cells("Dossard").Style.ForeColor = DataGridView1.AlternatingRowsDefaultCellStyle.ForeColor
             Else
@@ -201,7 +202,7 @@ Partial Public Class FrmChrono
                 DataGridView1.Rows(e.RowIndex).Cells("Chrono").Style.BackColor = Color.DarkRed
                 DataGridView1.Rows(e.RowIndex).Cells("Chrono").Style.ForeColor = Color.White
             Else
-                If e.RowIndex = Int(e.RowIndex / 2) Then
+                If e.RowIndex Mod 2 = 1 Then
                     DataGridView1.Rows(e.RowIndex).Cells("Chrono").Style.BackColor = DataGridView1.AlternatingRowsDefaultCellStyle.BackColor
                     DataGridView1.Rows(e.RowIndex).Cells("Chrono").Style.ForeColor = DataGridView1.AlternatingRowsDefaultCellStyle.ForeColor
                 Else
@@ -340,8 +341,9 @@ Partial Public Class FrmChrono
         If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
             fileName = SaveFileDialog1.FileName
+            Dim SW As StreamWriter = Nothing
             Try
-                Dim SW As StreamWriter = File.CreateText(fileName)
+                SW = File.CreateText(fileName)
                 SW.WriteLine(NOM_COURSE_COURANTE)
                 SW.WriteLine(FORMATCHRONO_ENCOURS)
                 SW.WriteLine(TYPEAFFICHAGE_ENCOURS)
@@ -375,6 +377,8 @@ Partial Public Class FrmChrono
                 Next
                 SW.Close()
             Catch ex As Exception
+                If SW IsNot Nothing Then SW.Close()
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub

@@ -83,7 +83,7 @@ Partial Public Class FrmChrono
         If NbRows > 0 Then
             'Mettre toutes les lignes en forme "Normale" et vérifier l'absence de dossard.
             For i = DataGridView1.RowCount - 1 To 0 Step -1
-                If i = Int(i / 2) Then
+                If i Mod 2 = 1 Then
 
                     DataGridView1.Rows(i).Cells("Dossard").Style.BackColor = DataGridView1.AlternatingRowsDefaultCellStyle.BackColor
                     DataGridView1.Rows(i).Cells("Dossard").Style.ForeColor = DataGridView1.AlternatingRowsDefaultCellStyle.ForeColor
@@ -214,6 +214,10 @@ Partial Public Class FrmChrono
                             formatTime = "HH:MM:SS.cc"
                         Case "HHMMSS"
                             formatTime = "HH:MM:SS"
+                        Case "MMSS"
+                            formatTime = "MM:SS"
+                        Case "MMSScc"
+                            formatTime = "MM:SS.cc"
                     End Select
 
                     DataGridView1.Rows(j).Selected = True
@@ -512,10 +516,14 @@ Partial Public Class FrmChrono
                         AddHandler tb.KeyPress, AddressOf CheckCellHHMMSScc
 
                     Case "MMSS"
+                        RemoveHandler tb.KeyPress, AddressOf CheckCellDossard
+                        RemoveHandler tb.KeyPress, AddressOf CheckCellMMSScc
                         RemoveHandler tb.KeyPress, AddressOf CheckCellMMSS
                         AddHandler tb.KeyPress, AddressOf CheckCellMMSS
 
                     Case "MMSScc"
+                        RemoveHandler tb.KeyPress, AddressOf CheckCellDossard
+                        RemoveHandler tb.KeyPress, AddressOf CheckCellMMSS
                         RemoveHandler tb.KeyPress, AddressOf CheckCellMMSScc
                         AddHandler tb.KeyPress, AddressOf CheckCellMMSScc
 
@@ -523,6 +531,10 @@ Partial Public Class FrmChrono
 
 
             Case "Dossard"
+                RemoveHandler tb.KeyPress, AddressOf CheckCellHHMMSS
+                RemoveHandler tb.KeyPress, AddressOf CheckCellHHMMSScc
+                RemoveHandler tb.KeyPress, AddressOf CheckCellMMSS
+                RemoveHandler tb.KeyPress, AddressOf CheckCellMMSScc
                 RemoveHandler tb.KeyPress, AddressOf CheckCellDossard
                 AddHandler tb.KeyPress, AddressOf CheckCellDossard
 

@@ -309,7 +309,7 @@ Partial Public Class FrmChrono
         For i = 0 To DataGridView1.RowCount - 1
             ' "h" is replaced by ":" before parsing. The first empty or unparsable cell is
             ' selected and reported, and the loop stops there.
-            celTemps = DataGridView1.Rows(i).Cells("Chrono").Value.ToString
+            celTemps = Convert.ToString(DataGridView1.Rows(i).Cells("Chrono").Value)
             celTemps = celTemps.Replace("h", ":")
 
             If celTemps = "" Then
@@ -393,7 +393,7 @@ Partial Public Class FrmChrono
         'vérifier que toutes les cellules 'Chrono' ne sont pas vides'
         'verif colonne [Chrono]
         For i = 0 To DataGridView1.RowCount - 1
-            celTemps = DataGridView1.Rows(i).Cells("Chrono").Value.ToString
+            celTemps = Convert.ToString(DataGridView1.Rows(i).Cells("Chrono").Value)
             celTemps = celTemps.Replace("h", ":")
 
             If celTemps = "" Then
@@ -454,7 +454,7 @@ Partial Public Class FrmChrono
         Const Decimale As String = "."
 
 
-        Dim retour As String
+        Dim retour As String = "error"
 
 
         Select Case FORMATCHRONO_ENCOURS
@@ -524,6 +524,9 @@ Partial Public Class FrmChrono
                     ' Only the HH:MM:SS part is shifted, so the shift is in whole seconds. In the
                     ' cc format the hundredths at characters 10–11 are copied unchanged.
                     retour = CDate(Mid(heurefin, 1, 8)).AddSeconds(nbsec)
+
+                Case "MMSS"
+                    retour = CDate("00:" & Mid(heurefin, 1, 5)).AddSeconds(nbsec).ToString("mm:ss")
 
                 Case "HHMMSScc"
                     Dim mydecimal As String

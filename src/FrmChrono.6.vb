@@ -534,8 +534,8 @@ Partial Public Class FrmChrono
 
         i = 0
         d = "open"
-        c = 0
-        f = 0
+        c = ""
+        f = ""
         ShellExecute(i, d, strMailto, c, f, 1)
     End Sub
 

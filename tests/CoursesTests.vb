@@ -153,9 +153,10 @@ Public Class CoursesTests
                     Assert.True(f.IsDisposed, "le programme se ferme pour redémarrer")
                     Assert.Equal(0, Banc.Formes.FrmChrono.SequenceTableAdapter.EpreuveExiste("Course après sauvegarde"))
                 End Sub)
-        ' Le programme relancé par la restauration est bien parti et tourne encore ; on l'arrête.
+        ' Le programme relancé par la restauration (sur les mêmes données) est bien parti et tourne encore ; on l'arrête.
         Threading.Thread.Sleep(3000)
-        Dim relances = Process.GetProcesses().Where(Function(p) File.Exists("/proc/" & p.Id & "/cmdline") AndAlso File.ReadAllText("/proc/" & p.Id & "/cmdline").Contains("WindowsApplication1.exe")).ToList()
+        Dim relances = Process.GetProcesses().Where(Function(p) File.Exists("/proc/" & p.Id & "/cmdline") AndAlso File.ReadAllText("/proc/" & p.Id & "/cmdline").Contains("WindowsApplication1.exe") _
+                                                              AndAlso File.ReadAllText("/proc/" & p.Id & "/environ").Contains(Environment.GetEnvironmentVariable("XDG_DATA_HOME"))).ToList()
         Assert.Single(relances)
         relances.ForEach(Sub(p) p.Kill())
     End Sub

@@ -56,6 +56,9 @@ Public Class FenetrePrincipaleTests
                     Dim f = Fenetre("10:04:30", "10:05:12")
                     Dim chemin = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".tab")
                     f.FORMATCHRONO_ENCOURS = "HHMMSS" : f.TYPEAFFICHAGE_ENCOURS = "montre" : f.TEMPSREEL_ENCOURS = "NO" : f.ETAT_COURSE_COURANTE = "Finie"
+                    Banc.Reponses.Enqueue(Fichier("/proc/tableau.tab")) ' écriture impossible : l'erreur est dite
+                    f.ToolStripMenuItem4.PerformClick()
+                    Assert.Contains(Banc.Vues, Function(v) v.Contains("/proc/tableau.tab"))
                     Banc.Reponses.Enqueue(Fichier(chemin))
                     f.ToolStripMenuItem4.PerformClick()
                     Banc.Reponses.Enqueue(DialogResult.Yes)
@@ -85,6 +88,13 @@ Public Class FenetrePrincipaleTests
                     f.ConvertirLesHeuresDarrivéeEnTempsToolStripMenuItem.PerformClick()
                     Assert.Equal("00:04:12 00:03:30", Colonne(f, "Chrono"))
                     Assert.Equal("10h01:00", f.LireDonneesTableSequence(f.NOM_COURSE_COURANTE, "Heure"))
+                    ' Une ligne dont le temps n'a jamais été saisi est signalée ; en MM:SS, rien ne se convertit et aucun temps n'est perdu.
+                    f.DataGridView1.Rows.Add("0003")
+                    Assert.False(f.ConvertirHeureEnChrono("10:01:00"))
+                    Assert.Contains(Banc.Vues, Function(v) v.Contains("ne sont pas renseignés"))
+                    f.DataGridView1.Rows.RemoveAt(2) : f.FORMATCHRONO_ENCOURS = "MMSS"
+                    Assert.True(f.ConvertirHeureEnChrono("00:01:00"))
+                    Assert.Equal("00:04:12 00:03:30", Colonne(f, "Chrono"))
                     Remettre(f)
                 End Sub)
     End Sub
@@ -106,8 +116,21 @@ Public Class FenetrePrincipaleTests
                     Banc.Attendre(100)
                     Assert.Equal("00:01:10.50", Colonne(f, "Chrono"))
                     Assert.StartsWith("00:01:0", f.LabelCompteur.Text)
+                    ' Une ligne sans temps : le recalage est refusé, sans rien changer.
+                    f.DataGridView1.Rows.Add("0002")
+                    Assert.False(f.RecalageChrono("00", "02", "00"))
+                    Assert.Contains(Banc.Vues, Function(v) v.Contains("ne sont pas renseignés"))
                     Banc.Reponses.Enqueue(DialogResult.Yes) : Banc.Reponses.Enqueue(DialogResult.No)
                     f.ButtonStop.PerformClick()
+                    ' Au format MM:SS, les temps sont décalés eux aussi.
+                    f.FORMATCHRONO = "MMSS" : f.DataGridView1.Rows.Clear()
+                    f.ButtonStart.PerformClick()
+                    f.DataGridView1.Rows.Add("0001", "00:10", "7")
+                    Assert.True(f.RecalageChrono("00", "01", "00"))
+                    Assert.Equal("01:10", Colonne(f, "Chrono"))
+                    Banc.Reponses.Enqueue(DialogResult.Yes) : Banc.Reponses.Enqueue(DialogResult.No)
+                    f.ButtonStop.PerformClick()
+                    Remettre(f)
                 End Sub)
     End Sub
 
