@@ -255,9 +255,9 @@ Public Class Categories_Ages
                     i += 1
                 End If
             End While
-            reader2.Close()
-            conn.Close()
         End If
+        reader2.Close()
+        conn.Close()
     End Sub
 
     ''' <summary>
@@ -455,8 +455,8 @@ Public Class Categories_Ages
     End Function
 
     ''' <summary>
-    ''' Saves the screen: it stores the day and month, validates, clears the table except rows with
-    ''' Seq 1 or lower, and inserts one row per named category in screen order.
+    ''' Saves the screen: it stores the day and month, validates, clears the table except unnamed rows
+    ''' with Seq 1 or lower, and inserts one row per named category in screen order.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' Day and month are stored before validation runs, so they persist even when the checks
@@ -478,13 +478,14 @@ Public Class Categories_Ages
         conn.Open()
         cmd.Connection = conn
         cmd.CommandType = CommandType.Text
-        ' Only rows whose Seq is above 1 are removed. Any row with Seq 1 or lower stays in the
-        ' table and is not rewritten by the inserts below.
-        cmd.CommandText = "DELETE * FROM Categories Where Seq > 1"
+        ' Rows whose Seq is above 1 are removed, and so are named ones (Load shows them, so the
+        ' inserts below write them again). An unnamed row with Seq 1 or lower stays in the table.
+        cmd.CommandText = "DELETE * FROM Categories Where Seq > 1 Or Categorie <> ''"
         cmd.ExecuteNonQuery()
         ' Blank age boxes reach the table as 0, which loading turns back into empty boxes.
         Dim nomcateg As String = ""
         Dim anaiss_min, anaiss_max As Integer
+        Dim echec As Boolean = False
         For i = 1 To 14
             Select Case i
                 Case 1
@@ -563,12 +564,13 @@ Public Class Categories_Ages
                 Catch ex As Exception
                     ' The failing row's values are shown, and the loop goes on with the next row.
                     MsgBox("erreur :" & nomcateg & "|" & anaiss_min.ToString & "|" & anaiss_max.ToString)
+                    echec = True
                 End Try
             End If
         Next
         conn.Close()
-        ' The form closes after the inserts even if some of them were reported as failed.
-        Close()
+        ' The form stays open when an insert failed, so the screen can be corrected and saved again.
+        If Not echec Then Close()
 
     End Sub
 

@@ -101,7 +101,7 @@ Public Class Courses
             ' Spaces are stripped and letters upper-cased first. "9h30" becomes "9H30", gains
             ' ":00" here, then the next step pads it to "09H30:00". "09:30" becomes "09:30:00". An
             ' empty time skips all checks and is saved empty.
-            If nheure Like "[0-9][0-9][hH:][0-9][0-9]" Or nheure Like "[0-9][hH][0-9][0-9]" Then
+            If nheure Like "[0-9][0-9][hH:][0-9][0-9]" Or nheure Like "[0-9][hH:][0-9][0-9]" Then
                 nheure = nheure + ":00"
             End If
 

@@ -226,9 +226,9 @@ Public Class CreerNouvelleCourse
     End Sub
 
     Private Sub TextBoxHeures_TextChanged(sender As Object, e As EventArgs) Handles TextBoxHeures.TextChanged
-        ' Values up to 24 are kept and 25 or more clears the box. Two digits move the focus to the
+        ' Values up to 23 are kept and 24 or more clears the box. Two digits move the focus to the
         ' minutes.
-        If Val(TextBoxHeures.Text) > 24 Then
+        If Val(TextBoxHeures.Text) > 23 Then
             TextBoxHeures.Text = ""
         Else
             If TextBoxHeures.Text.Length = 2 Then

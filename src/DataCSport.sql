@@ -84,7 +84,7 @@ CREATE TABLE Categories (
 );
 
 -- Row Seq 1 is the blank category, which the age categories window keeps when it writes its list
--- again (it deletes Seq > 1 only); the categories it inserts get Seq 2 and on.
+-- again (it deletes rows with Seq > 1 or a name); the categories it inserts get Seq 2 and on.
 INSERT INTO Categories (Seq, Categorie, AgeMini, AgeMaxi) VALUES (1, '', 0, 0);
 
 -- The race the program starts on (default of the NCC setting), not yet started, with the values

@@ -90,7 +90,7 @@ Public Class FrmCategorie
             Dim message As String
             Dim test As String
 
-            test = Trim(CStr(CategorieDataGridView.CurrentRow.Cells(0).Value))
+            test = Trim(CStr(CategorieDataGridView.CurrentRow.Cells(0).Value & ""))
             test = Trim(test)
             message = String.Format("Désirez-vous supprimer l'élément {0} ?", test)
             Dim caption As String = "Confirmation"
@@ -109,7 +109,9 @@ Public Class FrmCategorie
                 Me.MODIF_TABLE = False
                 GestionParticipants.RECHARGER_CATEGORIES = True
             End If
-        Catch
+        Catch ex As NullReferenceException ' no current row: nothing to delete
+        Catch ex As Exception
+            MsgBox(ex.Message) ' the row stays in the database and its deletion stays pending
         End Try
     End Sub
 
@@ -133,7 +135,7 @@ Public Class FrmCategorie
 
     Private Sub CategorieDataGridView_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles CategorieDataGridView.CellEndEdit
         ' Strips surrounding spaces, writing back only when trimming changes the value.
-        If CategorieDataGridView.CurrentRow.Cells(0).Value <> Trim(CStr(CategorieDataGridView.CurrentRow.Cells(0).Value)) Then
+        If CategorieDataGridView.CurrentRow.Cells(0).Value & "" <> Trim(CStr(CategorieDataGridView.CurrentRow.Cells(0).Value & "")) Then
             CategorieDataGridView.CurrentRow.Cells(0).Value = Trim(CStr(CategorieDataGridView.CurrentRow.Cells(0).Value))
         End If
     End Sub

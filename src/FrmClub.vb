@@ -70,10 +70,10 @@ Public Class FrmClub
     End Function
 
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
-        ' With no current row the exception is swallowed and nothing happens.
+        ' With no current row nothing happens; a failed Update is reported.
         Try
             ClubDataGridView.EndEdit() ' ends the edit a click on the name opened, before the row goes
-            Dim CLUB As String = Trim(ClubDataGridView.CurrentRow.Cells(0).Value)
+            Dim CLUB As String = Trim(ClubDataGridView.CurrentRow.Cells(0).Value & "")
             CLUB = Trim(CLUB)
             Dim message As String
             message = String.Format("Désirez-vous supprimer l'élément {0} ?", CLUB)
@@ -90,8 +90,9 @@ Public Class FrmClub
                 MODIF_TABLE = False
                 GestionParticipants.RECHARGER_CLUBS = True
             End If
-        Catch
-
+        Catch ex As NullReferenceException
+        Catch ex As Exception
+            MsgBox(ex.Message) ' the row stays in the database and its deletion stays pending
         End Try
        
     End Sub
@@ -117,7 +118,7 @@ Public Class FrmClub
     Private Sub CategorieDataGridView_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ClubDataGridView.CellEndEdit
         ' Only writes back when trimming changes the value, so an untouched cell is not
         ' reassigned.
-        If ClubDataGridView.CurrentRow.Cells(0).Value <> Trim(ClubDataGridView.CurrentRow.Cells(0).Value) Then ClubDataGridView.CurrentRow.Cells(0).Value = Trim(ClubDataGridView.CurrentRow.Cells(0).Value)
+        If ClubDataGridView.CurrentRow.Cells(0).Value & "" <> Trim(ClubDataGridView.CurrentRow.Cells(0).Value & "") Then ClubDataGridView.CurrentRow.Cells(0).Value = Trim(ClubDataGridView.CurrentRow.Cells(0).Value)
     End Sub
 
     Private Sub ClubDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ClubDataGridView.CellContentClick

@@ -81,7 +81,7 @@ Public Class FrmEquipe
         Try
             EquipeDataGridView.EndEdit() ' ends the edit a click on the name opened, before the row goes
             Dim invite As String
-            Dim texte As String = Trim(EquipeDataGridView.CurrentRow.Cells(0).Value)
+            Dim texte As String = Trim(EquipeDataGridView.CurrentRow.Cells(0).Value & "")
 
             ''enleve espaces après début
             texte = Trim$(texte)
@@ -100,7 +100,9 @@ Public Class FrmEquipe
 
                 GestionParticipants.RECHARGER_EQUIPES = True
             End If
-        Catch
+        Catch ex As NullReferenceException ' no current row: nothing to delete
+        Catch ex As Exception
+            MsgBox(ex.Message) ' the row stays in the database and its deletion stays pending
         End Try
     End Sub
 
@@ -125,7 +127,7 @@ Public Class FrmEquipe
 
     Private Sub CategorieDataGridView_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles EquipeDataGridView.CellEndEdit
         'enleve espaces après début  & enleve espaces avant fin
-        If EquipeDataGridView.CurrentRow.Cells(0).Value <> Trim(EquipeDataGridView.CurrentRow.Cells(0).Value) Then EquipeDataGridView.CurrentRow.Cells(0).Value = Trim(EquipeDataGridView.CurrentRow.Cells(0).Value)
+        If EquipeDataGridView.CurrentRow.Cells(0).Value & "" <> Trim(EquipeDataGridView.CurrentRow.Cells(0).Value & "") Then EquipeDataGridView.CurrentRow.Cells(0).Value = Trim(EquipeDataGridView.CurrentRow.Cells(0).Value)
     End Sub
 
     Private Sub EquipeDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles EquipeDataGridView.CellContentClick

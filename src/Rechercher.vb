@@ -51,11 +51,12 @@ Public Class Rechercher
             GestionParticipants.VALEUR_FILTRE = dossard
             Try
                 ' CInt throws on empty or non-numeric bib text, such as "" or "12a". The Catch
-                ' below reports this with the "3" prefix, and no fill happens.
+                ' below reports this with the "3" prefix; no fill happens and no count is shown.
                 GestionParticipants.PersonnesTableAdapter1.FillByDossard(GestionParticipants.DataCSportDataSet1.Personnes, CInt(dossard), FrmChrono.NOM_COURSE_COURANTE)
                 GestionParticipants.PersonnesTableAdapter1.Dispose()
             Catch ex As Exception
                 MessageBox.Show("3" + ex.Message)
+                lbresult.Text = "" : Exit Sub
             End Try
         End If
         If RadioButtonClub.Checked = True Then
@@ -131,7 +132,7 @@ Public Class Rechercher
             GestionParticipants.VALEUR_FILTRE = ""
             Try
                 GestionParticipants.PersonnesTableAdapter1.FillByCOLLECTYPE(GestionParticipants.DataCSportDataSet1.Personnes, FrmChrono.NOM_COURSE_COURANTE)
-                PersonnesTableAdapter1.Dispose()
+                GestionParticipants.PersonnesTableAdapter1.Dispose()
             Catch ex As Exception
                 MessageBox.Show("7" + ex.Message)
             End Try

@@ -181,6 +181,15 @@ Public Class ParticipantsTests
                     Dim t = f.CategoriesTableAdapter.GetData()
                     Assert.Equal({"Cadet 15-16", "Minime 12-14"}, t.Where(Function(c) c.Categorie <> "").Select(Function(c) c.Categorie & " " & c.AgeMini & "-" & c.AgeMaxi).OrderBy(Function(s) s))
                     Assert.Equal(3, f.ComboBoxCategorie.Items.Count)
+                    t.First(Function(c) c.Seq = 1).Categorie = "Benjamin" : f.CategoriesTableAdapter.Update(t) ' nom donné à la ligne vide
+                    Banc.Reponses.Enqueue(New Action(Of Form)(Sub(c)
+                            CType(c, Categories_Ages).TextAgeMini1.Text = "10" : CType(c, Categories_Ages).TextAgeMaxi1.Text = "11"
+                            CType(c, Categories_Ages).Button4.PerformClick()
+                        End Sub))
+                    f.GestionDesCatégoriesToolStripMenuItem.PerformClick()
+                    t = f.CategoriesTableAdapter.GetData()
+                    Assert.Equal({"Benjamin 10-11", "Cadet 15-16", "Minime 12-14"}, t.Select(Function(c) c.Categorie & " " & c.AgeMini & "-" & c.AgeMaxi).OrderBy(Function(s) s))
+                    t.First(Function(c) c.Categorie = "Benjamin").Delete() : f.CategoriesTableAdapter.Update(t)
                     Fermer(f)
                 End Sub)
     End Sub
@@ -241,6 +250,49 @@ Public Class ParticipantsTests
                     Assert.Equal(2, f.ComboBoxClub.Items.Count)
                     Fermer(f)
                 End Sub)
+    End Sub
+
+    ' Une ligne ajoutée vide se supprime ; une suppression que la base refuse (un autre nom modifié
+    ' est en double) est signalée et part au prochain enregistrement.
+    <Theory>
+    <InlineData("PaysToolStripMenuItem1", "Clubs", "Club")>
+    <InlineData("MatièreToolStripMenuItem1", "Equipes", "Equipe")>
+    <InlineData("CouleurToolStripMenuItem1", "Categories", "Categorie")>
+    Public Sub Une_ligne_vide_se_supprime_et_une_suppression_refusee_est_signalee(menu As String, table As String, champ As String)
+        Dim vides, enBase As New List(Of Integer), vues As New List(Of String)
+        Dim m = Function(o As Object, nom As String) o.GetType().GetProperty(nom, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(o)
+        Banc.UI(Sub()
+                    Dim f = Participants("Cross listes")
+                    Banc.Reponses.Enqueue(New Action(Of Form)(Sub(x)
+                            Dim g = x.Controls.OfType(Of DataGridView)().First()
+                            Dim b As BindingSource = m(x, table & "BindingSource"), n = b.Count
+                            Dim taper = Sub(ligne As Integer, nom As String)
+                                            g.CurrentCell = g.Rows(ligne).Cells(0) : g.BeginEdit(True) : g.EditingControl.Text = nom
+                                        End Sub
+                            Dim enregistres = Function() m(x, table & "TableAdapter").GetData().Select(champ & " LIKE 'Liste %'").Length
+                            Dim supprimer = Sub(ligne As Integer)
+                                                g.CurrentCell = g.Rows(ligne).Cells(0) : Banc.Reponses.Enqueue(DialogResult.OK) : m(x, "BindingNavigatorDeleteItem").PerformClick()
+                                            End Sub
+                            For Each nom In {"Liste A", "Liste B"}
+                                m(x, "BindingNavigatorAddNewItem").PerformClick() : taper(b.Count - 1, nom) : g.EndEdit()
+                            Next
+                            m(x, "CategorieBindingNavigatorSaveItem").PerformClick()
+                            m(x, "BindingNavigatorAddNewItem").PerformClick() : supprimer(b.Count - 1)
+                            vides.Add(b.Count - n)
+                            taper(n, "Liste B") : supprimer(n + 1)
+                            vues.AddRange(Banc.Vues) : enBase.Add(enregistres())
+                            taper(n, "Liste A") : m(x, "CategorieBindingNavigatorSaveItem").PerformClick()
+                            enBase.Add(enregistres())
+                            supprimer(n)
+                            enBase.Add(enregistres())
+                            x.Close()
+                        End Sub))
+                    m(f, menu).PerformClick()
+                    Fermer(f)
+                End Sub)
+        Assert.Equal({2}, vides)
+        Assert.DoesNotContain("Confirmation", vues.Last()) ' après la confirmation, l'erreur
+        Assert.Equal({2, 1, 0}, enBase)
     End Sub
 
     <Fact>
