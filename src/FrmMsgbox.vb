@@ -1,4 +1,4 @@
-' Fenêtre de message de MyMsgbox (FrmChrono.4.vb) : le texte dans Lb, un bouton pour fermer.
+' Fenêtre de message de MyMsgbox (FrmChrono.SaisieEtResultats.vb) : le texte dans Lb, un bouton pour fermer.
 Public Class FrmMsgbox
 
 End Class

@@ -8,7 +8,7 @@ Public Class deve
         Dim vdsuid As Short
         Dim flname As String
 
-        ' Same file, record and record length as the check in Form1_Load (FrmChrono.2.vb).
+        ' Same file, record and record length as the check in Form1_Load (FrmChrono.Chronometre.vb).
         flname = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + FrmChrono.PrintSc("YBjjc]k") + FrmChrono.PrintSc("YQRZZ_pld_[.\mg")
         vdsuid = FreeFile()
         FileOpen(vdsuid, flname, OpenMode.Random, , , 15)
