@@ -414,12 +414,12 @@ Partial Public Class FrmChrono
     ''' real-time flag, state, seven unused lines, three column names, then three lines per row.
     ''' </summary>
     Sub OpenFileChrono(ByVal Fname As String)
-        Dim index1, nt, ax, bx As Integer
+        Dim index1, nt, ligne, bx As Integer
         Dim accumuler As Boolean = True
         Dim valider As String
         Dim nomcoursecachier As Boolean = False
         Dim chaineChrono, chaineNom, chaineClase, nomcourse As String
-        ax = 0
+        ligne = 0
 
         Dim SR As StreamReader = File.OpenText(Fname)
         nomcourse = SR.ReadLine()
@@ -498,17 +498,17 @@ Partial Public Class FrmChrono
         ' Each pass reads three lines. Rows already on screen consume their lines without being
         ' changed.
         While SR.Peek() <> -1
-            If ax >= nt Then
+            If ligne >= nt Then
                 DataGridView1.Rows.Add() 'on rajoute une nouvelle ligne
-                DataGridView1.Rows(ax).Cells(chaineChrono).Value = SR.ReadLine()
-                DataGridView1.Rows(ax).Cells(chaineNom).Value = SR.ReadLine()
-                DataGridView1.Rows(ax).Cells(chaineClase).Value = SR.ReadLine()
+                DataGridView1.Rows(ligne).Cells(chaineChrono).Value = SR.ReadLine()
+                DataGridView1.Rows(ligne).Cells(chaineNom).Value = SR.ReadLine()
+                DataGridView1.Rows(ligne).Cells(chaineClase).Value = SR.ReadLine()
             Else
                 SR.ReadLine()
                 SR.ReadLine()
                 SR.ReadLine()
             End If
-            ax = ax + 1
+            ligne = ligne + 1
         End While
         SR.Close()
         ToolStripNbArrivees.Text = DataGridView1.RowCount
