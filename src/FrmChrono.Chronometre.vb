@@ -165,7 +165,6 @@ Partial Public Class FrmChrono
         ' Cancel is copied first and written back at the end, so the close is blocked only when
         ' the user answers No.
         Dim Cancel As Boolean = eventArgs.Cancel
-        Dim reason As System.Windows.Forms.CloseReason = eventArgs.CloseReason
 
         ' The backup dialog appears before the quit question, so it shows even if the user then
         ' cancels.

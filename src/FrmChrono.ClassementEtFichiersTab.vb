@@ -13,13 +13,12 @@ Partial Public Class FrmChrono
         Cursor.Current = Cursors.WaitCursor
         ' With an empty grid ntotlignes is -1 and these arrays are empty, so nothing fails before
         ' the check below.
-        Dim MT(ntotlignes), MTI(ntotlignes) As Integer, MTIS(ntotlignes), MTS(ntotlignes) As String, Ordre(ntotlignes) As Integer
+        Dim MTI(ntotlignes) As Integer, MTIS(ntotlignes), MTS(ntotlignes) As String, Ordre(ntotlignes) As Integer
         Try
             If DataGridView1.RowCount = 0 Then 'si tableau vide on sort
                 MsgBox("Aucune arrivée n'a été pointée")
                 Exit Sub
             End If
-            Dim chainechrono, chainechronoclone As String
             For i = 0 To ntotlignes
                 If Len(Trim(Convert.ToString(DataGridView1.Rows(i).Cells("Chrono").Value))) = 0 Then
                     MsgBox("Un ou plusieurs chronos ne sont pas renseignés." & vbNewLine & "Veuillez completer tous les champs chronos avant de lancer le classement automatique")
@@ -35,8 +34,6 @@ Partial Public Class FrmChrono
                 MTIS(i) = MTI(i).ToString
             Next
             Quicksort(MTI, 0, ntotlignes)
-            chainechrono = ""
-            chainechronoclone = ""
             OrdreIndice(MTI, MTIS, Ordre)
             ' Ordre(i) is the 0-based rank of row i, so row i gets place Ordre(i) + 1.
             For i = 0 To ntotlignes
@@ -414,7 +411,7 @@ Partial Public Class FrmChrono
     ''' real-time flag, state, seven unused lines, three column names, then three lines per row.
     ''' </summary>
     Sub OpenFileChrono(ByVal Fname As String)
-        Dim index1, nt, ligne, bx As Integer
+        Dim nt, ligne As Integer
         Dim accumuler As Boolean = True
         Dim valider As String
         Dim nomcoursecachier As Boolean = False
@@ -525,13 +522,11 @@ Partial Public Class FrmChrono
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim indiceFaux As Integer
-        Dim valeverif As Boolean = True
 
         indiceFaux = verifOrdreChrono()
         ' A result above 0 means rows indiceFaux - 1 and indiceFaux are out of order. For example,
         ' 00:10:00 followed by 00:09:00 returns 1 and selects rows 0 and 1.
         If indiceFaux > 0 Then
-            valeverif = False
             DataGridView1.MultiSelect = True
             DataGridView1.Rows(indiceFaux - 1).Selected = True
             DataGridView1.Rows(indiceFaux).Selected = True
