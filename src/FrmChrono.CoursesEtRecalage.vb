@@ -349,7 +349,7 @@ Partial Public Class FrmChrono
             'calcule le delay en secondes à ajouter à toutes les valeurs tu tableau d'affichage 
             'si negatif, on enleve toutes les valeurs de temps de toutes les lignes d'affichage
             'si positif, on ajoute le nombre de secondes de valeur positive
-            nbSecondesaAjouter = CDbl(TempsAjuste.TotalSeconds) - CDbl(TempsCourantAVerifier.TotalSeconds)
+            nbSecondesaAjouter = TempsAjuste.TotalSeconds - TempsCourantAVerifier.TotalSeconds
 
             'redefinir l'heure de depart pour les calculs suivants
             TEMPSDEPART = Now.Subtract(TempsAjuste)
