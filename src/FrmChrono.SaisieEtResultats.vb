@@ -125,7 +125,7 @@ Partial Public Class FrmChrono
 
         If Cptr01 > 0 Then
             CoherenceDeBase = False
-            MsgBox("Un ou plusieurs numéros de dossard n'ont pas été renseignés." & Chr(13) & Chr(10) & " Veuillez renseigner les numéros de dossards manquant svp")
+            MsgBox("Un ou plusieurs numéros de dossard n'ont pas été renseignés." & vbCrLf & " Veuillez renseigner les numéros de dossards manquant svp")
         Else
             '*******************************************************************************
 
@@ -176,7 +176,7 @@ Partial Public Class FrmChrono
                         If Not TabDP(i) = "" Then
                             DataGridView1.Rows(i).Selected = True
                             DataGridView1.CurrentCell = DataGridView1.Rows(i).Cells("Chrono")
-                            MsgBox("Le dossard " & Dsrd & " a été saisi plusieurs fois. Places : " & TabDP(i) & Chr(13) & Chr(10) & " Veuillez corriger svp")
+                            MsgBox("Le dossard " & Dsrd & " a été saisi plusieurs fois. Places : " & TabDP(i) & vbCrLf & " Veuillez corriger svp")
                             ' Only the topmost duplicated bib is reported in each run.
                             Exit Sub
                         End If
@@ -222,7 +222,7 @@ Partial Public Class FrmChrono
 
                     DataGridView1.Rows(j).Selected = True
                     DataGridView1.CurrentCell = DataGridView1.Rows(j).Cells("Chrono")
-                    MsgBox("Le temps correspondant au dossard " & TabChrono(j) & " doit être au format " & formatTime & Chr(13) & Chr(10) & " Veuillez corriger svp")
+                    MsgBox("Le temps correspondant au dossard " & TabChrono(j) & " doit être au format " & formatTime & vbCrLf & " Veuillez corriger svp")
                     ok02 = False
                     Exit Sub
                 End If
@@ -230,7 +230,7 @@ Partial Public Class FrmChrono
                 If Dsrd2 = "" Then
                     DataGridView1.Rows(j).Selected = True
                     DataGridView1.CurrentCell = DataGridView1.Rows(j).Cells("Chrono")
-                    MsgBox("Le temps correspondant au dossard " & TabChrono(j) & " n'est pas renseigné." & Chr(13) & Chr(10) & " Veuillez corriger svp")
+                    MsgBox("Le temps correspondant au dossard " & TabChrono(j) & " n'est pas renseigné." & vbCrLf & " Veuillez corriger svp")
                     ok02 = False
                     Exit Sub
                 End If
@@ -259,7 +259,7 @@ Partial Public Class FrmChrono
                 If DsrdC = "" Then
                     DataGridView1.Rows(j).Selected = True
                     DataGridView1.CurrentCell = DataGridView1.Rows(j).Cells("Classement")
-                    MsgBox("La place correspondant au dossard " & TabDP(j) & " n'est pas renseignée." & Chr(13) & Chr(10) & " Veuillez corriger svp")
+                    MsgBox("La place correspondant au dossard " & TabDP(j) & " n'est pas renseignée." & vbCrLf & " Veuillez corriger svp")
                     ok03 = False
                     Exit Sub
                 End If
@@ -285,8 +285,8 @@ Partial Public Class FrmChrono
                 If Not i = Val(DataGridView1.Rows(i - 1).Cells("Classement").Value.ToString) Then
                     DataGridView1.Rows(i - 1).Selected = True
                     DataGridView1.CurrentCell = DataGridView1.Rows(i - 1).Cells("Classement")
-                    Msg = MsgBox("Certaines positions sont manquantes ou en double." & Chr(13) & Chr(10) & _
-                                  "Voulez-vous que les numéros de place soient automatiquement recalculés en fonction des temps réalisés ? " & Chr(13) & Chr(10) & Chr(13) & Chr(10) & _
+                    Msg = MsgBox("Certaines positions sont manquantes ou en double." & vbCrLf & _
+                                  "Voulez-vous que les numéros de place soient automatiquement recalculés en fonction des temps réalisés ? " & vbCrLf & vbCrLf & _
                                   "Vous pouvez aussi corriger manuellement.", MsgBoxStyle.YesNo, "Numéro de place manquant ou en double")
                     ' Even after the automatic renumbering the sub exits, so the user has to run
                     ' the check again to reach the later tests.
@@ -318,8 +318,8 @@ Partial Public Class FrmChrono
                 DataGridView1.Rows(i - 1).Selected = True
                 DataGridView1.Rows(i).Selected = True
                 DataGridView1.FirstDisplayedScrollingRowIndex = i
-                Msg = MsgBox("Au moins un temps ne correspond pas à la place renseignée." & Chr(13) & Chr(10) & _
-                            "Voulez-vous que les numéros de place soient recalculés automatiquement en fonction des temps réalisés ? " & Chr(13) & Chr(10) & Chr(13) & Chr(10) & _
+                Msg = MsgBox("Au moins un temps ne correspond pas à la place renseignée." & vbCrLf & _
+                            "Voulez-vous que les numéros de place soient recalculés automatiquement en fonction des temps réalisés ? " & vbCrLf & vbCrLf & _
                             "Sinon veuillez corriger manuellement.", MsgBoxStyle.YesNo, "Numéro de place erroné")
                 If Msg = vbYes Then
                     ' Whichever answer is given, none of the later checks run in this pass.
@@ -339,8 +339,8 @@ Partial Public Class FrmChrono
                             DataGridView1.Rows(j).Selected = True
                             DataGridView1.CurrentCell = DataGridView1.Rows(j).Cells("Chrono")
                             Dim Texte, Titre As String
-                            Texte = "Le dossard " & TabDP(j) & " ne correspond à aucun participant enregistré" & Chr(13) & Chr(10) & " Veuillez corriger svp" & Chr(13) & Chr(10) & _
-                                    "    -soit en enregistrant le participant correspondant" & Chr(13) & Chr(10) & "    -soit en corrigeant le numéro de dossard"
+                            Texte = "Le dossard " & TabDP(j) & " ne correspond à aucun participant enregistré" & vbCrLf & " Veuillez corriger svp" & vbCrLf & _
+                                    "    -soit en enregistrant le participant correspondant" & vbCrLf & "    -soit en corrigeant le numéro de dossard"
                             Titre = "Chrono Sport"
                             MyMsgbox(Texte, Titre)
                             ok06 = False
