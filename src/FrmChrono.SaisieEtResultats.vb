@@ -62,7 +62,7 @@ Partial Public Class FrmChrono
     ''' when every check passes.
     ''' </summary>
     Private Sub VerificationCoherence()
-        Dim Dsrd, DsrdB, Dsrd2, DsrdC, NomCourant, Msg, FormatT As String
+        Dim Dsrd, DsrdB, ChronoLigne, PlaceLigne, NomCourant, Msg, FormatT As String
         '*******************************************************************************
         'Déclaration des variables.
         '-------------------------------------------------------------------------------
@@ -189,25 +189,25 @@ Partial Public Class FrmChrono
             'Vérifier qu'aucune cellule du champ "Chrono" est vide
             '*******************************************************************************
             ok02 = True
-            Dim TabChrono(DataGridView1.RowCount) As String
+            Dim TabDossard(DataGridView1.RowCount) As String
             '-------------------------------------------------------------------------------
 
             For j = 0 To DataGridView1.RowCount - 1
                 Try
-                    Dsrd2 = DataGridView1.Rows(j).Cells("Chrono").Value.ToString
+                    ChronoLigne = DataGridView1.Rows(j).Cells("Chrono").Value.ToString
                 Catch ex As Exception
-                    Dsrd2 = ""
+                    ChronoLigne = ""
                 End Try
 
                 Try
-                    TabChrono(j) = DataGridView1.Rows(j).Cells("Dossard").Value.ToString
+                    TabDossard(j) = DataGridView1.Rows(j).Cells("Dossard").Value.ToString
                 Catch ex As Exception
-                    TabChrono(j) = ""
+                    TabDossard(j) = ""
                 End Try
 
                 ' verifFormatChrono is applied only to non-empty times; empty ones are caught by
                 ' the next test.
-                If verifFormatChrono(Dsrd2) = False And Not Dsrd2 = "" Then
+                If verifFormatChrono(ChronoLigne) = False And Not ChronoLigne = "" Then
                     FormatT = FORMATCHRONO_ENCOURS
                     Select Case FormatT
                         Case "HHMMSScc"
@@ -222,15 +222,15 @@ Partial Public Class FrmChrono
 
                     DataGridView1.Rows(j).Selected = True
                     DataGridView1.CurrentCell = DataGridView1.Rows(j).Cells("Chrono")
-                    MsgBox("Le temps correspondant au dossard " & TabChrono(j) & " doit être au format " & formatTime & vbCrLf & " Veuillez corriger svp")
+                    MsgBox("Le temps correspondant au dossard " & TabDossard(j) & " doit être au format " & formatTime & vbCrLf & " Veuillez corriger svp")
                     ok02 = False
                     Exit Sub
                 End If
 
-                If Dsrd2 = "" Then
+                If ChronoLigne = "" Then
                     DataGridView1.Rows(j).Selected = True
                     DataGridView1.CurrentCell = DataGridView1.Rows(j).Cells("Chrono")
-                    MsgBox("Le temps correspondant au dossard " & TabChrono(j) & " n'est pas renseigné." & vbCrLf & " Veuillez corriger svp")
+                    MsgBox("Le temps correspondant au dossard " & TabDossard(j) & " n'est pas renseigné." & vbCrLf & " Veuillez corriger svp")
                     ok02 = False
                     Exit Sub
                 End If
@@ -245,9 +245,9 @@ Partial Public Class FrmChrono
 
             For j = 0 To DataGridView1.RowCount - 1
                 Try
-                    DsrdC = DataGridView1.Rows(j).Cells("Classement").Value.ToString
+                    PlaceLigne = DataGridView1.Rows(j).Cells("Classement").Value.ToString
                 Catch ex As Exception
-                    DsrdC = ""
+                    PlaceLigne = ""
                 End Try
 
                 Try
@@ -256,7 +256,7 @@ Partial Public Class FrmChrono
                     TabDP(j) = ""
                 End Try
 
-                If DsrdC = "" Then
+                If PlaceLigne = "" Then
                     DataGridView1.Rows(j).Selected = True
                     DataGridView1.CurrentCell = DataGridView1.Rows(j).Cells("Classement")
                     MsgBox("La place correspondant au dossard " & TabDP(j) & " n'est pas renseignée." & vbCrLf & " Veuillez corriger svp")
