@@ -62,7 +62,7 @@ Partial Public Class FrmChrono
     ''' when every check passes.
     ''' </summary>
     Private Sub VerificationCoherence()
-        Dim Dsrd, DsrdB, Dsrd2, DsrdC, NomCourant, Msg, FormatT As String
+        Dim Dsrd, DsrdB, ChronoLigne, PlaceLigne, NomCourant, Msg, FormatT As String
         '*******************************************************************************
         'Déclaration des variables.
         '-------------------------------------------------------------------------------
@@ -125,7 +125,7 @@ Partial Public Class FrmChrono
 
         If Cptr01 > 0 Then
             CoherenceDeBase = False
-            MsgBox("Un ou plusieurs numéros de dossard n'ont pas été renseignés." & Chr(13) & Chr(10) & " Veuillez renseigner les numéros de dossards manquant svp")
+            MsgBox("Un ou plusieurs numéros de dossard n'ont pas été renseignés." & vbCrLf & " Veuillez renseigner les numéros de dossards manquant svp")
         Else
             '*******************************************************************************
 
@@ -176,7 +176,7 @@ Partial Public Class FrmChrono
                         If Not TabDP(i) = "" Then
                             DataGridView1.Rows(i).Selected = True
                             DataGridView1.CurrentCell = DataGridView1.Rows(i).Cells("Chrono")
-                            MsgBox("Le dossard " & Dsrd & " a été saisi plusieurs fois. Places : " & TabDP(i) & Chr(13) & Chr(10) & " Veuillez corriger svp")
+                            MsgBox("Le dossard " & Dsrd & " a été saisi plusieurs fois. Places : " & TabDP(i) & vbCrLf & " Veuillez corriger svp")
                             ' Only the topmost duplicated bib is reported in each run.
                             Exit Sub
                         End If
@@ -189,25 +189,25 @@ Partial Public Class FrmChrono
             'Vérifier qu'aucune cellule du champ "Chrono" est vide
             '*******************************************************************************
             ok02 = True
-            Dim TabChrono(DataGridView1.RowCount) As String
+            Dim TabDossard(DataGridView1.RowCount) As String
             '-------------------------------------------------------------------------------
 
             For j = 0 To DataGridView1.RowCount - 1
                 Try
-                    Dsrd2 = DataGridView1.Rows(j).Cells("Chrono").Value.ToString
+                    ChronoLigne = DataGridView1.Rows(j).Cells("Chrono").Value.ToString
                 Catch ex As Exception
-                    Dsrd2 = ""
+                    ChronoLigne = ""
                 End Try
 
                 Try
-                    TabChrono(j) = DataGridView1.Rows(j).Cells("Dossard").Value.ToString
+                    TabDossard(j) = DataGridView1.Rows(j).Cells("Dossard").Value.ToString
                 Catch ex As Exception
-                    TabChrono(j) = ""
+                    TabDossard(j) = ""
                 End Try
 
                 ' verifFormatChrono is applied only to non-empty times; empty ones are caught by
                 ' the next test.
-                If verifFormatChrono(Dsrd2) = False And Not Dsrd2 = "" Then
+                If verifFormatChrono(ChronoLigne) = False And Not ChronoLigne = "" Then
                     FormatT = FORMATCHRONO_ENCOURS
                     Select Case FormatT
                         Case "HHMMSScc"
@@ -222,15 +222,15 @@ Partial Public Class FrmChrono
 
                     DataGridView1.Rows(j).Selected = True
                     DataGridView1.CurrentCell = DataGridView1.Rows(j).Cells("Chrono")
-                    MsgBox("Le temps correspondant au dossard " & TabChrono(j) & " doit être au format " & formatTime & Chr(13) & Chr(10) & " Veuillez corriger svp")
+                    MsgBox("Le temps correspondant au dossard " & TabDossard(j) & " doit être au format " & formatTime & vbCrLf & " Veuillez corriger svp")
                     ok02 = False
                     Exit Sub
                 End If
 
-                If Dsrd2 = "" Then
+                If ChronoLigne = "" Then
                     DataGridView1.Rows(j).Selected = True
                     DataGridView1.CurrentCell = DataGridView1.Rows(j).Cells("Chrono")
-                    MsgBox("Le temps correspondant au dossard " & TabChrono(j) & " n'est pas renseigné." & Chr(13) & Chr(10) & " Veuillez corriger svp")
+                    MsgBox("Le temps correspondant au dossard " & TabDossard(j) & " n'est pas renseigné." & vbCrLf & " Veuillez corriger svp")
                     ok02 = False
                     Exit Sub
                 End If
@@ -245,9 +245,9 @@ Partial Public Class FrmChrono
 
             For j = 0 To DataGridView1.RowCount - 1
                 Try
-                    DsrdC = DataGridView1.Rows(j).Cells("Classement").Value.ToString
+                    PlaceLigne = DataGridView1.Rows(j).Cells("Classement").Value.ToString
                 Catch ex As Exception
-                    DsrdC = ""
+                    PlaceLigne = ""
                 End Try
 
                 Try
@@ -256,10 +256,10 @@ Partial Public Class FrmChrono
                     TabDP(j) = ""
                 End Try
 
-                If DsrdC = "" Then
+                If PlaceLigne = "" Then
                     DataGridView1.Rows(j).Selected = True
                     DataGridView1.CurrentCell = DataGridView1.Rows(j).Cells("Classement")
-                    MsgBox("La place correspondant au dossard " & TabDP(j) & " n'est pas renseignée." & Chr(13) & Chr(10) & " Veuillez corriger svp")
+                    MsgBox("La place correspondant au dossard " & TabDP(j) & " n'est pas renseignée." & vbCrLf & " Veuillez corriger svp")
                     ok03 = False
                     Exit Sub
                 End If
@@ -285,8 +285,8 @@ Partial Public Class FrmChrono
                 If Not i = Val(DataGridView1.Rows(i - 1).Cells("Classement").Value.ToString) Then
                     DataGridView1.Rows(i - 1).Selected = True
                     DataGridView1.CurrentCell = DataGridView1.Rows(i - 1).Cells("Classement")
-                    Msg = MsgBox("Certaines positions sont manquantes ou en double." & Chr(13) & Chr(10) & _
-                                  "Voulez-vous que les numéros de place soient automatiquement recalculés en fonction des temps réalisés ? " & Chr(13) & Chr(10) & Chr(13) & Chr(10) & _
+                    Msg = MsgBox("Certaines positions sont manquantes ou en double." & vbCrLf & _
+                                  "Voulez-vous que les numéros de place soient automatiquement recalculés en fonction des temps réalisés ? " & vbCrLf & vbCrLf & _
                                   "Vous pouvez aussi corriger manuellement.", MsgBoxStyle.YesNo, "Numéro de place manquant ou en double")
                     ' Even after the automatic renumbering the sub exits, so the user has to run
                     ' the check again to reach the later tests.
@@ -318,8 +318,8 @@ Partial Public Class FrmChrono
                 DataGridView1.Rows(i - 1).Selected = True
                 DataGridView1.Rows(i).Selected = True
                 DataGridView1.FirstDisplayedScrollingRowIndex = i
-                Msg = MsgBox("Au moins un temps ne correspond pas à la place renseignée." & Chr(13) & Chr(10) & _
-                            "Voulez-vous que les numéros de place soient recalculés automatiquement en fonction des temps réalisés ? " & Chr(13) & Chr(10) & Chr(13) & Chr(10) & _
+                Msg = MsgBox("Au moins un temps ne correspond pas à la place renseignée." & vbCrLf & _
+                            "Voulez-vous que les numéros de place soient recalculés automatiquement en fonction des temps réalisés ? " & vbCrLf & vbCrLf & _
                             "Sinon veuillez corriger manuellement.", MsgBoxStyle.YesNo, "Numéro de place erroné")
                 If Msg = vbYes Then
                     ' Whichever answer is given, none of the later checks run in this pass.
@@ -339,8 +339,8 @@ Partial Public Class FrmChrono
                             DataGridView1.Rows(j).Selected = True
                             DataGridView1.CurrentCell = DataGridView1.Rows(j).Cells("Chrono")
                             Dim Texte, Titre As String
-                            Texte = "Le dossard " & TabDP(j) & " ne correspond à aucun participant enregistré" & Chr(13) & Chr(10) & " Veuillez corriger svp" & Chr(13) & Chr(10) & _
-                                    "    -soit en enregistrant le participant correspondant" & Chr(13) & Chr(10) & "    -soit en corrigeant le numéro de dossard"
+                            Texte = "Le dossard " & TabDP(j) & " ne correspond à aucun participant enregistré" & vbCrLf & " Veuillez corriger svp" & vbCrLf & _
+                                    "    -soit en enregistrant le participant correspondant" & vbCrLf & "    -soit en corrigeant le numéro de dossard"
                             Titre = "Chrono Sport"
                             MyMsgbox(Texte, Titre)
                             ok06 = False
