@@ -21,7 +21,7 @@ Public Class Sauvegarde
 
             Try
                 Dim dest As String = SaveFileDialog1.FileName
-                Dim sourcePath As String
+                Dim destinationPath As String
 
                 SaveFileDialog1.FileName = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\CSport\Sauvegardes\BackUpDataCSport.mdb"
                 ' Overwrite is True, so an existing file at the chosen path is replaced; any copy
@@ -29,8 +29,8 @@ Public Class Sauvegarde
                 ' message is shown.
                 My.Computer.FileSystem.CopyFile(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\CSport\Data\DataCSport.mdb", dest, True)
                 Dim pathfile As FileInfo = New FileInfo(dest)
-                sourcePath = pathfile.DirectoryName
-                MsgBox("Fichier de sauvegarde créé avec succès dans le dossier : " + vbCrLf + sourcePath, MsgBoxStyle.Information, "Sauvegarde créée avec succès")
+                destinationPath = pathfile.DirectoryName
+                MsgBox("Fichier de sauvegarde créé avec succès dans le dossier : " + vbCrLf + destinationPath, MsgBoxStyle.Information, "Sauvegarde créée avec succès")
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             End Try
@@ -65,7 +65,7 @@ Public Class Sauvegarde
                     ' restarted afterwards.
                     My.Computer.FileSystem.CopyFile(source, Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\CSport\Data\DataCSport.mdb", True)
                     Dim pathfile As FileInfo = New FileInfo(source)
-                    Dim destinationPath As String = pathfile.DirectoryName
+                    Dim sourcePath As String = pathfile.DirectoryName
                     Dim filename As String = pathfile.Name
                     MsgBox("Fichier " + filename + " restauré avec succès" + vbCrLf + "l'application va redémarrer", MsgBoxStyle.Information, "Restauration effectuée avec succès")
 
