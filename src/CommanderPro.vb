@@ -539,7 +539,7 @@ Public Class CommanderPro
     Private Sub Label1_Click_1(sender As Object, e As EventArgs) Handles Label1.Click
         ' The balloon opens near the label's lower right and closes after 8000 ms, or when the
         ' mouse leaves (MouseLeave).
-        ToolTip1.Show(ToolTip1.GetToolTip(Label1), Label1, CInt(Label1.Width - 50), CInt(Label1.Height - 10), 8000)
+        ToolTip1.Show(ToolTip1.GetToolTip(Label1), Label1, Label1.Width - 50, Label1.Height - 10, 8000)
     End Sub
 
     Private Sub Label1_MouseLeave(sender As Object, e As EventArgs) Handles Label1.MouseLeave
