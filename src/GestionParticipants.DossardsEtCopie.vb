@@ -108,11 +108,11 @@ Partial Public Class GestionParticipants
     ''' Copie dans la course cible le participant de la course source qui a ce dossard, ce nom et ce
     ''' prénom ; avec ou sans son dossard.
     ''' </summary>
-    Public Sub CopierParticipant(ByVal dossard As Boolean, ByVal TextBox4 As String, ByVal TextBox1 As String, ByVal TextBox2 As String, ByVal courseSource As String, ByVal courseCible As String)
+    Public Sub CopierParticipant(ByVal dossard As Boolean, ByVal numeroDossard As String, ByVal nomParticipant As String, ByVal prenomParticipant As String, ByVal courseSource As String, ByVal courseCible As String)
         Dim source As New DataCSportDataSet1.PersonnesDataTable
         PersonnesTableAdapter1.FillByCOLLECTYPE(source, courseSource)
         For Each ligne As DataCSportDataSet1.PersonnesRow In source.ToList()
-            If ligne("Dossard").ToString <> TextBox4 Or ligne("Nom").ToString <> TextBox1 Or ligne("Prénom").ToString <> TextBox2 Then source.RemovePersonnesRow(ligne)
+            If ligne("Dossard").ToString <> numeroDossard Or ligne("Nom").ToString <> nomParticipant Or ligne("Prénom").ToString <> prenomParticipant Then source.RemovePersonnesRow(ligne)
         Next
         CopierVersCourse(source, dossard, courseCible)
     End Sub
