@@ -20,9 +20,8 @@ Public Class GenererDossards
 
         ' The range is inclusive: bibs 10 to 15 make 6.
         Reponse = MsgBox("Confirmez-vous la création de " & CStr(Fin - Debut + 1) & " dossards ?", MsgBoxStyle.YesNo, "création des dossards")
-        ' 7 is the No answer (MsgBoxResult.No), so declining creates nothing and leaves the dialog
-        ' open.
-        If Reponse = 7 Then Exit Sub
+        ' Declining creates nothing and leaves the dialog open.
+        If Reponse = MsgBoxResult.No Then Exit Sub
 
         GestionParticipants.generationDossards(Debut, Fin)
         Me.Close()
