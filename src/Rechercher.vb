@@ -153,13 +153,13 @@ Public Class Rechercher
             Else : lbresult.Text = Str(nbligneresult) + " fiches trouvées"
             End If
         End If
-        Dim nbcountlignes As String
-        nbcountlignes = CStr(GestionParticipants.PersonnesTableAdapter1.CountCollecType(FrmChrono.NOM_COURSE_COURANTE).Value)
+        Dim nbcountlignes As Integer
+        nbcountlignes = GestionParticipants.PersonnesTableAdapter1.CountCollecType(FrmChrono.NOM_COURSE_COURANTE).Value
 
         ' The hint label on GestionParticipants is shown only when the grid holds fewer rows than
         ' the race total, meaning a filter is active. For example, 12 rows shown out of 40 makes
         ' it visible, and 40 out of 40 hides it.
-        If nbligneresult < CDbl(nbcountlignes) Then
+        If nbligneresult < nbcountlignes Then
             GestionParticipants.LabelAfficherTout.Visible = True
         Else : GestionParticipants.LabelAfficherTout.Visible = False
         End If
