@@ -25,7 +25,6 @@ Public Class ExportParticipant
         ' The target is taken by displayed race name, the same form as NOM_COURSE_COURANTE it is
         ' compared with.
         Dim cible As String = Me.CollectionComboBox.Text
-        Dim course As String
         Dim prenom As String
         Dim nom As String
         Dim doss As String
