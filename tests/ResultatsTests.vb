@@ -1,4 +1,4 @@
-' Sortie des résultats (issue 10) : tableau des résultats et sortie vers Excel.
+' Sortie des résultats : tableau des résultats et sortie vers Excel.
 Public Class ResultatsTests
 
     <Fact>
