@@ -90,7 +90,7 @@ Public Class FrmCategorie
             Dim message As String
             Dim test As String
 
-            test = Trim(CStr(CategorieDataGridView.CurrentRow.Cells(0).Value & ""))
+            test = Trim(CategorieDataGridView.CurrentRow.Cells(0).Value & "")
             test = Trim(test)
             message = String.Format("Désirez-vous supprimer l'élément {0} ?", test)
             Dim caption As String = "Confirmation"
@@ -135,7 +135,7 @@ Public Class FrmCategorie
 
     Private Sub CategorieDataGridView_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles CategorieDataGridView.CellEndEdit
         ' Strips surrounding spaces, writing back only when trimming changes the value.
-        If CategorieDataGridView.CurrentRow.Cells(0).Value & "" <> Trim(CStr(CategorieDataGridView.CurrentRow.Cells(0).Value & "")) Then
+        If CategorieDataGridView.CurrentRow.Cells(0).Value & "" <> Trim(CategorieDataGridView.CurrentRow.Cells(0).Value & "") Then
             CategorieDataGridView.CurrentRow.Cells(0).Value = Trim(CStr(CategorieDataGridView.CurrentRow.Cells(0).Value))
         End If
     End Sub
