@@ -319,7 +319,7 @@ Public Class Categories_Ages
                 e.Handled = False
             Else
                 e.Handled = True
-                MsgBox("Seuls les chiffres sont acceptés dans ce champ.", 64)
+                MsgBox("Seuls les chiffres sont acceptés dans ce champ.", MsgBoxStyle.Information)
             End If
         End If
     End Sub
@@ -420,7 +420,7 @@ Public Class Categories_Ages
                 ' Names are compared after trimming and upper-casing, so "Senior" and " senior "
                 ' count as the same category.
                 If Trim(UCase(numcateg(j))) = Trim(UCase(numcateg(i))) Then
-                    MsgBox("La catégorie " & numcateg(i) & " apparait plusieurs fois. Veuillez corriger svp", 0)
+                    MsgBox("La catégorie " & numcateg(i) & " apparait plusieurs fois. Veuillez corriger svp", MsgBoxStyle.OkOnly)
                     controle_categories = False
                     Exit Function
                 End If
@@ -430,7 +430,7 @@ Public Class Categories_Ages
             ' Runs after the 1000 substitution, so an open-ended range never fails here. Example:
             ' 15 with an empty maximum passes, while 20 with maximum 18 is rejected.
             If ageminicat(i) > agemaxicat(i) Then
-                MsgBox("Catégorie " & numcateg(i) & " : l'Age Maxi ne peut pas être inférieur à l'Age Mini.", 0)
+                MsgBox("Catégorie " & numcateg(i) & " : l'Age Maxi ne peut pas être inférieur à l'Age Mini.", MsgBoxStyle.OkOnly)
                 controle_categories = False
                 Exit Function
             End If
@@ -445,7 +445,7 @@ Public Class Categories_Ages
                     ' included. So 18–20 and 20–25 overlap because they share 20, while 18–19 and
                     ' 20–25 are accepted.
                     If (ageminicat(j) >= ageminicat(i) And ageminicat(j) <= agemaxicat(i)) Or (agemaxicat(j) >= ageminicat(i) And agemaxicat(j) <= agemaxicat(i)) Or (ageminicat(i) >= ageminicat(j) And ageminicat(i) <= agemaxicat(j)) Or (agemaxicat(i) >= ageminicat(j) And agemaxicat(i) <= agemaxicat(j)) Then
-                        MsgBox("Chevauchement des catégories " & numcateg(i) & " et " & numcateg(j) & ". Veuillez restreindre une des 2 plages.", 0)
+                        MsgBox("Chevauchement des catégories " & numcateg(i) & " et " & numcateg(j) & ". Veuillez restreindre une des 2 plages.", MsgBoxStyle.OkOnly)
                         controle_categories = False
                         Exit Function
                     End If
