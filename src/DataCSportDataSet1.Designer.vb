@@ -1,6 +1,4 @@
 Partial Public Class DataCSportDataSet1
-    Inherits Global.System.Data.DataSet
-    
     Partial Public Class PersonnesDataTable
         Inherits Global.System.Data.TypedTableBase(Of PersonnesRow)
         

@@ -2,11 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Partial Public Class DataCSportDataSet1
-    Inherits Global.System.Data.DataSet
-    
     Partial Public Class PersonnesRow
-        Inherits Global.System.Data.DataRow
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property DateNaissance() As Date

@@ -2,8 +2,6 @@ Option Strict Off
 Option Explicit On
 
 Partial Public Class DataCSportDataSet1
-    Inherits Global.System.Data.DataSet
-    
     Partial Public Class ResultatsDataTable
         Inherits Global.System.Data.TypedTableBase(Of ResultatsRow)
         

@@ -1,9 +1,5 @@
 Partial Public Class DataCSportDataSet1
-    Inherits Global.System.Data.DataSet
-    
     Partial Public Class ClubsDataTable
-        Inherits Global.System.Data.TypedTableBase(Of ClubsRow)
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Function AddClubsRow(ByVal Club As String) As ClubsRow

@@ -2,16 +2,12 @@ Option Strict Off
 Option Explicit On
 
 Partial Public Class DataCSportDataSet1
-    Inherits Global.System.Data.DataSet
-    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class PersonnesDataTable
-        Inherits Global.System.Data.TypedTableBase(Of PersonnesRow)
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -271,8 +267,6 @@ Partial Public Class DataCSportDataSet1
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class ResultatsDataTable
-        Inherits Global.System.Data.TypedTableBase(Of ResultatsRow)
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()

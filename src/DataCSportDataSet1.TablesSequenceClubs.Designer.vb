@@ -2,11 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Partial Public Class DataCSportDataSet1
-    Inherits Global.System.Data.DataSet
-    
     Partial Public Class SequenceDataTable
-        Inherits Global.System.Data.TypedTableBase(Of SequenceRow)
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property LieuColumn() As Global.System.Data.DataColumn

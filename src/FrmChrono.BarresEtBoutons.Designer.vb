@@ -1,6 +1,4 @@
 Partial Class FrmChrono
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents QuitterToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BindingSourceResultats As System.Windows.Forms.BindingSource

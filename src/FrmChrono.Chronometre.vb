@@ -1,8 +1,6 @@
 Imports System.ComponentModel
 
 Partial Public Class FrmChrono
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Start of the race. Every elapsed time shown is Now minus this value, so it must be set
     ''' before the timer display is read.

@@ -3,8 +3,6 @@ Imports System.IO
 Imports System.Runtime.InteropServices
 Imports System.Runtime.InteropServices.Marshal
 Partial Public Class FrmChrono
-    Inherits System.Windows.Forms.Form
-
 
     Sub ClasserParOrdreChrono()
         Dim ntotlignes As Integer, NumligneR As Integer, NumligneC As Integer, transMTI As String

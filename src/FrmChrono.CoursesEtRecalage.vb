@@ -2,8 +2,6 @@ Imports System.Data.SqlClient
 Imports Microsoft.Office.Interop
 Imports System.Runtime.InteropServices.Marshal
 Partial Public Class FrmChrono
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' KeyPress filter for an MM:SS.cc cell. It allows control keys, digits, and separators at
     ''' fixed positions only.

@@ -1,6 +1,4 @@
 Partial Class FrmChrono
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents LabelNomCourse As System.Windows.Forms.Label
     Friend WithEvents ButtonAddRecord As System.Windows.Forms.Button
     Friend WithEvents ButtonStart As System.Windows.Forms.Button

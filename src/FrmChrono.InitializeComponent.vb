@@ -1,6 +1,4 @@
 Partial Public Class FrmChrono
-    Inherits System.Windows.Forms.Form
-
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()

@@ -1,6 +1,4 @@
 Partial Public Class FrmChrono
-    Inherits System.Windows.Forms.Form
-
     Private Sub AperçuAvantImpressionToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles AperçuAvantImpressionToolStripMenuItem1.Click
         ' The grid is saved before the dialog opens. TABLEUR_IMP is set before ShowDialog, so the
         ' value is already in place while the modal dialog runs.

@@ -4,8 +4,6 @@ Imports System.Threading.Thread
 Imports Microsoft.Office.Interop
 Imports System.Drawing.Printing
 Partial Public Class FrmChrono
-    Inherits System.Windows.Forms.Form
-
     Private Sub PermuterPlacesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PermuterPlacesToolStripMenuItem.Click
 
         Dim Dsrdinitial, Dsrd, RDcourant, Msg As String

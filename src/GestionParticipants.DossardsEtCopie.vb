@@ -1,6 +1,4 @@
 Partial Public Class GestionParticipants
-    Inherits System.Windows.Forms.Form
-
     'Requise par le Concepteur Windows Form
 
     'FLAGS PERMETTANT DE RECHARGER LES COMBOBOX LORS DES CLICKS SUR UN AUTRE LABEL QUE CELUI ENCOURS

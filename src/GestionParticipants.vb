@@ -1,7 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class GestionParticipants
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' This field is declared without an instance, so it is Nothing until it is assigned.
     ''' </summary>

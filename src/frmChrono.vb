@@ -1,8 +1,6 @@
 Imports Excel = Microsoft.Office.Interop.Excel
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class FrmChrono
-    Inherits System.Windows.Forms.Form
-
     ' Déclaration des variables :
 
     ''' <summary>
