@@ -515,10 +515,10 @@ Partial Public Class FrmChrono
         strBodyText = CStr(strBodyText_V)
 
         ' Prépare le message pour le lien
-        If Trim(CStr(Len(strCC))) Then strMailto = "&CC=" & strCC
-        If Trim(CStr(Len(strBCC))) Then strMailto = strMailto & "&BCC=" & strBCC
-        If Trim(CStr(Len(strSubject))) Then strMailto = strMailto & "&Subject=" & strSubject
-        If Trim(CStr(Len(strBodyText))) Then strMailto = strMailto & "&Body=" & strBodyText
+        If Len(strCC) Then strMailto = "&CC=" & strCC
+        If Len(strBCC) Then strMailto = strMailto & "&BCC=" & strBCC
+        If Len(strSubject) Then strMailto = strMailto & "&Subject=" & strSubject
+        If Len(strBodyText) Then strMailto = strMailto & "&Body=" & strBodyText
 
         ' Début de la chaine de lien
         If Len(strMailto) Then Mid(strMailto, 1, 1) = "?"
