@@ -88,11 +88,11 @@ Public Class FrmCategorie
         Try
             CategorieDataGridView.EndEdit() ' ends the edit a click on the name opened, before the row goes
             Dim message As String
-            Dim test As String
+            Dim CATEGORIE As String
 
-            test = Trim(CategorieDataGridView.CurrentRow.Cells(0).Value & "")
-            test = Trim(test)
-            message = String.Format("Désirez-vous supprimer l'élément {0} ?", test)
+            CATEGORIE = Trim(CategorieDataGridView.CurrentRow.Cells(0).Value & "")
+            CATEGORIE = Trim(CATEGORIE)
+            message = String.Format("Désirez-vous supprimer l'élément {0} ?", CATEGORIE)
             Dim caption As String = "Confirmation"
             Dim buttons As MessageBoxButtons = MessageBoxButtons.OKCancel
             Dim result As DialogResult
